@@ -1,0 +1,4 @@
+Namespace InventoryManager
+Partial Class InventoryManagerDataSet6
+End Class
+End Namespace

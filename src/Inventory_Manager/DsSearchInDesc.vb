@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Class dsSearchInDesc
+End Class
+End Namespace

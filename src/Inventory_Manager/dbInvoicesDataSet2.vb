@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Class dbInvoicesDataSet2
+End Class
+End Namespace

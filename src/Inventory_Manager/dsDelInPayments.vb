@@ -1,0 +1,8 @@
+Namespace Inventory_Manager
+Partial Class dsDelInPayments
+    Partial Class tblInvSummaryDataTable
+
+    End Class
+
+End Class
+End Namespace

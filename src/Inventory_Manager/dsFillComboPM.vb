@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Class dsFillComboPM
+End Class
+End Namespace

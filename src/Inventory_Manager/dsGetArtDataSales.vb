@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Class dsGetArtDataSales
+End Class
+End Namespace

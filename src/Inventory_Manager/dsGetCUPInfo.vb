@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Class dsGetCUPInfo
+End Class
+End Namespace

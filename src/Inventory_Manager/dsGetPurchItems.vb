@@ -1,0 +1,8 @@
+Namespace Inventory_Manager
+Partial Class dsGetPurchItems
+    Partial Class tblGoodsInDataTable
+
+    End Class
+
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Public Class dsLoadForEditing
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Class dsPickProductInfo
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Public Class dsRepInvoiceView
+End Class
+End Namespace

@@ -1,0 +1,5 @@
+Namespace Inventory_Manager
+Partial Class dsSRInInvoice
+
+End Class
+End Namespace

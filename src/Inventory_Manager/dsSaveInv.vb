@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Class dsSaveInv
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Class dsSaveInvRR
+End Class
+End Namespace

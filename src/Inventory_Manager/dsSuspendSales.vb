@@ -1,0 +1,5 @@
+Namespace Inventory_Manager
+Partial Class dsSuspendSales
+
+End Class
+End Namespace

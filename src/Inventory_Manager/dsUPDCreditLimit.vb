@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Class dsUPDCreditLimit
+End Class
+End Namespace

@@ -1,0 +1,8 @@
+Namespace Inventory_Manager
+Partial Class dsUpdPriceSelling
+    Partial Class tblArticlesDataTable
+
+    End Class
+
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Class dsUpdPriceSellingRR
+End Class
+End Namespace

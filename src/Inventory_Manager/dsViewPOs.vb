@@ -1,0 +1,4 @@
+Namespace Inventory_Manager
+Partial Class dsViewPOs
+End Class
+End Namespace

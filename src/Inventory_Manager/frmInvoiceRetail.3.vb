@@ -1,0 +1,161 @@
+Imports System.Data.SqlServerCe
+Imports Inventory_Manager.mdlFunctions
+Imports Inventory_Manager.mdlVariables
+Imports Inventory_Manager.dsGetArticleDataRRTableAdapters
+Imports System.IO
+
+Namespace Inventory_Manager
+Partial Public Class frmInvoiceRetail
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Credit sales clear the customer ID and disable printing until a buyer is chosen.
+    ''' </summary>
+    Private Sub rbCredit_Click(sender As System.Object, e As System.EventArgs)
+        If rbCredit.Checked = True Then
+            lblSalesMode.Text = "Credit Sales Invoice"
+            Panel2.Enabled = True
+            picSelectBuyer.Visible = True
+            lblCustomer.Visible = True
+            cmdPrint.Enabled = False
+            vrCashOrCredit = "Credit"
+            cmbProductID.Focus()
+            vrCustomerIDPublic = ""
+        End If
+    End Sub
+    Private Sub rbCash_Click(sender As System.Object, e As System.EventArgs)
+        If rbCash.Checked = True Then
+            lblSalesMode.Text = "Cash Sales Invoice"
+            Panel2.Enabled = False
+            cmdPrint.Visible = True
+            picSelectBuyer.Visible = False
+            lblCustomer.Enabled = False
+            vrCashOrCredit = "Cash"
+            lblCreditLimit.Visible = False
+            cmbProductID.Focus()
+            ' Cash sales use a fixed customer ID instead of a chosen buyer.
+            vrCustomerIDPublic = "Cash Sales"
+        End If
+    End Sub
+    Private Sub cmdGetArtData_Click(sender As System.Object, e As System.EventArgs)
+        With taGetArticleDataRR.Connection
+            .ConnectionString = .ConnectionString & ";Password=YOUR_DB_PASSWORD"
+        End With
+        taGetArticleDataRR.Fill(DsGetArticleDataRR.tblArticles, cmbProductID.Text)
+
+        ' Only the first matching row is used.
+        If DsGetArticleDataRR.tblArticles.Rows.Count > 0 Then
+            txtDesc.Text = DsGetArticleDataRR.tblArticles.Rows(0)("InvDesc")
+            txtUP.Text = DsGetArticleDataRR.tblArticles.Rows(0)("SalesPrice")
+            vrBrandGetRR = DsGetArticleDataRR.tblArticles.Rows(0)("ProdBrand")
+
+            Try
+                Dim vrMemStream As MemoryStream
+
+                Dim vrBytePicData As Byte()
+                ' A missing or unreadable picture raises an exception that is swallowed here, so
+                ' the description, price and brand are still shown.
+                vrBytePicData = DsGetArticleDataRR.tblArticles.Rows(0)("ProPic")
+                vrMemStream = New MemoryStream(vrBytePicData)
+                picProdPic.Image = Image.FromStream(vrMemStream)
+            Catch ex As Exception
+            End Try
+            txtQnty.Focus()
+            ' Once a product is found, Enter adds it to the grid.
+            Me.AcceptButton = cmdAddToGrid
+
+        Else
+            MsgBox("Record not found !", vbCritical)
+        End If
+    End Sub
+
+    Private Sub cmdAddToGrid_Click(sender As System.Object, e As System.EventArgs)
+
+        ' Val yields 0 for blank or non-numeric text, so a bad entry gives a total of "0.00"
+        ' rather than an error; for example, quantity 3 at price 2.5 gives "7.50".
+        txtTotal.Text = Format((Val(txtQnty.Text)) * (Val(txtUP.Text)), "#######0.00")
+
+        ' A new grid row is appended only when the flag is 0; otherwise the values overwrite the
+        ' existing row at index d.
+        If flgIfGridClicked = 0 Then
+            dgvInvoice.RowCount = dgvInvoice.RowCount + 1
+        End If
+
+        'sno
+        dgvInvoice.Item(0, d).Value = d + 1
+        'ProductID
+        dgvInvoice.Item(1, d).Value = cmbProductID.Text
+        'Brand
+        dgvInvoice.Item(2, d).Value = vrBrandGetRR
+        'Desc
+        dgvInvoice.Item(3, d).Value = txtDesc.Text
+
+        'Qty
+        dgvInvoice.Item(5, d).Value = txtQnty.Text
+        'UP
+        dgvInvoice.Item(6, d).Value = txtUP.Text
+        'total
+        dgvInvoice.Item(7, d).Value = txtTotal.Text
+
+
+        ' d is the zero-based index of the next row to fill, so the serial number written above is
+        ' d + 1 and starts at 1.
+        d = d + 1
+        Calculations()
+
+        cmbProductID.Text = ""
+        txtDesc.Clear()
+        txtUP.Clear()
+        ' Quantity defaults to 1 for the next line.
+        txtQnty.Text = 1
+        txtTotal.Clear()
+        cmbProductID.Focus()
+        ' Enter now goes back to the product lookup for the next item.
+        Me.AcceptButton = cmdGetArtData
+        ' Resetting the flag makes the next add append a fresh row.
+        flgIfGridClicked = 0
+        picProdPic.Image = Nothing
+    End Sub
+    Private Sub txtReceived_TextChanged(sender As System.Object, e As System.EventArgs)
+        Calculations()
+    End Sub
+    ''' <summary>
+    ''' This is the same lookup as the button, but no message is shown when the ID is not found.
+    ''' </summary>
+    Private Sub cmbProductID_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+
+        With taGetArticleDataRR.Connection
+            .ConnectionString = .ConnectionString & ";Password=YOUR_DB_PASSWORD"
+        End With
+        taGetArticleDataRR.Fill(DsGetArticleDataRR.tblArticles, cmbProductID.Text)
+
+        If DsGetArticleDataRR.tblArticles.Rows.Count > 0 Then
+            txtDesc.Text = DsGetArticleDataRR.tblArticles.Rows(0)("InvDesc")
+            txtUP.Text = DsGetArticleDataRR.tblArticles.Rows(0)("SalesPrice")
+            vrBrandGetRR = DsGetArticleDataRR.tblArticles.Rows(0)("ProdBrand")
+
+            Try
+                Dim vrMemStream As MemoryStream
+
+                Dim vrBytePicData As Byte()
+                vrBytePicData = DsGetArticleDataRR.tblArticles.Rows(0)("ProPic")
+                vrMemStream = New MemoryStream(vrBytePicData)
+                picProdPic.Image = Image.FromStream(vrMemStream)
+            Catch ex As Exception
+            End Try
+            txtQnty.Focus()
+            Me.AcceptButton = cmdAddToGrid
+
+        End If
+
+    End Sub
+
+    Private Sub dgvInvoice_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+
+    End Sub
+
+    Private Sub dgvInvoice_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+
+    End Sub
+End Class
+End Namespace

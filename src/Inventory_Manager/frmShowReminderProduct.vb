@@ -1,0 +1,17 @@
+Namespace Inventory_Manager
+Public Class frmShowReminderProduct
+
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
+        Me.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The shared ID and message must be set before showing; later changes are not shown.
+    ''' </summary>
+    Private Sub frmShowReminderProduct_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        lblProductID.Text = "Product ID: " & vrProductIDPublic
+        lblMessageProduct.Text = vrReminderProductPO
+
+    End Sub
+End Class
+End Namespace
