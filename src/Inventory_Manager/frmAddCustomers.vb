@@ -24,7 +24,7 @@ Public Class frmAddCustomers
         End If
     End Sub
 
-    Private Sub txtEmailAddress_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtEmailAddress_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEmailAddress.LostFocus
         If Len(txtEmailAddress.Text) > 0 Then
             If InStr(txtEmailAddress.Text, "@") = 0 Then
                 MsgBox("Invalid Email address", MsgBoxStyle.Critical)

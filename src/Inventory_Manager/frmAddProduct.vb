@@ -128,6 +128,7 @@ Public Class frmAddProduct
 
                 'pic box empty
                 picProductPic.Image = Nothing
+                vrPicHolder = Nothing
 
                 taLoadForEditing.Connection.ConnectionString = taLoadForEditing.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
                 taLoadForEditing.Fill(DsLoadForEditing.tblArticles)
@@ -314,11 +315,16 @@ Public Class frmAddProduct
                 vrCurrentStock = DsSaveArticles.tblArticles.Rows(rc).Item("CurrentStock")
                 vrWhereToRemind = DsSaveArticles.tblArticles.Rows(rc).Item("RemindIn")
 
+                ' A product saved without a picture has none to show; the loaded bytes are kept so
+                ' that saving the edit writes the picture back.
+                If Not IsDBNull(DsSaveArticles.tblArticles.Rows(0)("ProPic")) Then
                 imgdata = DsSaveArticles.tblArticles.Rows(0)("ProPic")
+                vrPicHolder = imgdata
                 ' The stream is left open because an Image created with FromStream needs its
                 ' stream for the image's whole lifetime.
                 pic = New MemoryStream(imgdata)
                 picProductPic.Image = Image.FromStream(pic)
+                End If
 
                 'Set radio buttons of vrWhereToRemind
                 If vrWhereToRemind = "Inv" Then

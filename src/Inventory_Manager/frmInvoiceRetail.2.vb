@@ -8,7 +8,7 @@ Partial Public Class frmInvoiceRetail
     ''' <summary>
     ''' Loads the clicked line into the edit boxes and shows the article's picture.
     ''' </summary>
-    Private Sub dgvInvoice_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvInvoice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvInvoice.Click
         Dim ms As System.IO.MemoryStream
         Dim data As Byte() 'picture from gridview is read here with its id=row.index
         Dim exp As Exception
@@ -36,7 +36,7 @@ Partial Public Class frmInvoiceRetail
     ''' Returns the deleted line's quantity to stock, then renumbers rows and refreshes totals and
     ''' the article list.
     ''' </summary>
-    Private Sub dgvInvoice_UserDeletedRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub dgvInvoice_UserDeletedRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvInvoice.UserDeletedRow
         taUpdPriceSellingRR.Connection.ConnectionString = taUpdPriceSellingRR.Connection.ConnectionString & ";Password=<db-password>"
         taUpdPriceSellingRR.Fill(DsUpdPriceSellingRR.tblArticles, vrCurrentPIDDel)
         Dim dr As DataRow = DsUpdPriceSellingRR.tblArticles.Rows(0)
@@ -275,6 +275,9 @@ Partial Public Class frmInvoiceRetail
                 ctr = ctr + 1
             Loop
             ctr = 0
+        End If
+        ' The last number is kept whether or not prices are updated, so the next bill does not
+        ' reuse this number.
             'Updating last Invoice No.
             taPickLastInvNoRR.Connection.ConnectionString = taPickLastInvNoRR.Connection.ConnectionString & ";Password=<db-password>"
             ' Stores this invoice number as the last retail invoice number.
@@ -288,7 +291,6 @@ Partial Public Class frmInvoiceRetail
 
             ctr = 0
 
-        End If
         ''''''''''' initilizing variables
         flgExistingInv = 0
         vrCustomerIDPublic = ""
@@ -360,7 +362,7 @@ Partial Public Class frmInvoiceRetail
     ''' <summary>
     ''' A non-numeric quantity becomes 0, and that change raises this event again.
     ''' </summary>
-    Private Sub dgvInvoice_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvInvoice_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInvoice.CellValueChanged
         Try
             If IsNumeric(dgvInvoice.Item(5, dgvInvoice.CurrentRow.Index).Value) = False Then
                 dgvInvoice.Item(5, dgvInvoice.CurrentRow.Index).Value = "0"
@@ -490,7 +492,7 @@ Partial Public Class frmInvoiceRetail
 
     End Sub
 
-    Private Sub cmdRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRefresh.Click
         RowNoFixer()
         Calculations()
         UpdArticleCollection()
@@ -517,7 +519,7 @@ Partial Public Class frmInvoiceRetail
 
     End Sub
 
-    Private Sub txtDiscount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtDiscount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiscount.TextChanged
         ' Discount edits are ignored until the form has finished loading.
         If flgLoadDone = 1 Then
 
@@ -532,7 +534,7 @@ Partial Public Class frmInvoiceRetail
         End If
     End Sub
 
-    Private Sub cmdCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCustomer.Click
         picSelectBuyer.Visible = False
         lblCustomer.Visible = False
         vrCallComesFromInvoice = 1
@@ -545,7 +547,7 @@ Partial Public Class frmInvoiceRetail
     ''' Direct sales let the product ID and column 4 be typed on the current row instead of picked
     ''' from the stock view.
     ''' </summary>
-    Private Sub chkDirectSales_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkDirectSales_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDirectSales.CheckedChanged
 
         If chkDirectSales.CheckState = CheckState.Checked Then
             vrDirectInvoice = 1
@@ -566,7 +568,7 @@ Partial Public Class frmInvoiceRetail
     ''' Runs before the row is removed, so its product ID and stocked quantity are read here for
     ''' UserDeletedRow, which can no longer see the row.
     ''' </summary>
-    Private Sub dgvInvoice_UserDeletingRow(sender As Object, e As DataGridViewRowCancelEventArgs)
+    Private Sub dgvInvoice_UserDeletingRow(sender As Object, e As DataGridViewRowCancelEventArgs) Handles dgvInvoice.UserDeletingRow
         ' Column 8 is the quantity that was taken from stock for this line.
         vrQntyBeingDeleted = dgvInvoice.Item(8, dgvInvoice.CurrentRow.Index).Value
         vrCurrentPIDDel = dgvInvoice.Item(1, dgvInvoice.CurrentRow.Index).Value
@@ -576,7 +578,7 @@ Partial Public Class frmInvoiceRetail
         dgvHoldArts.Item(1, a).Value = vrQntyBeingDeleted
     End Sub
 
-    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         flgPrintCall = 1
         d = 0
         ' Report numbers are taken before saving, because SaveInvoice clears the box and moves it

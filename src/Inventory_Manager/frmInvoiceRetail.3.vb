@@ -8,10 +8,81 @@ Namespace Inventory_Manager
 Partial Public Class frmInvoiceRetail
     Inherits System.Windows.Forms.Form
 
+    Private Sub frmInvoiceRetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        taGetMyInfoRR.Connection.ConnectionString = taGetMyInfoRR.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
+        taGetMyInfoRR.Fill(DsGetMyInfoRR.tblPreferences)
+        taGetLastInvRetail.Connection.ConnectionString = taGetLastInvRetail.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
+        taGetLastInvRetail.Fill(DsGetLastInvRetail.tblLastInvNoRet)
+        taGetAllArtsRR.Connection.ConnectionString = taGetAllArtsRR.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
+        taGetAllArtsRR.Fill(DsGetAllArtsRR.tblArticles)
+
+        Try
+            ' The stored last number carries the "RT-" prefix; the box shows the bare next number,
+            ' so "RT-41" gives 42.
+            If DsGetLastInvRetail.tblLastInvNoRet.Rows.Count > 0 Then
+                txtInvNo.Text = Val(Replace(DsGetLastInvRetail.tblLastInvNoRet.Rows(0)("LastInvNo") & "", "RT-", "")) + 1
+            Else
+                txtInvNo.Text = "1"
+            End If
+
+            Dim ctr As Integer = 0
+            Do While ctr < DsGetAllArtsRR.tblArticles.Rows.Count
+                cmbProductID.Items.Add(DsGetAllArtsRR.tblArticles.Rows(ctr)("ProductCode"))
+                ctr = ctr + 1
+            Loop
+
+            dpkInv.Value = Today.Date
+            flgExistingInv = 0
+            ComboInvoiceArticles.Items.Clear()
+            Me.AcceptButton = cmdGetArtData
+            ToolTip1.SetToolTip(cmdRefresh, "Refresh Calculations")
+            ToolTip1.SetToolTip(cmdGetArtData, "Get product data")
+            ToolTip1.SetToolTip(cmdAddToGrid, "Add to bill")
+
+            vrCrncySign = DsGetMyInfoRR.tblPreferences.Rows(0)("Currency")
+            vrAllowToChangePrice = DsGetMyInfoRR.tblPreferences.Rows(0)("ChangePriceTo")
+            vrIfUPDPrice = DsGetMyInfoRR.tblPreferences.Rows(0)("UpdSellingPrice")
+            lblMyCoName.Text = DsGetMyInfoRR.tblPreferences.Rows(0)("CompanyName")
+            lblAmount.Text = "Total Value: " & vrCrncySign
+            lblGT.Text = "Grand Total: " & vrCrncySign
+            vrCompanyLogo = DsGetMyInfoRR.tblPreferences.Rows(0)("Logo")
+        Catch ex As Exception
+        End Try
+        ' A bill starts as a cash sale.
+        rbCash_Click(sender, e)
+        flgLoadDone = 1
+    End Sub
+
+    ''' <summary>
+    ''' Shows the buyer picked in frmViewCustomers for a credit sale. After a bill is printed the
+    ''' shared customer ID is blank, so a cash sale gets its fixed ID back.
+    ''' </summary>
+    Private Sub frmInvoiceRetail_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        If flgLoadDone = 1 Then
+            If vrCashOrCredit = "Credit" Then
+                If Len(vrCustomerIDPublic) > 0 And lblCustomerID.Text <> vrCustomerIDPublic Then
+                    taGetCustInfoRR.Connection.ConnectionString = taGetCustInfoRR.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
+                    taGetCustInfoRR.Fill(DsGetCustInfoRR.tblCustomer, vrCustomerIDPublic)
+                    If DsGetCustInfoRR.tblCustomer.Rows.Count > 0 Then
+                        lblCustomerID.Text = vrCustomerIDPublic
+                        flgIfCustomerSelected = 1
+                        vrIfCreditWarning = DsGetCustInfoRR.tblCustomer.Rows(0)("CreditWarning") & ""
+                        picSelectBuyer.Visible = False
+                        lblCustomer.Visible = False
+                        cmdPrint.Enabled = True
+                        Calculations()
+                    End If
+                End If
+            Else
+                vrCustomerIDPublic = "Cash Sales"
+            End If
+        End If
+    End Sub
+
     ''' <summary>
     ''' Credit sales clear the customer ID and disable printing until a buyer is chosen.
     ''' </summary>
-    Private Sub rbCredit_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub rbCredit_Click(sender As System.Object, e As System.EventArgs) Handles rbCredit.Click
         If rbCredit.Checked = True Then
             lblSalesMode.Text = "Credit Sales Invoice"
             Panel2.Enabled = True
@@ -23,7 +94,7 @@ Partial Public Class frmInvoiceRetail
             vrCustomerIDPublic = ""
         End If
     End Sub
-    Private Sub rbCash_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub rbCash_Click(sender As System.Object, e As System.EventArgs) Handles rbCash.Click
         If rbCash.Checked = True Then
             lblSalesMode.Text = "Cash Sales Invoice"
             Panel2.Enabled = False
@@ -37,7 +108,7 @@ Partial Public Class frmInvoiceRetail
             vrCustomerIDPublic = "Cash Sales"
         End If
     End Sub
-    Private Sub cmdGetArtData_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmdGetArtData_Click(sender As System.Object, e As System.EventArgs) Handles cmdGetArtData.Click
         With taGetArticleDataRR.Connection
             .ConnectionString = .ConnectionString & ";Password=YOUR_DB_PASSWORD"
         End With
@@ -69,7 +140,7 @@ Partial Public Class frmInvoiceRetail
         End If
     End Sub
 
-    Private Sub cmdAddToGrid_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmdAddToGrid_Click(sender As System.Object, e As System.EventArgs) Handles cmdAddToGrid.Click
 
         ' Val yields 0 for blank or non-numeric text, so a bad entry gives a total of "0.00"
         ' rather than an error; for example, quantity 3 at price 2.5 gives "7.50".
@@ -116,13 +187,13 @@ Partial Public Class frmInvoiceRetail
         flgIfGridClicked = 0
         picProdPic.Image = Nothing
     End Sub
-    Private Sub txtReceived_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txtReceived_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtReceived.TextChanged
         Calculations()
     End Sub
     ''' <summary>
     ''' This is the same lookup as the button, but no message is shown when the ID is not found.
     ''' </summary>
-    Private Sub cmbProductID_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cmbProductID_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbProductID.SelectedIndexChanged
 
         With taGetArticleDataRR.Connection
             .ConnectionString = .ConnectionString & ";Password=YOUR_DB_PASSWORD"
@@ -150,11 +221,11 @@ Partial Public Class frmInvoiceRetail
 
     End Sub
 
-    Private Sub dgvInvoice_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgvInvoice_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles dgvInvoice.KeyDown
 
     End Sub
 
-    Private Sub dgvInvoice_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvInvoice_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInvoice.CellContentClick
 
     End Sub
 End Class

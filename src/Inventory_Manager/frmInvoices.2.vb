@@ -203,6 +203,8 @@ Partial Public Class frmInvoices
                 i = 0
             End If
 
+            ' The stock panel works on its row 0, which the grid does not make by itself.
+            Me.dgvStockView.RowCount = 1
             RowNoFixer()
             CalculationsLoad()
 
@@ -222,12 +224,80 @@ Partial Public Class frmInvoices
 
     End Sub
 
+    ''' <summary>
+    ''' The buyer and product pickers hand their choice back through the shared variables; this
+    ''' shows it on the invoice when the form comes back to the front.
+    ''' </summary>
+    Private Sub frmInvoices_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        If flgLoadDone = 1 Then
+            Try
+                'Buyer returned by frmViewCustomers
+                If Len(vrCustomerIDPublic) > 0 And Me.lblCustomerID.Text <> vrCustomerIDPublic Then
+                    taGetCustInfo.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
+                    taGetCustInfo.Fill(DsGetCustInfo.tblCustomer, vrCustomerIDPublic)
+                    If Me.DsGetCustInfo.tblCustomer.Rows.Count > 0 Then
+                        Me.lblCustomerID.Text = vrCustomerIDPublic
+                        flgIfCustomerSelected = 1
+                        vrIfCreditWarning = Me.DsGetCustInfo.tblCustomer.Rows(0).Item("CreditWarning")
+                        Me.txtPaymentTerm.Text = vrPaymentTermInv
+                        Me.txtDeliveryTerm.Text = vrTermOfDeliveryInv
+                        Me.picSelectBuyer.Visible = False
+                        Me.lblCustomer.Visible = False
+                        If Len(vrReminderBuyerInv) > 0 Then
+                            Me.cmdCustomerReminder.Enabled = True
+                            Me.tmrReminder.Enabled = True
+                            Me.tmrMakeVisible.Enabled = True
+                        End If
+                        Calculations()
+                    End If
+                End If
+
+                'Product returned by frmViewArticles
+                If Len(vrProductIDPublicInv) > 0 Then
+                    Dim vrRowNo As Integer = Me.dgvInvoice.CurrentRow.Index
+                    Me.dgvInvoice(1, vrRowNo).Value = vrProductIDPublicInv
+                    Me.dgvInvoice(2, vrRowNo).Value = vrBrand
+                    Me.dgvInvoice(3, vrRowNo).Value = vrDescInv
+                    Me.dgvInvoice(4, vrRowNo).Value = vrCatMarkPO
+                    Me.dgvInvoice(6, vrRowNo).Value = vrUPriceInv
+                    Me.dgvInvoice(8, vrRowNo).Value = 0
+
+                    Me.dgvStockView(0, 0).Value = vrProductIDPublicInv
+                    Me.dgvStockView(1, 0).Value = vrStoreInv
+                    Me.dgvStockView(2, 0).Value = vrStockinHandsInv
+                    Me.dgvStockView(3, 0).Value = vrStockinHandsInv
+                    Me.dgvStockView(4, 0).Value = vrVendorIDInv
+                    Me.dgvStockView(5, 0).Value = vrCostPriceInv
+                    Me.lblOne.Text = vrProductIDPublicInv
+                    Me.lblTwo.Text = vrStoreInv
+                    Me.lblThree.Text = vrStockinHandsInv
+                    Me.lblFour.Text = vrStockinHandsInv
+                    Me.lblFive.Text = vrVendorIDInv
+                    Me.lblSix.Text = vrCostPriceInv
+
+                    If Len(vrReminderProductInv) > 0 Then
+                        Me.cmdProductReminder.Enabled = True
+                        Me.tmrReminder.Enabled = True
+                        Me.tmrMakeVisible.Enabled = True
+                    End If
+                    ' Cleared so that coming back from another dialog does not enter the product
+                    ' again.
+                    vrProductIDPublicInv = ""
+                    RowNoFixer()
+                    Calculations()
+                    UpdArticleCollection()
+                End If
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Closing this way keeps nothing that was entered.
         Me.Dispose()
     End Sub
 
-    Private Sub dgvInvoice_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvInvoice_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInvoice.CellEnter
         Try
             ' A value of 0 means lines pick products from the article list. Otherwise the stock
             ' panel is not refreshed.
@@ -284,7 +354,7 @@ Partial Public Class frmInvoices
         End Try
     End Sub
 
-    Private Sub dgvInvoice_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvInvoice_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvInvoice.DoubleClick
         Try
             ' Products can be picked only after a customer is set, and only from the product
             ' column.
@@ -317,13 +387,13 @@ Partial Public Class frmInvoices
 
     End Sub
 
-    Private Sub dgvInvoice_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvInvoice_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvInvoice.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
             Me.cmsInvoice.Show()
         End If
     End Sub
 
-    Private Sub dgvInvoice_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub dgvInvoice_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvInvoice.UserAddedRow
 
         'On new row addition Actions:
 
@@ -342,7 +412,7 @@ Partial Public Class frmInvoices
 
     End Sub
 
-    Private Sub dgvInvoice_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
+    Private Sub dgvInvoice_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvInvoice.UserDeletedRow
         taUpdPriceSelling.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         ' vrCurrentPIDDel and vrQntyBeingDeleted must already hold the deleted line's product and
         ' quantity. There is no Try here, so a product with no article row throws at Rows(0).
@@ -380,15 +450,15 @@ Partial Public Class frmInvoices
     ''' <summary>
     ''' This timer and the one below take turns hiding and showing the reminder shape, so it blinks.
     ''' </summary>
-    Private Sub tmrReminder_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tmrReminder_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrReminder.Tick
         Me.rsReminder.Visible = False
     End Sub
 
-    Private Sub tmrMakeVisible_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tmrMakeVisible_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrMakeVisible.Tick
         Me.rsReminder.Visible = True
     End Sub
 
-    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         ' The invoice is saved before Dispose closes the form, so the form's data is still there
         ' while saving.
         SaveInvoice()

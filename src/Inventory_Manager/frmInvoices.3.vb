@@ -200,6 +200,9 @@ Partial Public Class frmInvoices
                 i = i + 1
             End While
             i = 0
+        End If
+        ' The last number is kept whether or not prices are updated, so the next invoice does
+        ' not reuse this number.
             taPickLastInvNo.Connection.ConnectionString = taPickLastInvNo.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
             taPickLastInvNo.Fill(DsPickLastInvNo.tblLastInvNo) 'PickLast invoice No. from table to compare it with future invoices no
             ' Rows(0) needs tblLastInvNo to hold a row; that single row is overwritten with this
@@ -210,7 +213,6 @@ Partial Public Class frmInvoices
             CurrentInvNoPick.EndEdit()
             taPickLastInvNo.Update(DsPickLastInvNo.tblLastInvNo)
             i = 0
-        End If
         ' Clearing the existing-invoice flag and the customer ID means the next save is treated as
         ' new and requires a customer to be picked again.
         flgExistingInv = 0
@@ -239,19 +241,19 @@ Partial Public Class frmInvoices
         End While
     End Sub
 
-    Private Sub cmdShippingAddress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdShippingAddress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdShippingAddress.Click
         frmShippingAddress.ShowDialog()
     End Sub
 
-    Private Sub cmdCustomerReminder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdCustomerReminder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCustomerReminder.Click
         frmShowReminderCustomer.ShowDialog()
     End Sub
 
-    Private Sub cmdProductReminder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdProductReminder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProductReminder.Click
         frmShowReminderProduct.ShowDialog()
     End Sub
 
-    Private Sub dgvInvoice_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvInvoice_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInvoice.CellValueChanged
         Dim vrCurrentBalance As String
         Try
             If Not IsNumeric(dgvInvoice.Item(5, dgvInvoice.CurrentRow.Index).Value) Then
@@ -367,20 +369,20 @@ Partial Public Class frmInvoices
         Calculations()
     End Sub
 
-    Private Sub InsertRowAfterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InsertRowAfterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertRowAfterToolStripMenuItem.Click
         dgvInvoice.Rows.Insert(dgvInvoice.CurrentRow.Index + 1)
         RowNoFixer()
         Calculations()
         UpdArticleCollection()
     End Sub
 
-    Private Sub cmdRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRefresh.Click
         RowNoFixer()
         Calculations()
         UpdArticleCollection()
     End Sub
 
-    Private Sub dgvInvoice_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvInvoice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvInvoice.Click
         cmdRefresh.Enabled = True
         Dim vrArticleID As Object
         Dim vrQntyInv As String

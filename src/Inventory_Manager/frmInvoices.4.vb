@@ -10,7 +10,7 @@ Partial Public Class frmInvoices
     ''' shows its stock ahead of the move. On the first or last row the index is out of range; the
     ''' empty Catch swallows it and the panel stays as it was.
     ''' </summary>
-    Private Sub dgvInvoice_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgvInvoice_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvInvoice.KeyDown
         Try
             If vrDirectInvoice = 0 Then
                 If e.KeyCode = Keys.Down Then
@@ -100,7 +100,7 @@ Partial Public Class frmInvoices
     ''' Assigning 0 raises TextChanged again; that pass sees a number and recalculates, so Exit Sub
     ''' avoids a second run.
     ''' </summary>
-    Private Sub txtDiscount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtDiscount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiscount.TextChanged
         If flgLoadDone = 1 Then
 
             If Not IsNumeric(txtDiscount.Text) Then
@@ -117,7 +117,7 @@ Partial Public Class frmInvoices
     ''' Once Print has set flgPrintCall, this number is already being saved, so a later focus loss
     ''' must not find it in the table and bump it.
     ''' </summary>
-    Private Sub txtInvNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtInvNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInvNo.LostFocus
         If flgPrintCall = 0 Then
             Me.taSaveInv.Connection.ConnectionString = Me.taSaveInv.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
             Me.taSaveInv.Fill(Me.DsSaveInv.tblInvoices, txtInvNo.Text)
@@ -142,7 +142,7 @@ Partial Public Class frmInvoices
 
     End Sub
 
-    Private Sub cmdCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCustomer.Click
         picSelectBuyer.Visible = False
         lblCustomer.Visible = False
         ' Set before ShowDialog because the dialog reads it while this form waits.
@@ -154,14 +154,14 @@ Partial Public Class frmInvoices
     ''' The new row goes above the current one; numbering, totals and the article list are then
     ''' refreshed in that order.
     ''' </summary>
-    Private Sub InsdertRowBeforeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InsdertRowBeforeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsdertRowBeforeToolStripMenuItem.Click
         dgvInvoice.Rows.Insert(dgvInvoice.CurrentRow.Index)
         RowNoFixer()
         Calculations()
         UpdArticleCollection()
     End Sub
 
-    Private Sub DeleteRowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteRowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteRowToolStripMenuItem.Click
 
         ' RemoveAt does not raise UserDeletingRow, so rows removed from this menu are not copied
         ' into dgvHoldArts.
@@ -175,7 +175,7 @@ Partial Public Class frmInvoices
     ''' Only the current row is switched. Direct sale clears the article cell and makes columns 1
     ''' and 4 editable, and the stock panel is disabled.
     ''' </summary>
-    Private Sub chkDirectSales_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkDirectSales_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDirectSales.CheckedChanged
         If chkDirectSales.CheckState = CheckState.Checked Then
             vrDirectInvoice = 1
             dgvStockView.Enabled = False
@@ -195,7 +195,7 @@ Partial Public Class frmInvoices
     ''' Copies the article (column 1) and quantity (column 8) of the row the user deletes into
     ''' dgvHoldArts at row a, growing that grid to a + 1 rows.
     ''' </summary>
-    Private Sub dgvInvoice_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs)
+    Private Sub dgvInvoice_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvInvoice.UserDeletingRow
 
         vrQntyBeingDeleted = dgvInvoice.Item(8, dgvInvoice.CurrentRow.Index).Value
         vrCurrentPIDDel = dgvInvoice.Item(1, dgvInvoice.CurrentRow.Index).Value
@@ -208,7 +208,7 @@ Partial Public Class frmInvoices
     ''' The flag is set before saving so focus changes during the save and report skip the duplicate
     ''' check. The form is disposed once the report dialog closes.
     ''' </summary>
-    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         flgPrintCall = 1
         vrInvNoReport = txtInvNo.Text
         SaveInvoice()

@@ -11,6 +11,11 @@ Public Class frmShowReminderProduct
     Private Sub frmShowReminderProduct_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblProductID.Text = "Product ID: " & vrProductIDPublic
         lblMessageProduct.Text = vrReminderProductPO
+        ' The invoice form's product pick comes back under the *Inv names.
+        If Application.OpenForms.OfType(Of frmInvoices)().Any() Then
+            lblProductID.Text = "Product ID: " & vrProductIDPublicInv
+            lblMessageProduct.Text = vrReminderProductInv
+        End If
 
     End Sub
 End Class

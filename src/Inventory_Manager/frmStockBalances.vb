@@ -26,9 +26,9 @@ Public Class frmStockBalances
             Do While Me.DsRepStockValue.tblStockValue.Rows.Count > i
                 Me.DsRepStockValue.tblStockValue.Rows(i).Delete()
 
+                ' Update takes the deleted row out of the table, so the next row is again Rows(i).
                 Me.taRepStockValue.Update(Me.DsRepStockValue.tblStockValue)
 
-                i += 1
             Loop
         End If
 
@@ -49,9 +49,9 @@ Public Class frmStockBalances
             ' The running sum over all articles becomes the report's grand total.
             j = k + j
 
-            Me.taRepStockValue.Update(Me.DsRepStockValue.tblStockValue)
-
             Me.DsRepStockValue.tblStockValue.Rows.Add(dRow)
+
+            Me.taRepStockValue.Update(Me.DsRepStockValue.tblStockValue)
 
             i += 1
         Loop

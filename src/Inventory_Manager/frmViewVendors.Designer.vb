@@ -39,6 +39,7 @@ Partial Class frmViewVendors
         Me.EditVendorsRecordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.SendEmailToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PrintEnvelopToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CloseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
@@ -126,7 +127,7 @@ Partial Class frmViewVendors
         '
         'ActionsToolStripMenuItem
         '
-        Me.ActionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddNewVendorToolStripMenuItem, Me.DeleteVendorToolStripMenuItem, Me.EditVendorsRecordToolStripMenuItem, Me.ToolStripSeparator1, Me.SendEmailToolStripMenuItem})
+        Me.ActionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddNewVendorToolStripMenuItem, Me.DeleteVendorToolStripMenuItem, Me.EditVendorsRecordToolStripMenuItem, Me.ToolStripSeparator1, Me.SendEmailToolStripMenuItem, Me.PrintEnvelopToolStripMenuItem})
         Me.ActionsToolStripMenuItem.Name = "ActionsToolStripMenuItem"
         Me.ActionsToolStripMenuItem.Size = New System.Drawing.Size(59, 20)
         Me.ActionsToolStripMenuItem.Text = "Actions"
@@ -159,6 +160,12 @@ Partial Class frmViewVendors
         Me.SendEmailToolStripMenuItem.Name = "SendEmailToolStripMenuItem"
         Me.SendEmailToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
         Me.SendEmailToolStripMenuItem.Text = "Send Email"
+        '
+        'PrintEnvelopToolStripMenuItem
+        '
+        Me.PrintEnvelopToolStripMenuItem.Name = "PrintEnvelopToolStripMenuItem"
+        Me.PrintEnvelopToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.PrintEnvelopToolStripMenuItem.Text = "Print Envelope"
         '
         'CloseToolStripMenuItem
         '
@@ -322,6 +329,7 @@ Partial Class frmViewVendors
     Friend WithEvents EditVendorsRecordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SendEmailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintEnvelopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton

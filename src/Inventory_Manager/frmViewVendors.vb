@@ -209,7 +209,7 @@ Public Class frmViewVendors
 
     End Sub
 
-    Private Sub PrintEnvelopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintEnvelopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintEnvelopToolStripMenuItem.Click
         frmPrintEnvelopVendor.ShowDialog()
     End Sub
 

@@ -49,6 +49,72 @@ Namespace My
                 Return CType(Me("dbMasterConnectionString1"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|\Master.sdf;Password=YOUR_PASSWORD;Persist Security Info=Tr"& _ 
+            "ue")>  _
+        Public ReadOnly Property MasterConnectionString() As String
+            Get
+                Return CType(Me("MasterConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\dbMaster.mdb;Persist S"& _ 
+            "ecurity Info=True;Jet OLEDB:Database Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property dbMasterConnectionString() As String
+            Get
+                Return CType(Me("dbMasterConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\dbPOs.mdb;Persist Sec"& _ 
+            "urity Info=True;Jet OLEDB:Database Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property dbPOsConnectionString() As String
+            Get
+                Return CType(Me("dbPOsConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\dbInvoices.mdb;Persist"& _ 
+            " Security Info=True;Jet OLEDB:Database Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property dbInvoicesConnectionString() As String
+            Get
+                Return CType(Me("dbInvoicesConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|\dbInvoices.sdf;Password=YOUR_PASSWORD;Persist Security Inf"& _ 
+            "o=True")>  _
+        Public ReadOnly Property dbInvoicesConnectionString1() As String
+            Get
+                Return CType(Me("dbInvoicesConnectionString1"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|\dbPOs.sdf;Password=YOUR_PASSWORD;Persist Security Info=True"& _ 
+            "")>  _
+        Public ReadOnly Property dbPOsConnectionString1() As String
+            Get
+                Return CType(Me("dbPOsConnectionString1"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -247,7 +247,7 @@ Namespace Inventory_Manager.dsPickPriceInfoTableAdapters
                 "], [InvDesc], [PODesc], [MOQ], [MxOQ], [Tax], [Discount], [TaxRate], [DiscountRa"& _ 
                 "te], [Vendor], [Notes], [CreatedBy], [CreatedDT], [EditedBy], [EditedDT], [Suspe"& _ 
                 "ndSales], [RemindMe], [RemindIn], [SuspendBuying], [CurrentStock], [ProPic], [ID"& _ 
-                "],  "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"[ProdBrand ]"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM tblArticles Wher"& _ 
+                "],  "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"[ProdBrand]"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM tblArticles Wher"& _ 
                 "e ProductCode=?"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@Param1", Global.System.Data.SqlDbType.NVarChar, 100, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "ProductCode", Global.System.Data.DataRowVersion.Current, Nothing))

@@ -1,0 +1,76 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+' Shared by the tests: fresh copies of the databases, and the message boxes and input boxes that the
+' forms show closed with a given answer, their texts kept in Messages.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+Public Module TestSupport
+    Public ReadOnly Messages As New List(Of String)
+    Public InputText As String = ""
+    Private vrAnswer As DialogResult = DialogResult.OK
+    Private tmrDialogs As System.Threading.Timer
+
+    ' Copies the databases that the build made beside the tests into a new folder and points |DataDirectory| at it.
+    Public Function FreshDatabases() As String
+        Dim vrDir As String = Path.Combine(Path.GetTempPath(), "imtest-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(vrDir)
+        For Each vrFile As String In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
+            If vrFile.EndsWith(".sdf") Or vrFile.EndsWith(".accdb") Then File.Copy(vrFile, Path.Combine(vrDir, Path.GetFileName(vrFile)))
+        Next
+        AppDomain.CurrentDomain.SetData("DataDirectory", vrDir)
+        SyncLock Messages
+            Messages.Clear()
+        End SyncLock
+        Answer(DialogResult.OK)
+        If tmrDialogs Is Nothing Then tmrDialogs = New System.Threading.Timer(AddressOf CloseDialogs, Nothing, 100, 100)
+        Return vrDir
+    End Function
+
+    ' The answer given to the next message boxes (Yes, No, OK...).
+    Public Sub Answer(ByVal vrResult As DialogResult)
+        vrAnswer = vrResult
+    End Sub
+
+    Public Function LastMessage() As String
+        SyncLock Messages
+            If Messages.Count = 0 Then Return ""
+            Return Messages(Messages.Count - 1)
+        End SyncLock
+    End Function
+
+    Private Sub CloseDialogs(ByVal state As Object)
+        Dim vrForms As New List(Of Form)
+        Try
+            For Each f As Form In Application.OpenForms
+                vrForms.Add(f)
+            Next
+        Catch ex As InvalidOperationException
+            Return
+        End Try
+        For Each f As Form In vrForms
+            Dim vrName As String = f.GetType().Name
+            ' Mono's MsgBox shows a MessageBoxForm; its InputBox a plain Form holding a TextBox.
+            If vrName <> "MessageBoxForm" AndAlso Not (f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox).Any()) Then Continue For
+            If Not f.Visible OrElse f.Tag Is "closing" Then Continue For
+            f.Tag = "closing"
+            Dim vrText As String = f.Text
+            Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If fi IsNot Nothing Then vrText = CStr(fi.GetValue(f))
+            For Each c As Control In f.Controls
+                If TypeOf c Is TextBox Then
+                    Dim t As TextBox = CType(c, TextBox)
+                    f.BeginInvoke(New MethodInvoker(Sub() t.Text = InputText))
+                ElseIf TypeOf c Is Label AndAlso fi Is Nothing Then
+                    vrText = c.Text
+                End If
+            Next
+            SyncLock Messages
+                Messages.Add(vrText)
+            End SyncLock
+            Dim vrResult As DialogResult = vrAnswer
+            If vrName <> "MessageBoxForm" Then vrResult = DialogResult.OK
+            f.BeginInvoke(New MethodInvoker(Sub() f.DialogResult = vrResult))
+        Next
+    End Sub
+End Module
