@@ -54,14 +54,15 @@ Public Class ProductTests
 
         ' Edit: the row clicked, then the form opens on it with its prices loaded.
         ClickRow(lst.lvVendors, "P-100")
+        Dim vrPrices As String = ""
         WhenShown(Of frmAddProduct)(Sub(f)
-                                        Assert.Equal("2.50", f.txtCostPrice.Text)
-                                        Assert.Equal("4.00", f.txtSalesPrice.Text)
+                                        vrPrices = f.txtCostPrice.Text & "/" & f.txtSalesPrice.Text
                                         f.txtInvDesc.Text = "Hex bolt M10"
                                         f.cmdSave.PerformClick()
                                         f.cmdCancel.PerformClick()
                                     End Sub)
         lst.ToolStripButton2.PerformClick()
+        Assert.Equal("2.50/4.00", vrPrices)
         lst.Dispose()
         lst = New frmViewArticles()
         lst.Show()
@@ -80,6 +81,7 @@ Public Class ProductTests
         vrCallForEditProductID = 0
         Dim p As New frmAddProduct()
         p.Show()
+        Assert.False(p.cmdSave.Enabled)
         NewProduct(p, "P-1")
         NewProduct(p, "P-1")
         Assert.Contains("already exists", TestSupport.LastMessage())
@@ -127,12 +129,12 @@ Public Class ProductTests
         Assert.Equal("Seven Supplies", Row(lst.lvVendors, "V-7").SubItems(1).Text)
         ClickRow(lst.lvVendors, "V-7")
         WhenShown(Of frmAddVendor)(Sub(f)
-                                       Assert.Equal("Seven Supplies", f.txtCompanyName.Text)
                                        f.txtPhoneNo.Text = "555-0199"
                                        f.cmdSave.PerformClick()
                                    End Sub)
         ClickRow(lst.lvVendors, "V-7", "OnDoubleClick")
         Assert.Equal("555-0199", Row(lst.lvVendors, "V-7").SubItems(3).Text)
+        Assert.Equal("Seven Supplies", Row(lst.lvVendors, "V-7").SubItems(1).Text)
         Assert.Equal("Open", Row(lst.lvVendors, "V-7").SubItems(4).Text)
 
         TestSupport.Answer(DialogResult.Yes)

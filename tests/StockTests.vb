@@ -74,10 +74,13 @@ Public Class StockTests
     Private Shared Function PartsInTree() As String
         Dim t As New frmPartsTree()
         t.Show()
-        Application.DoEvents()
         Assert.Equal("Lathe", t.dgvOne.Item(0, 0).Value)
-        Dim vrParts As String = String.Join(",", t.dgvSubFolder.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value))) & ":" &
-            String.Join(",", t.dgvPartName.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value) & "/" & CStr(t.dgvPartNo.Item(0, r.Index).Value)))
+        ' The machine clicked, then its sub-folder.
+        t.dgvOne.CurrentCell = t.dgvOne.Item(0, 0)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t.dgvOne, New Object() {EventArgs.Empty})
+        t.dgvSubFolder.CurrentCell = t.dgvSubFolder.Item(0, 0)
+        Dim vrParts As String = String.Join(",", t.dgvSubFolder.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(0).Value))) & ":" &
+            String.Join(",", t.dgvPartName.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(0).Value) & "/" & Convert.ToString(t.dgvPartNo.Item(0, r.Index).Value)))
         t.Dispose()
         Return vrParts
     End Function

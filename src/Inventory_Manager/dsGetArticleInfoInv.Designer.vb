@@ -555,9 +555,9 @@ Public Class dsGetArticleInfoInv
                     ByVal Vendor As String,  _
                     ByVal Notes As String,  _
                     ByVal CreatedBy As String,  _
-                    ByVal CreatedDT As String,  _
+                    ByVal CreatedDT As Date,  _
                     ByVal EditedBy As String,  _
-                    ByVal EditedDT As String,  _
+                    ByVal EditedDT As Date,  _
                     ByVal SuspendSales As String,  _
                     ByVal RemindMe As String,  _
                     ByVal RemindIn As String,  _
@@ -652,11 +652,11 @@ Public Class dsGetArticleInfoInv
             MyBase.Columns.Add(Me.columnNotes)
             Me.columnCreatedBy = New Global.System.Data.DataColumn("CreatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCreatedBy)
-            Me.columnCreatedDT = New Global.System.Data.DataColumn("CreatedDT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCreatedDT = New Global.System.Data.DataColumn("CreatedDT", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCreatedDT)
             Me.columnEditedBy = New Global.System.Data.DataColumn("EditedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEditedBy)
-            Me.columnEditedDT = New Global.System.Data.DataColumn("EditedDT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEditedDT = New Global.System.Data.DataColumn("EditedDT", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEditedDT)
             Me.columnSuspendSales = New Global.System.Data.DataColumn("SuspendSales", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSuspendSales)
@@ -690,9 +690,7 @@ Public Class dsGetArticleInfoInv
             Me.columnVendor.MaxLength = 50
             Me.columnNotes.MaxLength = 250
             Me.columnCreatedBy.MaxLength = 50
-            Me.columnCreatedDT.MaxLength = 50
             Me.columnEditedBy.MaxLength = 50
-            Me.columnEditedDT.MaxLength = 50
             Me.columnSuspendSales.MaxLength = 50
             Me.columnRemindMe.MaxLength = 100
             Me.columnRemindIn.MaxLength = 3
@@ -1060,10 +1058,10 @@ Public Class dsGetArticleInfoInv
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property CreatedDT() As String
+        Public Property CreatedDT() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tabletblArticles.CreatedDTColumn),String)
+                    Return CType(Me(Me.tabletblArticles.CreatedDTColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CreatedDT' in table 'tblArticles' is DBNull.", e)
                 End Try
@@ -1088,10 +1086,10 @@ Public Class dsGetArticleInfoInv
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property EditedDT() As String
+        Public Property EditedDT() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tabletblArticles.EditedDTColumn),String)
+                    Return CType(Me(Me.tabletblArticles.EditedDTColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'EditedDT' in table 'tblArticles' is DBNull.", e)
                 End Try

@@ -479,6 +479,7 @@ Partial Class frmAddProduct
         '
         'cmdSave
         '
+        Me.cmdSave.Enabled = False
         Me.cmdSave.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdSave.Image = CType(resources.GetObject("cmdSave.Image"), System.Drawing.Image)
         Me.cmdSave.ImageAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -32,7 +32,8 @@ Public Class frmAddProduct
     Private Sub txtProductCode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtProductID.TextChanged
 
         'if text changed in any field then save button becomes enabled
-        cmdSave.Enabled = True
+        ' (an empty product code leaves it disabled, as the form opens)
+        cmdSave.Enabled = Len(txtProductID.Text) > 0
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSave.Click

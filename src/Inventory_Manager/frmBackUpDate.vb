@@ -65,12 +65,14 @@ Public Class frmBackUpDate
             End If
 
             ' All three targets share one folder. A missing source throws here, leaving a partial
-            ' backup and the form still open.
-            My.Computer.FileSystem.CopyFile(filePathToCopyFrom1, targetFilePath1)
-            My.Computer.FileSystem.CopyFile(filePathToCopyFrom2, targetFilePath2)
-            My.Computer.FileSystem.CopyFile(filePathToCopyFrom3, targetFilePath3)
+            ' backup and the form still open. A backup left from before is overwritten (under Mono
+            ' the backslash folder is not found by DirectoryExists, so it is not deleted first).
+            My.Computer.FileSystem.CopyFile(filePathToCopyFrom1, targetFilePath1, True)
+            My.Computer.FileSystem.CopyFile(filePathToCopyFrom2, targetFilePath2, True)
+            My.Computer.FileSystem.CopyFile(filePathToCopyFrom3, targetFilePath3, True)
             MsgBox("Backup has been created in C:\Inventory Manager Backup.  Please copy this folder to a secure place", MsgBoxStyle.Information)
             ' Closes the form once all three copies succeed.
+            Me.Close()
             Me.Dispose()
         End If
     End Sub

@@ -4,7 +4,7 @@ Public Class frmChangePWD
 
     Private Sub cmdRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRecord.Click
         Dim drow As DataRow
-        If Len(Me.cmbUsers.Text) = 0 Then
+        If Len(Me.cmbUsers.Text) = 0 And Len(Me.lblNameNotAdmin.Text) = 0 Then
             MsgBox("User name not selected !", MsgBoxStyle.Critical)
             Exit Sub
         End If
@@ -25,6 +25,9 @@ Public Class frmChangePWD
             drow.EndEdit()
 
             Me.taChangePWD.Update(Me.DsChangePWD.tblLoginData)
+            ' Closed before it is disposed: under Mono, Dispose alone ends ShowDialog but leaves the
+            ' form that opened this one disabled.
+            Me.Close()
             Me.Dispose()
         Else
             MsgBox("Passwords Mismatched !", MsgBoxStyle.Critical)

@@ -82,8 +82,10 @@ Public Class frmCriteriaPO
         mdlVariables.vrVendorIDViewPO = Me.cmbVendorID.Text
         ' The criteria form is disposed before the order list opens, so the list depends only on
         ' the values stored above.
-        Me.Dispose()
+        Me.Hide()
         My.Forms.frmViewPOs.ShowDialog()
+        Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub rbPONo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbPONo.CheckedChanged

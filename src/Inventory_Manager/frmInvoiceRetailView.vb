@@ -14,7 +14,7 @@ Public Class frmInvoiceRetailView
             Me.taRepInvRetail.Fill(Me.DsRepInvRetail.tblInvoices, vrInvNoRetail)
             ' Bills are stored as "RT-" and the number, while the billing screen shows the bare
             ' number, so "41" also finds "RT-41".
-            If DsRepInvRetail.tblInvoices.Rows.Count = 0 And Len(vrInvNoRetail) > 0 And Not UCase(Left(vrInvNoRetail, 3)) = "RT-" Then
+            If DsRepInvRetail.tblInvoices.Rows.Count = 0 And Len(vrInvNoRetail) > 0 And Not UCase(Microsoft.VisualBasic.Left(vrInvNoRetail, 3)) = "RT-" Then
                 Me.taRepInvRetail.Fill(Me.DsRepInvRetail.tblInvoices, "RT-" & vrInvNoRetail)
             End If
             If DsRepInvRetail.tblInvoices.Rows.Count > 0 Then

@@ -396,6 +396,9 @@ Partial Public Class frmInvoices
     Private Sub dgvInvoice_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvInvoice.UserAddedRow
 
         'On new row addition Actions:
+        ' Mono's grid also raises this when the current cell first lands on the empty entry row,
+        ' before any row is added; there is nothing to number then.
+        If Me.dgvInvoice.RowCount < 2 Then Exit Sub
 
         Me.dgvInvoice.Rows(Me.dgvInvoice.RowCount - 2).Cells(0).Value = Me.dgvInvoice.RowCount - 1
 
@@ -413,6 +416,9 @@ Partial Public Class frmInvoices
     End Sub
 
     Private Sub dgvInvoice_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvInvoice.UserDeletedRow
+        ' Mono's grid also raises this when it drops the untouched entry row; only a row the user
+        ' deleted (UserDeletingRow) has stock to give back.
+        If Len(vrCurrentPIDDel) = 0 Then Exit Sub
         taUpdPriceSelling.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         ' vrCurrentPIDDel and vrQntyBeingDeleted must already hold the deleted line's product and
         ' quantity. There is no Try here, so a product with no article row throws at Rows(0).
@@ -428,6 +434,7 @@ Partial Public Class frmInvoices
             ' saved.
             Me.taUpdPriceSelling.Update(DsUpdPriceSelling.tblArticles)
         End With
+        vrCurrentPIDDel = ""
 
         ' Rows are renumbered before the totals are recalculated and the article collection is
         ' refreshed.

@@ -28,7 +28,7 @@ Public Class frmKeyEntry
             rw.EndEdit()
             Me.taGetKey.Update(Me.DsGetKey.tblRegData)
             MsgBox("You have successfully activated the application.  Please re-login to continue.", MsgBoxStyle.Information)
-            Application.Exit()
+            End
         Else
             MsgBox("Invalid key ! Please re-check.", MsgBoxStyle.Critical)
         End If

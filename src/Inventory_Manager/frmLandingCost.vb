@@ -81,6 +81,7 @@ Public Class frmLandingCost
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -37,8 +37,11 @@ Public Class frmMachinePartDetail
                 dr("PartNo") = dgvPartNo.Item(0, m).Value
             Catch ex As Exception
             End Try
+            ' A row empty in both grids (the new-entry row, or one left blank) holds no part.
+            If Convert.ToString(dr("PartName")) & Convert.ToString(dr("PartNo")) <> "" Then
             DsMachineParts.tblMachineParts.Rows.Add(dr)
             taMachineParts.Update(DsMachineParts.tblMachineParts)
+            End If
             m = m + 1
         End While
         txtSubFolder.Clear()

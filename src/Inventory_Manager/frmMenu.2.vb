@@ -33,7 +33,7 @@ Partial Public Class frmMenu
         frmStockBalances.ShowDialog()
     End Sub
 
-    Private Sub txtNoPOInv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtNoPOInv_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNoPOInv.TextChanged
         ' The print buttons need only non-empty text. The number is not checked here.
         If Len(txtNoPOInv.Text) > 0 Then
             cmdPrintInv.Enabled = True
@@ -44,27 +44,27 @@ Partial Public Class frmMenu
         End If
     End Sub
 
-    Private Sub cmdPrintInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrintInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrintInv.Click
         ' The typed text is copied unchanged into vrInvNoReport before the report dialog opens.
         vrInvNoReport = txtNoPOInv.Text
         frmRepinvoice.ShowDialog()
     End Sub
 
-    Private Sub cmdPrintPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrintPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrintPO.Click
         ' The same text box feeds the order number, so invoice and order printing share one input.
         vrPONoReport = txtNoPOInv.Text
         frmRepPO.ShowDialog()
     End Sub
 
-    Private Sub EnterProductKeyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EnterProductKeyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnterProductKeyToolStripMenuItem.Click
         frmKeyEntry.ShowDialog()
     End Sub
 
-    Private Sub ContactUsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ContactUsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContactUsToolStripMenuItem.Click
         frmAbout.ShowDialog()
     End Sub
 
-    Private Sub SendUsEmailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SendUsEmailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendUsEmailToolStripMenuItem.Click
 
         ' Both datasets must already hold at least one row. An empty table makes Item(0) throw
         ' before any mail is attempted, and a DBNull field fails the conversion to String.
@@ -151,118 +151,118 @@ Partial Public Class frmMenu
         End Try
     End Sub
 
-    Private Sub OpeningStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpeningStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpeningStockToolStripMenuItem.Click
         frmOpeningStock.ShowDialog()
     End Sub
 
-    Private Sub POBasedGoodsInToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub POBasedGoodsInToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles POBasedGoodsInToolStripMenuItem.Click
         frmGoodsIn.ShowDialog()
     End Sub
 
-    Private Sub NonPOGoodsInToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NonPOGoodsInToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NonPOGoodsInToolStripMenuItem.Click
         frmGoodsInNoPO.ShowDialog()
     End Sub
 
-    Private Sub FullReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FullReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullReportToolStripMenuItem.Click
         frmStockBalances.ShowDialog()
     End Sub
 
-    Private Sub ByArticleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ByArticleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ByArticleToolStripMenuItem.Click
         frmStockByIndvArt.ShowDialog()
     End Sub
 
-    Private Sub SalesPurchaseReturnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SalesPurchaseReturnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesPurchaseReturnToolStripMenuItem.Click
         frmReturns.ShowDialog()
     End Sub
 
-    Private Sub LadingPriceCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LadingPriceCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LadingPriceCalculatorToolStripMenuItem.Click
         frmLandingCost.ShowDialog()
     End Sub
 
-    Private Sub BankStatementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BankStatementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BankStatementToolStripMenuItem.Click
         frmBankStatement.ShowDialog()
     End Sub
 
-    Private Sub MachinePartDetailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MachinePartDetailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MachinePartDetailToolStripMenuItem.Click
         frmMachinePartDetail.ShowDialog()
     End Sub
 
-    Private Sub PartsTreeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PartsTreeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PartsTreeToolStripMenuItem.Click
         frmPartsTree.ShowDialog()
     End Sub
 
-    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click
         ' vrVendorEditCall is set to 0 before the vendor form opens.
         vrVendorEditCall = 0
         frmAddVendor.ShowDialog()
     End Sub
 
-    Private Sub lblNewPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblNewPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblNewPO.Click
         ' This does the same as cmdNewPO_Click and keeps the same reset before opening.
         flgExistingPO = 0
         frmPurchaseOrder.ShowDialog()
     End Sub
 
-    Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
         frmGoodsIn.ShowDialog()
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
         frmGoodsInNoPO.ShowDialog()
     End Sub
 
-    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
         ' vrCustomerEditCall is set to 0 before the customer form opens.
         vrCustomerEditCall = 0
         frmAddCustomers.ShowDialog()
     End Sub
 
-    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
         ' flgExistingInv is set to 0 before the invoice form opens.
         flgExistingInv = 0
         frmInvoices.ShowDialog()
     End Sub
 
-    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
         frmSalesHistoryByArt.ShowDialog()
     End Sub
 
-    Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
         ' The flag is set before Show. Show does not block, so the menu stays usable while the
         ' criteria form is open.
         vrCallForSalesReport = 1
         frmInvoiceCriteria.Show()
     End Sub
 
-    Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label9.Click
         frmStockBalances.ShowDialog()
     End Sub
 
-    Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label10.Click
         frmStockByIndvArt.ShowDialog()
     End Sub
 
-    Private Sub Label13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.Click
         frmRepAmntRA.ShowDialog()
     End Sub
 
-    Private Sub Label14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label14.Click
         frmPaymentReceived.ShowDialog()
     End Sub
 
-    Private Sub Label15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label15.Click
         frmBankStatement.ShowDialog()
     End Sub
 
-    Private Sub AmountPayableToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AmountPayableToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmountPayableToolStripMenuItem.Click
         frmPayables.ShowDialog()
     End Sub
 
-    Private Sub PayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PayToolStripMenuItem.Click
         frmPaymentsMade.ShowDialog()
     End Sub
 
-    Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click
         Dim vrRowNo As Integer = 0
         Dim vrTotalRows As Integer
         Dim vrCountFrmArt As Integer
@@ -342,7 +342,7 @@ Partial Public Class frmMenu
         End If
     End Sub
 
-    Private Sub txtFind_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFind_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFind.TextChanged
         ' Enter runs the search only while there is text. With an empty box, both the button and
         ' the default action are off.
         If Len(txtFind.Text) > 0 Then
@@ -354,24 +354,202 @@ Partial Public Class frmMenu
         End If
     End Sub
 
-    Private Sub Label16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label16.Click
         ' Hiding the grid leaves its rows in place until the next search clears them.
         dgvFindResults.Visible = False
         Label16.Visible = False
     End Sub
 
-    Private Sub SynchronizedAccountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SynchronizedAccountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SynchronizedAccountToolStripMenuItem.Click
         frmViewSynchAccount.ShowDialog()
     End Sub
 
-    Private Sub BillingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BillingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillingToolStripMenuItem.Click
         frmInvoiceRetail.ShowDialog()
     End Sub
 
-    Private Sub TrackOldBillToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackOldBillToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackOldBillToolStripMenuItem.Click
         ' InputBox returns an empty string on Cancel, and that empty value is passed on as is.
         vrInvNoRetail = InputBox("Enter Invoice No.")
         frmInvoiceRetailView.ShowDialog()
+    End Sub
+
+    Private Sub frmMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' "Email Registration Info" reads row 0 of tblRegData and tblRegister, and the invoice and
+        ' stock forms read the currency from vrCurncy.
+        Try
+            taGetKeyREgDT.Connection.ConnectionString = taGetKeyREgDT.Connection.ConnectionString & ";Password=<DB_PASSWORD>"
+            taGetKeyREgDT.Fill(DsGetKeyREgDT.tblRegData)
+            taGetKeyP2.Connection.ConnectionString = taGetKeyP2.Connection.ConnectionString & ";Password=<DB_PASSWORD>"
+            taGetKeyP2.Fill(DsGetKeyP2.tblRegister)
+        Catch ex As Exception
+        End Try
+        Try
+            taGetUniversalInfo.Connection.ConnectionString = taGetUniversalInfo.Connection.ConnectionString & ";Password=<DB_PASSWORD>"
+            taGetUniversalInfo.Fill(DsGetUniversalInfo.tblPreferences)
+            vrCurncy = DsGetUniversalInfo.tblPreferences.Rows(0).Item("Currency")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
+        ' Opens its submenu only.
+    End Sub
+
+    Private Sub GoodsInSheetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoodsInSheetToolStripMenuItem.Click
+        ' Opens its submenu only.
+    End Sub
+
+    Private Sub StockStatusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockStatusToolStripMenuItem.Click
+        ' Opens its submenu only.
+    End Sub
+
+    Private Sub ItmeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItmeToolStripMenuItem.Click
+        vrCallForEditProductID = 0
+        frmAddProduct.ShowDialog()
+    End Sub
+
+    Private Sub VendorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorToolStripMenuItem.Click
+        vrVendorEditCall = 0
+        frmAddVendor.ShowDialog()
+    End Sub
+
+    Private Sub ClientToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientToolStripMenuItem.Click
+        vrCustomerEditCall = 0
+        frmAddCustomers.ShowDialog()
+    End Sub
+
+    Private Sub PurchaseOrderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseOrderToolStripMenuItem.Click
+        flgExistingPO = 0
+        frmPurchaseOrder.ShowDialog()
+    End Sub
+
+    Private Sub InvoiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoiceToolStripMenuItem.Click
+        flgExistingInv = 0
+        frmInvoices.ShowDialog()
+    End Sub
+
+    Private Sub ProductsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductsToolStripMenuItem1.Click
+        vrCallForEditProductID = 1
+        vrCallComesFromPO = 0
+        vrCallComesFromInvoice = 0
+        frmViewArticles.ShowDialog()
+        vrCallForEditProductID = 0
+    End Sub
+
+    Private Sub VendorToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorToolStripMenuItem1.Click
+        vrVendorEditCall = 1
+        vrCallComesFromPO = 0
+        frmViewVendors.ShowDialog()
+        vrVendorEditCall = 0
+    End Sub
+
+    Private Sub BuyersToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuyersToolStripMenuItem1.Click
+        vrCustomerEditCall = 1
+        vrCallComesFromInvoice = 0
+        vrCallComesFromPO = 0
+        frmViewCustomers.ShowDialog()
+        vrCustomerEditCall = 0
+    End Sub
+
+    Private Sub PurchaseOrderToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseOrderToolStripMenuItem1.Click
+        vrPOEditCall = 1
+        vrPOViewCall = 0
+        frmCriteriaPO.ShowDialog()
+        vrPOEditCall = 0
+    End Sub
+
+    Private Sub InvoiceToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoiceToolStripMenuItem1.Click
+        vrInvEditCall = 1
+        vrInvViewCall = 0
+        vrCallForSalesReport = 0
+        frmInvoiceCriteria.ShowDialog()
+        vrInvEditCall = 0
+    End Sub
+
+    Private Sub ProductsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductsToolStripMenuItem.Click
+        vrCallForEditProductID = 0
+        vrCallComesFromPO = 0
+        vrCallComesFromInvoice = 0
+        vrCallFromView = 1
+        frmViewArticles.ShowDialog()
+        vrCallFromView = 0
+    End Sub
+
+    Private Sub VendorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorsToolStripMenuItem.Click
+        vrVendorEditCall = 0
+        vrCallComesFromPO = 0
+        frmViewVendors.ShowDialog()
+    End Sub
+
+    Private Sub BuyersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuyersToolStripMenuItem.Click
+        vrCustomerEditCall = 0
+        vrCallComesFromPO = 0
+        vrCallComesFromInvoice = 0
+        frmViewCustomers.ShowDialog()
+    End Sub
+
+    Private Sub PurchaseOrdersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseOrdersToolStripMenuItem.Click
+        vrPOViewCall = 1
+        vrPOEditCall = 0
+        frmCriteriaPO.ShowDialog()
+        vrPOViewCall = 0
+    End Sub
+
+    Private Sub InvoicesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoicesToolStripMenuItem.Click
+        ' "View Sales Report" leaves vrCallForSalesReport at 1, which would open the criteria form
+        ' as a sales report.
+        vrCallForSalesReport = 0
+        vrInvViewCall = 1
+        vrInvEditCall = 0
+        frmInvoiceCriteria.ShowDialog()
+        vrInvViewCall = 0
+    End Sub
+
+    Private Sub ProductHistorySalesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductHistorySalesToolStripMenuItem.Click
+        frmSalesHistoryByArt.ShowDialog()
+    End Sub
+
+    Private Sub ProductHistoryPurcahasingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductHistoryPurcahasingToolStripMenuItem.Click
+        frmProductHistoryByPO.ShowDialog()
+    End Sub
+
+    Private Sub AmountReceivableToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmountReceivableToolStripMenuItem.Click
+        frmRepAmntRA.ShowDialog()
+    End Sub
+
+    Private Sub BackupDataFilesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupDataFilesToolStripMenuItem.Click
+        frmBackUpDate.ShowDialog()
+    End Sub
+
+    Private Sub RetrieveDataFromBackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RetrieveDataFromBackupToolStripMenuItem.Click
+        frmResroteData.ShowDialog()
+    End Sub
+
+    Private Sub WindowsCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsCalculatorToolStripMenuItem.Click
+        Process.Start("calc.exe")
+    End Sub
+
+    Private Sub PreferncesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreferncesToolStripMenuItem.Click
+        frmPreferences.ShowDialog()
+    End Sub
+
+    Private Sub ChangePasswordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangePasswordToolStripMenuItem.Click
+        frmChangePWD.ShowDialog()
+    End Sub
+
+    Private Sub AddNewUserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewUserToolStripMenuItem.Click
+        frmAddUsers.ShowDialog()
+    End Sub
+
+    Private Sub DeleteUserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteUserToolStripMenuItem.Click
+        frmDeleteUser.ShowDialog()
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        ' The menu runs inside the modal chain of the start forms, where Application.Exit does not
+        ' end the process under Mono.
+        End
     End Sub
 End Class
 End Namespace

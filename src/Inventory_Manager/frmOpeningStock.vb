@@ -58,6 +58,7 @@ Public Class frmOpeningStock
                 op = op + 1
             Loop
             ' The form closes only after every row has been saved.
+            Close()
             Dispose()
         Else
             MsgBox("The fields marked with red colour are not numeric fields.  Stock must be a numeric value", MsgBoxStyle.Critical)

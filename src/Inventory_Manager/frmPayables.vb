@@ -161,6 +161,7 @@ Public Class frmPayables
         ' The form is disposed once the report closes, so this instance cannot be shown again.
         Me.Hide()
         frmPrintRepPA.ShowDialog()
+        Me.Close()
         Me.Dispose()
     End Sub
     Private Sub dgvPayments_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvPayments.CellContentClick

@@ -20,6 +20,12 @@ Public Class frmPurchaseOrder
     Private Sub frmPurchaseOrder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer = 0
         Dim vrLastPONo As Double = 0
+        ' A form closed with its close box is only hidden, so a second opening starts clean.
+        flgLoadDone = 0
+        vrStatusPickedPO = "Open"
+        dgvPO.Rows.Clear()
+        dgvStockView.Rows.Clear()
+        txtPONo.ReadOnly = False
         taGetCompanyInfo.Connection.ConnectionString &= ";Password=<db-password>"
         taGetCompanyInfo.Fill(DsGetCompanyInfo.tblPreferences)
         TblPOSummaryTableAdapter.Connection.ConnectionString &= ";Password=<db-password>"
@@ -54,6 +60,8 @@ Public Class frmPurchaseOrder
             txtPONo.Text = vrPONoWrite
             dpkPO.Value = Today.Date
             vrVendorIDPublic = ""
+            lblVendorID.Text = "Please select the vendor"
+            lblVendorID.ForeColor = Color.Red
             If DsGetCompanyInfo.tblPreferences.Rows.Count > 0 Then
                 txtNotesOnPO.Text = DsGetCompanyInfo.tblPreferences.Rows(0).Item("PONotes")
                 vrShippingAddress1 = DsGetCompanyInfo.tblPreferences.Rows(0).Item("DelAddress1")
@@ -189,6 +197,13 @@ Public Class frmPurchaseOrder
         dgvStockView.Item(2, 0).Value = vrStockInHandsPO
         dgvStockView.Item(3, 0).Value = vrMinQntyPO
         dgvStockView.Item(4, 0).Value = vrMaxQntyPO
+    End Sub
+
+    Private Sub dgvPO_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvPO.CellEnter
+        ' Quantity and price are typed over at once, as on the invoice.
+        If e.ColumnIndex = 5 Or e.ColumnIndex = 6 Then
+            dgvPO.BeginEdit(True)
+        End If
     End Sub
 
     ''' <summary>
@@ -419,6 +434,9 @@ Public Class frmPurchaseOrder
         SavePO()
         If flgIfSaved = 1 Then
             MsgBox("PO No. " & txtPONo.Text & " saved", MsgBoxStyle.Information)
+            ' Closed before it is disposed: under Mono a dialog disposed while open leaves the
+            ' form that opened it disabled.
+            Me.Close()
             Me.Dispose()
         End If
     End Sub
@@ -428,6 +446,7 @@ Public Class frmPurchaseOrder
         SavePO()
         If flgIfSaved = 1 Then
             frmRepPO.ShowDialog()
+            Me.Close()
             Me.Dispose()
         End If
     End Sub

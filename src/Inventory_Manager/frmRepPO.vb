@@ -33,7 +33,10 @@ Public Class frmRepPO
         ' The IDs are compared without regard to case.
         If Not UCase(vrProcIDToCompare) = UCase(strHDID) Then
             MsgBox("This action is allowed on main computer only", vbCritical)
-            Me.Dispose()
+            ' Closed, not disposed, inside Load: a dialog disposed in its own Load throws
+            ' ObjectDisposedException out of the caller's ShowDialog. Nothing below is loaded.
+            Me.Close()
+            Exit Sub
         End If
 
         Try
@@ -88,7 +91,7 @@ Public Class frmRepPO
                 ReportViewer1.RefreshReport()
             Else
                 MsgBox("Record for given PO# not found !", vbCritical)
-                Me.Dispose()
+                Me.Close()
             End If
 
 

@@ -16,6 +16,7 @@ Public Class frmResroteData
 
         ' Answering No closes the form and leaves every file untouched.
         If MessageBox.Show("Restoring data shall overwrite all existing files! Do you want to restore?", "Restore?", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.No Then
+            Me.Close()
             Me.Dispose()
         Else
             folderToCopyTo1 = vrApplicationPath & "dbInvoices.sdf"
@@ -90,10 +91,11 @@ Public Class frmResroteData
                 MsgBox("Restoration of data files has been successful !" & vbCrLf & "Please re-login to continue.", MsgBoxStyle.Information)
                 Me.Dispose()
                 ' Ends the application so the next login opens the restored files.
-                Application.Exit()
+                End
             End If
         Catch ex As Exception
             MsgBox("Restore failed ........ Try again later", MsgBoxStyle.Critical)
+            Me.Close()
             Me.Dispose()
         End Try
 

@@ -357,6 +357,7 @@ Partial Class frmReturns
         '
         'dgvSr
         '
+        Me.dgvSr.AllowUserToAddRows = False
         Me.dgvSr.BackgroundColor = System.Drawing.Color.White
         Me.dgvSr.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvSr.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.InvNo, Me.Dated, Me.Brand, Me.Group, Me.QntySold, Me.Price})
@@ -509,6 +510,7 @@ Partial Class frmReturns
         '
         'dgvPR
         '
+        Me.dgvPR.AllowUserToAddRows = False
         Me.dgvPR.BackgroundColor = System.Drawing.Color.White
         Me.dgvPR.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvPR.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})

@@ -240,6 +240,7 @@ Public Class frmReturns
             MsgBox("Stock updated!" & vbNewLine & vbNewLine & "New stock is: " _
             & vrStockUPD & "  pcs." & vbNewLine & "Stock befor updating was: " _
             & vrGetOldStock & "  pcs.")
+            Me.Close()
             Me.Dispose()
             txtGoodsIn.Clear()
         Else

@@ -8,6 +8,7 @@ Public Class frmShippingAddress
         vrShippingAddress1 = txtShAdd1.Text
         vrShippingAddress2 = txtShAdd2.Text
         vrShippingAddress3 = txtShAdd3.Text
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -4,8 +4,12 @@ Public Class frmSplash
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Disposing the form also disposes Timer1 through its component container, so this tick
         ' runs once, four seconds after Load.
-        Me.Dispose()
+        ' Under Mono a form that disposes itself before ShowDialog hangs, so the splash hides
+        ' and stops its timer, and is disposed when the menu closes.
+        Me.Timer1.Stop()
+        Me.Hide()
         frmMenu.ShowDialog()
+        Me.Dispose()
     End Sub
 
     Private Sub frmSplash_Load(sender As Object, e As EventArgs) Handles Me.Load

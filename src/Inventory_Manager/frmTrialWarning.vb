@@ -89,12 +89,14 @@ Public Class frmTrialWarning
             If 11 - Val(lblLenGh) = 0 Then cmdOK.Enabled = False
         Catch ex As Exception
             MsgBox("Un-Expected Login Error ! Closing Application", MsgBoxStyle.Critical)
-            Application.Exit()
+            End
         End Try
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        Application.Exit()
+        ' End, not Application.Exit: under Mono, Application.Exit inside the modal start chain closes
+        ' the windows but leaves the process running.
+        End
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

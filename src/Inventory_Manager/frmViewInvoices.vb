@@ -67,7 +67,7 @@ Public Class frmViewInvoices
             Dim r As Integer = 0
             Do Until tbl.Rows.Count = r
                 ' Closed invoices are left out when the code ends in 0.
-                If Not (Right(vrCriteriaInvoice, 1) = "0" And tbl.Rows(r).Item("Status") & "" = "Closed") And (vrOnlyCustomer = "" Or tbl.Rows(r).Item("CustomerID") & "" = vrOnlyCustomer) Then
+                If Not (Microsoft.VisualBasic.Right(vrCriteriaInvoice, 1) = "0" And tbl.Rows(r).Item("Status") & "" = "Closed") And (vrOnlyCustomer = "" Or tbl.Rows(r).Item("CustomerID") & "" = vrOnlyCustomer) Then
                     dgvInvoices.RowCount = d + 1
                     dgvInvoices.Item(0, d).Value = tbl.Rows(r).Item("InvNo")
                     dgvInvoices.Item(1, d).Value = Format(CDate(tbl.Rows(r).Item("InvDate")), "dd-MMM-yyyy")

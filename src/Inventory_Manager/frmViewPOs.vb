@@ -45,9 +45,7 @@ Public Class frmViewPOs
                 If vrCriteriaPO = "PONO0" Then lblCriteria.Text = "PO No. " & vrPONoWrite
         End Select
 
-        If vrPOEditCall = 1 Then
-            cmdEdit.Visible = True
-        End If
+        cmdEdit.Visible = (vrPOEditCall = 1)
     End Sub
 
     Private Sub ListLoader(ByVal vrTable As DataTable)
@@ -57,8 +55,8 @@ Public Class frmViewPOs
         dgvPOs.Rows.Clear()
         While vrTable.Rows.Count > i
             With vrTable.Rows(i)
-                If Right(vrCriteriaPO, 1) = "0" And .Item("Status") = "Closed" And vrCriteriaPO <> "PONO0" Then
-                ElseIf Left(vrCriteriaPO, 2) = "SV" And .Item("VendorID") <> vrVendorIDViewPO Then
+                If Microsoft.VisualBasic.Right(vrCriteriaPO, 1) = "0" And .Item("Status") = "Closed" And vrCriteriaPO <> "PONO0" Then
+                ElseIf Microsoft.VisualBasic.Left(vrCriteriaPO, 2) = "SV" And .Item("VendorID") <> vrVendorIDViewPO Then
                 ElseIf vrCriteriaPO = "PONO0" And .Item("PONo") <> vrPONoWrite Then
                 Else
                     dgvPOs.Rows.Add()
@@ -81,8 +79,12 @@ Public Class frmViewPOs
         If dgvPOs.CurrentRow Is Nothing Then Exit Sub
         vrPONoWrite = dgvPOs.Item(0, dgvPOs.CurrentRow.Index).Value
         flgExistingPO = 1
-        Me.Dispose()
+        ' Hidden, not disposed, while the PO is open: a dialog opened from a disposed dialog
+        ' returns at once under Mono.
+        Me.Hide()
         frmPurchaseOrder.ShowDialog()
+        Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
@@ -100,6 +102,7 @@ Public Class frmViewPOs
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -4,7 +4,6 @@
 Imports System.Collections.ObjectModel
 Imports System.Collections.Specialized
 Imports System.ComponentModel
-Imports System.Drawing.Imaging
 Imports System.IO
 Imports System.Text
 

@@ -20,15 +20,6 @@ Namespace System.Data.SqlServerCe
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal commandText As String)
-            _commandText = commandText
-        End Sub
-
-        Public Sub New(ByVal commandText As String, ByVal connection As SqlCeConnection)
-            _commandText = commandText
-            _connection = connection
-        End Sub
-
         Public Overrides Property CommandText As String
             Get
                 Return _commandText
@@ -95,10 +86,6 @@ Namespace System.Data.SqlServerCe
             Return New SqlCeParameter()
         End Function
 
-        Public Shadows Function CreateParameter() As SqlCeParameter
-            Return New SqlCeParameter()
-        End Function
-
         Public Overrides Sub Cancel()
         End Sub
 
@@ -115,14 +102,6 @@ Namespace System.Data.SqlServerCe
             Using cmd As SqliteCommand = MakeCommand()
                 Return cmd.ExecuteScalar()
             End Using
-        End Function
-
-        Public Shadows Function ExecuteReader() As DbDataReader
-            Return ExecuteDbDataReader(CommandBehavior.Default)
-        End Function
-
-        Public Shadows Function ExecuteReader(ByVal behavior As CommandBehavior) As DbDataReader
-            Return ExecuteDbDataReader(behavior)
         End Function
 
         Protected Overrides Function ExecuteDbDataReader(ByVal behavior As CommandBehavior) As DbDataReader

@@ -16,10 +16,6 @@ Namespace System.Data.SqlServerCe
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal connectionString As String)
-            _connectionString = connectionString
-        End Sub
-
         Public Overrides Property ConnectionString As String
             Get
                 Return _connectionString
@@ -90,22 +86,14 @@ Namespace System.Data.SqlServerCe
             Throw New NotSupportedException()
         End Sub
 
-        Public Shadows Function BeginTransaction() As SqlCeTransaction
-            Return CType(BeginDbTransaction(IsolationLevel.ReadCommitted), SqlCeTransaction)
-        End Function
-
         Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
             If State <> ConnectionState.Open Then Throw New InvalidOperationException("The connection is not open.")
             CurrentTransaction = New SqlCeTransaction(Me, Inner.BeginTransaction(), isolationLevel)
             Return CurrentTransaction
         End Function
 
-        Public Shadows Function CreateCommand() As SqlCeCommand
-            Return New SqlCeCommand() With {.Connection = Me}
-        End Function
-
         Protected Overrides Function CreateDbCommand() As DbCommand
-            Return CreateCommand()
+            Return New SqlCeCommand() With {.Connection = Me}
         End Function
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)

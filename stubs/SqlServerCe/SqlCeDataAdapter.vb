@@ -9,14 +9,6 @@ Namespace System.Data.SqlServerCe
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal selectCommand As SqlCeCommand)
-            Me.SelectCommand = selectCommand
-        End Sub
-
-        Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As SqlCeConnection)
-            Me.SelectCommand = New SqlCeCommand(selectCommandText, selectConnection)
-        End Sub
-
         Public Shadows Property SelectCommand As SqlCeCommand
             Get
                 Return CType(MyBase.SelectCommand, SqlCeCommand)

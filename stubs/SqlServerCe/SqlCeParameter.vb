@@ -12,16 +12,6 @@ Namespace System.Data.SqlServerCe
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal parameterName As String, ByVal value As Object)
-            _name = parameterName
-            Me.Value = value
-        End Sub
-
-        Public Sub New(ByVal parameterName As String, ByVal dbType As SqlDbType)
-            _name = parameterName
-            _sqlDbType = dbType
-        End Sub
-
         Public Sub New(ByVal parameterName As String, ByVal dbType As SqlDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal value As Object)
             _name = parameterName
             _sqlDbType = dbType
@@ -124,10 +114,6 @@ Namespace System.Data.SqlServerCe
         Public Overrides Function Add(ByVal value As Object) As Integer
             _items.Add(CType(value, SqlCeParameter))
             Return _items.Count - 1
-        End Function
-
-        Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As SqlCeParameter
-            Return Add(New SqlCeParameter(parameterName, value))
         End Function
 
         Default Public Shadows Property Item(ByVal index As Integer) As SqlCeParameter

@@ -17,12 +17,6 @@ Namespace System.Data.SqlServerCe
             _isolationLevel = isolationLevel
         End Sub
 
-        Public Shadows ReadOnly Property Connection As SqlCeConnection
-            Get
-                Return _connection
-            End Get
-        End Property
-
         Protected Overrides ReadOnly Property DbConnection As DbConnection
             Get
                 Return _connection
