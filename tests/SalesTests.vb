@@ -55,24 +55,177 @@ Public Class SalesTests
         GetType(Control).GetMethod(vrEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
-    <Fact>
-    Public Sub Explore()
-        Dim vrDir As String = Shop()
+    ' The program's windows get Activated back when a dialog closes; without a window manager the
+    ' test says so itself.
+    Private Shared Sub Activated(ByVal f As Form)
+        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
+    End Sub
+
+    ' New > Invoice for C-1: two of A-1 at 4 and three of A-2 at 15, saved.
+    Private Shared Sub MakeInvoice()
         flgExistingInv = 0
         Dim f As New frmInvoices()
         f.Show()
-        Console.WriteLine("InvNo=" & f.txtInvNo.Text & " rows=" & f.dgvInvoice.RowCount & " new=" & f.dgvInvoice.Rows(0).IsNewRow)
         WhenShown(Of frmViewCustomers)(Sub(c) Pick(c.lvVendors, "C-1"))
-        f.cmdCustomer.PerformClick()
+        Raise(f.cmdCustomer, "OnClick")
+        Activated(f)
+        Dim vrLines As String()() = {New String() {"A-1", "2"}, New String() {"A-2", "3"}}
+        For i As Integer = 0 To 1
+            Dim vrPID As String = vrLines(i)(0)
+            f.dgvInvoice.CurrentCell = f.dgvInvoice(1, i)
+            WhenShown(Of frmViewArticles)(Sub(c) Pick(c.lvVendors, vrPID))
+            Raise(f.dgvInvoice, "OnClick")
+            Activated(f)
+            f.dgvInvoice(5, i).Value = vrLines(i)(1)
+        Next
+        Assert.Equal("53.00", f.lblGrandTotal.Text)
+        Raise(f.cmdSave, "OnClick")
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceSavedTakesStockChargesBuyerAndReadsBackInEdit()
+        Dim vrDir As String = Shop()
+        MakeInvoice()
+        Assert.Equal("8", Scalar(vrDir, "dbMaster.sdf", "SELECT CurrentStock FROM tblArticles WHERE ProductCode='A-1'"))
+        Assert.Equal("2", Scalar(vrDir, "dbMaster.sdf", "SELECT CurrentStock FROM tblArticles WHERE ProductCode='A-2'"))
+        ' The buyer's available limit drops by the invoice total.
+        Assert.Equal("947", Scalar(vrDir, "dbMaster.sdf", "SELECT BalanceLimit FROM tblCustomer WHERE CustomerID='C-1'"))
+        Assert.Equal("53", Scalar(vrDir, "dbInvoices.sdf", "SELECT Balance FROM tblInvSummary WHERE InvNo='20201'"))
+
+        ' Edit > Invoice opens it with its lines.
+        flgExistingInv = 1 : vrInvNoWrite = "20201"
+        Dim f As New frmInvoices()
+        f.Show()
+        Assert.Equal("C-1", f.lblCustomerID.Text)
+        Assert.Equal("A-1", f.dgvInvoice(1, 0).Value)
+        Assert.Equal("2", f.dgvInvoice(5, 0).Value)
+        Assert.Equal("A-2", f.dgvInvoice(1, 1).Value)
+        Assert.Equal("Click Me", f.dgvInvoice(1, 2).Value)
+        Assert.Equal("53.00", f.lblGrandTotal.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub NextInvoiceNumberIsOneUp()
+        Shop()
+        MakeInvoice()
+        flgExistingInv = 0
+        Dim f As New frmInvoices()
+        f.Show()
+        Assert.Equal("20202", f.txtInvNo.Text)
+        f.Dispose()
+    End Sub
+
+    ' Retail > Billing: one line added by product ID, then Print (which saves and shows the bill).
+    Private Shared Sub Bill(ByVal f As frmInvoiceRetail, ByVal vrPID As String, ByVal vrQnty As String, ByVal vrReceived As String)
+        f.cmbProductID.SelectedItem = vrPID
+        f.txtQnty.Text = vrQnty
+        Raise(f.cmdAddToGrid, "OnClick")
+        f.txtReceived.Text = vrReceived
+        WhenShown(Of frmInvoiceRetailView)(Sub(v) v.Close())
+        Raise(f.cmdPrint, "OnClick")
+        Activated(f)
+    End Sub
+
+    <Fact>
+    Public Sub RetailCashBillAndCreditBill()
+        Dim vrDir As String = Shop()
+        Dim f As New frmInvoiceRetail()
+        f.Show()
+        Assert.Equal("1", f.txtInvNo.Text)
+        Bill(f, "A-1", "2", "10")
+        Assert.Equal("Cash Sales", Scalar(vrDir, "dbInvoices.sdf", "SELECT CustomerID FROM tblInvSummary WHERE InvNo='RT-1'"))
+        Assert.Equal("0", Scalar(vrDir, "dbInvoices.sdf", "SELECT Balance FROM tblInvSummary WHERE InvNo='RT-1'"))
+        Assert.Equal("-2", Scalar(vrDir, "dbInvoices.sdf", "SELECT PaidBack FROM tblInvoices WHERE InvoiceNo='RT-1'"))
+        Assert.Equal("8", Scalar(vrDir, "dbMaster.sdf", "SELECT CurrentStock FROM tblArticles WHERE ProductCode='A-1'"))
+        Assert.Equal("2", f.txtInvNo.Text)
+
+        ' A credit bill for the buyer picked: owed in full, taken off the buyer's limit.
+        Console.WriteLine("after bill fe=" & f.Enabled)
+        f.rbCredit.Checked = True
+        Raise(f.rbCredit, "OnClick")
+        WhenShown(Of frmViewCustomers)(Sub(c) Pick(c.lvVendors, "C-1"))
+        Raise(f.cmdCustomer, "OnClick")
+        Activated(f)
         Application.DoEvents()
-        Console.WriteLine("cust=" & f.lblCustomerID.Text & " limit=" & f.lblCreditLimit.Text)
-        f.dgvInvoice.CurrentCell = f.dgvInvoice(1, 0)
-        WhenShown(Of frmViewArticles)(Sub(c) Pick(c.lvVendors, "A-1"))
-        Raise(f.dgvInvoice, "OnClick")
-        Application.DoEvents()
-        Console.WriteLine("row0=" & f.dgvInvoice(1, 0).Value & " rows=" & f.dgvInvoice.RowCount & " msgs=" & String.Join("|", TestSupport.Messages))
-        f.dgvInvoice(5, 0).Value = "2"
-        Console.WriteLine("row0 total=" & f.dgvInvoice(7, 0).Value & " rows=" & f.dgvInvoice.RowCount & " GT=" & f.lblGrandTotal.Text)
+        Console.WriteLine("pub=" & vrCustomerIDPublic & " lbl=" & f.lblCustomerID.Text & " mode=" & f.lblSalesMode.Text & " fe=" & f.Enabled & " be=" & f.cmdPrint.Enabled)
+        Assert.True(f.cmdPrint.Enabled)
+        Bill(f, "A-2", "1", "0")
+        Assert.Equal("15", Scalar(vrDir, "dbInvoices.sdf", "SELECT Balance FROM tblInvSummary WHERE InvNo='RT-2' AND CustomerID='C-1'"))
+        Assert.Equal("985", Scalar(vrDir, "dbMaster.sdf", "SELECT BalanceLimit FROM tblCustomer WHERE CustomerID='C-1'"))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RetailBillTrackedByNumber()
+        Shop()
+        Dim f As New frmInvoiceRetail()
+        f.Show()
+        Bill(f, "A-1", "3", "12")
+        f.Dispose()
+        ' Retail > Track Old Bill with the number, then with one that does not exist.
+        vrInvNoRetail = "RT-1"
+        Dim v As New frmInvoiceRetailView()
+        v.Show()
+        Assert.Equal(1, v.DsRepInvRetail.tblInvoices.Rows.Count)
+        Assert.Equal("3", v.DsRepInvRetail.tblInvoices.Rows(0).Item("Qnty"))
+        v.Dispose()
+        vrInvNoRetail = "RT-99"
+        v = New frmInvoiceRetailView()
+        v.Show()
+        Assert.Equal("Record for given Invoice No. not found!", TestSupport.LastMessage())
+    End Sub
+
+    <Fact>
+    Public Sub ViewInvoicesByBuyerAndByDates()
+        Shop()
+        MakeInvoice()
+        Dim vrShown As New List(Of String)
+        For Each vrRadio As String In {"rbSelectedCustomers", "rbAllBWDates"}
+            vrCallForSalesReport = 0
+            Dim c As New frmInvoiceCriteria()
+            c.Show()
+            CType(c.GetType().GetProperty(vrRadio, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(c), RadioButton).Checked = True
+            c.cmbCustomerID.SelectedItem = "C-1"
+            WhenShown(Of frmViewInvoices)(Sub(v)
+                                              vrShown.Add(v.lblHeader.Text & ": " & v.dgvInvoices.RowCount & " " & v.dgvInvoices(0, 0).Value & " " & v.dgvInvoices(6, 0).Value)
+                                              v.Close()
+                                          End Sub)
+            Raise(c.cmdShow, "OnClick")
+        Next
+        Assert.Equal("Open Invoices Of C-1: 1 20201 53.00", vrShown(0))
+        Assert.EndsWith(": 1 20201 53.00", vrShown(1))
+    End Sub
+
+    <Fact>
+    Public Sub PaymentLowersBalanceAndClosesWhenPaid()
+        Dim vrDir As String = Shop()
+        MakeInvoice()
+        For Each vrAmount As String In {"20", "33"}
+            ' Amount Receivable: double click on the invoice opens the payment for it.
+            vrInvPaymentLoadCall = 1 : vrInvNoForPaymentRec = "20201"
+            Dim f As New frmPaymentReceived()
+            f.Show()
+            f.txtAmount.Text = vrAmount
+            Raise(f.cmdSave, "OnClick")
+            vrInvPaymentLoadCall = 0
+            If vrAmount = "20" Then
+                Assert.Equal("33 Open", Scalar(vrDir, "dbInvoices.sdf", "SELECT Balance || ' ' || Status FROM tblInvSummary WHERE InvNo='20201'"))
+            End If
+        Next
+        Assert.Equal("0 53 Closed", Scalar(vrDir, "dbInvoices.sdf", "SELECT Balance || ' ' || AmntRec || ' ' || Status FROM tblInvSummary WHERE InvNo='20201'"))
+        Assert.Equal("1000", Scalar(vrDir, "dbMaster.sdf", "SELECT BalanceLimit FROM tblCustomer WHERE CustomerID='C-1'"))
+    End Sub
+
+    <Fact>
+    Public Sub SalesHistoryListsProductInvoices()
+        Shop()
+        MakeInvoice()
+        Dim f As New frmSalesHistoryByArt()
+        f.Show()
+        f.cmbArticleNo.SelectedItem = "A-2"
+        Assert.Equal(1, f.DsGetArtDataSales.tblInvoices.Rows.Count)
+        Assert.Equal("20201", f.DsGetArtDataSales.tblInvoices.Rows(0).Item("InvoiceNo"))
         f.Dispose()
     End Sub
 End Class

@@ -76,9 +76,10 @@ Public Class StockTests
         t.Show()
         Assert.Equal("Lathe", t.dgvOne.Item(0, 0).Value)
         ' The machine clicked, then its sub-folder.
-        t.dgvOne.CurrentCell = t.dgvOne.Item(0, 0)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t.dgvOne, New Object() {EventArgs.Empty})
-        t.dgvSubFolder.CurrentCell = t.dgvSubFolder.Item(0, 0)
+        For Each g As DataGridView In New DataGridView() {t.dgvOne, t.dgvSubFolder}
+            g.CurrentCell = g.Item(0, 0)
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, New Object() {EventArgs.Empty})
+        Next
         Dim vrParts As String = String.Join(",", t.dgvSubFolder.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(0).Value))) & ":" &
             String.Join(",", t.dgvPartName.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(0).Value) & "/" & Convert.ToString(t.dgvPartNo.Item(0, r.Index).Value)))
         t.Dispose()

@@ -195,7 +195,7 @@ Public Class Clintreport
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub Clintreport_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Clintreport_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If e.Button = MouseButtons.Left And Not WindowState = FormWindowState.Maximized Then
             ResizeForm(resizeDir)
         End If

@@ -180,6 +180,11 @@ Partial Public Class Inventory
                 SalesReport.Focus()
             Else
                 BackgroundWorker1.RunWorkerAsync()
+                ' The worker reads the bill tables; Button10 and the delete below empty them, so
+                ' they wait for it.
+                Do While BackgroundWorker1.IsBusy
+                    Application.DoEvents()
+                Loop
                 Call Button10_Click(sender, e)
             End If
         Else
@@ -191,6 +196,11 @@ Partial Public Class Inventory
                 SalesReportInvoice.Focus()
             Else
                 BackgroundWorker2.RunWorkerAsync()
+                ' The worker reads the bill tables; Button10 and the delete below empty them, so
+                ' they wait for it.
+                Do While BackgroundWorker2.IsBusy
+                    Application.DoEvents()
+                Loop
                 Call Button10_Click(sender, e)
             End If
         End If
@@ -313,6 +323,67 @@ MsgBoxStyle.YesNo, "Optional") = MsgBoxResult.Yes Then
 
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Adds the item on screen to the bill as one TempContents line for the chosen client, then
+    ''' shows the bill lines again.
+    ''' </summary>
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Dim clintname As String
+        If RadioButton7.Checked = True Then
+            clintname = ComboBox8.Text.ToString
+        Else
+            clintname = TextBox4.Text.ToString
+        End If
+
+        ' Price and serial number are read for the item, then the amount for the quantity and the
+        ' client's address.
+        itemname = combobox7.Text.ToString
+        currentamountcalc()
+        quantity = Val(TextBox1.Text.ToString)
+        amountcalc()
+        Address()
+
+        Dim strsql As String
+        ' The 17 values follow the columns of TempContents in count and order.
+        strsql = "insert into TempContents values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+        Dim command As New OleDbCommand(strsql, connection)
+        command.Parameters.AddWithValue("?", dtpicker.Value)
+        command.Parameters.AddWithValue("?", clintname)
+        command.Parameters.AddWithValue("?", If(clintaddress, ""))
+        command.Parameters.AddWithValue("?", If(clintplace, ""))
+        command.Parameters.AddWithValue("?", If(clintphno, ""))
+        command.Parameters.AddWithValue("?", itemname)
+        command.Parameters.AddWithValue("?", currentamount)
+        command.Parameters.AddWithValue("?", quantity)
+        command.Parameters.AddWithValue("?", amount)
+        command.Parameters.AddWithValue("?", Val(TextBox6.Text.ToString))
+        command.Parameters.AddWithValue("?", taxamount)
+        command.Parameters.AddWithValue("?", Val(TextBox9.Text.ToString))
+        command.Parameters.AddWithValue("?", cessamount)
+        command.Parameters.AddWithValue("?", billno)
+        command.Parameters.AddWithValue("?", If(slno, ""))
+        command.Parameters.AddWithValue("?", TextBox16.Text)
+        command.Parameters.AddWithValue("?", TextBox17.Text)
+        connection.Open()
+        Try
+            command.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox("Same Item Cannot be added", MsgBoxStyle.Exclamation, "Error")
+        End Try
+        connection.Close()
+
+        ' The grid shows TempContents; the builder gives dataadapter5 the commands that push grid
+        ' edits back before a save.
+        set5.Clear()
+        Dim builder As New OleDbCommandBuilder(dataadapter5)
+        dataadapter5.Fill(set5, "TempContents")
+        DataGridView3.DataSource = set5
+        DataGridView3.DataMember = "TempContents"
+        ' The totals and the line number follow the new line, as RowsAdded does (Mono raises no
+        ' RowsAdded for rows that come from the data source).
+        Call DataGridView3_RowsAdded(DataGridView3, New DataGridViewRowsAddedEventArgs(0, DataGridView3.RowCount))
     End Sub
 
     Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.LostFocus

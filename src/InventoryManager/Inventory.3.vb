@@ -14,7 +14,7 @@ Partial Public Class Inventory
     ''' Both background workers run their deletes on this one connection, opening and closing it in
     ''' each call.
     ''' </summary>
-    Private connection As OleDbConnection
+    Private connection As New OleDbConnection(My.Settings.InventoryManagerConnectionString1)
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
@@ -82,6 +82,9 @@ Partial Public Class Inventory
         ' Any statement that fails, such as multiplying an empty or non-numeric cell, is skipped,
         ' and the loop moves on to the next row.
         On Error Resume Next
+        ' Column 4 is the one written below: its own change needs no recomputing (Mono raises the
+        ' event again for every value written, which would recurse without end).
+        If e.ColumnIndex = 4 Then Exit Sub
         Dim i As Integer
 
         ' Every row is recomputed, not just the edited one, so all totals in column 4 match
@@ -343,7 +346,7 @@ Partial Public Class Inventory
         connection.Close()
     End Sub
 
-    Private Sub Inventory_Activated(sender As Object, e As System.EventArgs)
+    Private Sub Inventory_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
         ComboBox8.Text = ""
     End Sub
 End Class

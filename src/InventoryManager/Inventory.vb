@@ -29,7 +29,7 @@ Partial Public Class Inventory
     ''' Closing empties the working tables TempContents, Common and TempCommon and clears the held
     ''' client details. The connection must be open before the first ExecuteNonQuery.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim com1 As OleDbCommand
         Dim query1 As String
         query1 = "delete * from TempContents"
@@ -54,7 +54,7 @@ Partial Public Class Inventory
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Until the handler changes further down, a failing step is skipped and loading carries on
         ' with the next statement.
         On Error Resume Next
@@ -319,6 +319,48 @@ L1:
         gridcolour()
 
 
+    End Sub
+
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
+        ' Client editing works like the stock grid's: keystroke editing only while checked.
+        If CheckBox2.Checked Then
+            DataGridView2.EditMode = DataGridViewEditMode.EditOnKeystroke
+            DataGridView2.Focus()
+        Else
+            DataGridView2.EditMode = DataGridViewEditMode.EditProgrammatically
+        End If
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        ' Saves the client grid through the command builder made in Load, as Manage saves its
+        ' clients.
+        On Error GoTo l
+        dataadapter2.Update(set2, "Clint")
+        GoTo yu
+l:
+        MsgBox("Please fill all fields before Saving", MsgBoxStyle.Critical, "Error")
+        GoTo v
+yu:
+        MsgBox("Successfully Saved", MsgBoxStyle.Information, "Success")
+        InventoryManager1.BackgroundWorker1.RunWorkerAsync()
+v:
+
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        ' The client report reads the saved clients and opens like the stock report.
+        Clintreport.MdiParent = InventoryManager1
+        Clintreport.Show()
+        Clintreport.WindowState = FormWindowState.Maximized
+        Clintreport.Focus()
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        ' Opens the item and client master on its client tab.
+        Manage.MdiParent = InventoryManager1
+        Manage.Show()
+        Manage.TabControl1.SelectTab(1)
+        Manage.Focus()
     End Sub
 
     Private Sub ComboBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.Click

@@ -138,22 +138,22 @@ Partial Public Class Inventory
         resizeDir = ResizeDirection.None
     End Sub
 
-    Private Sub Form1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left And Not Me.WindowState = FormWindowState.Maximized Then
             ResizeForm(resizeDir)
         End If
     End Sub
-    Private Sub Inventory_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Inventory_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
         Me.Cursor = Cursors.Arrow
     End Sub
-    Private Sub Inventory_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Inventory_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseHover
     End Sub
 
     ''' <summary>
     ''' A move with the left button held drags the window. The edge test still runs to update the
     ''' cursor.
     ''' </summary>
-    Private Sub Form1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             MoveForm()
         End If

@@ -620,6 +620,9 @@ v:
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
         Dim dv1 As Integer
         On Error Resume Next
+        ' Column 4 is the one written below: its own change needs no recomputing (Mono raises the
+        ' event again for every value written, which would recurse without end).
+        If e.ColumnIndex = 4 Then Exit Sub
         ' Recomputes every row on any cell change, so column 4 always equals column 2 × column 3.
         ' Resume Next skips rows whose values cannot be multiplied.
         For dv1 = 0 To Me.DataGridView1.RowCount - 1

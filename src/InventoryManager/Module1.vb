@@ -476,7 +476,7 @@ noclint:
             decimalval = decimalval * 100
             ' Below ten paise, a single word is used: .05 gives " Five Paise".
             If decimalval < 10 Then
-                decstr = str & " And " & one(Int(decimalval)) & " Paise"
+                decstr = str & " And" & one(Int(decimalval)) & " Paise"
             Else
                 z = 0
                 Do Until decimalval = 0
@@ -484,7 +484,7 @@ noclint:
                     decimalval = decimalval \ 10
                     z = z + 1
                 Loop
-                decstr = str + " And "
+                decstr = str + " And"
                 y = z - 1
                 Do Until y < 0
                     If ones(y) <> Nothing Then

@@ -98,6 +98,60 @@ Partial Public Class Purchase
         ListView3.Visible = False
     End Sub
 
+    ''' <summary>
+    ''' Picking a purchase bill for return copies its lines into PurchaseRtTMP under the return
+    ''' number in TextBox36. Button6 then corrects a line and Button5 posts the return.
+    ''' </summary>
+    Private Sub ListView3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListView3.KeyPress
+        If Asc(e.KeyChar) = HTTOPLEFT Then
+            ListView3_MouseDoubleClick(sender, Nothing)
+        End If
+    End Sub
+
+    Private Sub ListView3_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView3.MouseDoubleClick
+        If ListView3.SelectedItems.Count = 0 Then Exit Sub
+        TextBox32.Text = ListView3.SelectedItems(0).Text
+        Dim billdate As Date = ListView3.SelectedItems(0).SubItems(1).Text
+        connection.Open()
+        Command.Connection = connection
+        Command.Parameters.Clear()
+        Command.CommandText = "delete * from PurchaseRtTMP"
+        Command.ExecuteNonQuery()
+        Command.CommandText = "insert into PurchaseRtTMP select ? as Returnno,Billno,Date,DealerName,Address,Place,Phno,Slno,ItemName,Prise,Qty,Amount,Dis,DisAmt,Tax,TaxAmt,Cess,CessAmt,Total,GTotal from Purchase where Billno=? and Date=?"
+        Command.Parameters.AddWithValue("@Returnno", TextBox36.Text)
+        Command.Parameters.AddWithValue("@Billno", TextBox32.Text)
+        Command.Parameters.AddWithValue("@Date", billdate)
+        Command.ExecuteNonQuery()
+        Command.Parameters.Clear()
+        Command.CommandText = "select * from Purchase where Billno=? and Date=?"
+        Command.Parameters.AddWithValue("@Billno", TextBox32.Text)
+        Command.Parameters.AddWithValue("@Date", billdate)
+        Dim Table As New DataTable
+        dataadapter.SelectCommand = Command
+        dataadapter.Fill(Table)
+        Command.Parameters.Clear()
+        If Table.Rows.Count > 0 Then
+            If Table.Rows(0)("Dealer") = 1 Then
+                RadioButton3.Checked = True
+            Else
+                RadioButton4.Checked = True
+            End If
+            ComboBox2.Text = Table.Rows(0)("DealerName")
+            TextBox31.Text = Table.Rows(0)("Address")
+        End If
+        Command.CommandText = "Select Slno,ItemName,Prise,Qty,Amount,Dis,DisAmt,Tax,TaxAmt,Cess,CessAmt from PurchaseRtTMP"
+        Dim DTABLE As New DataTable
+        dataadapter.SelectCommand = Command
+        dataadapter.Fill(DTABLE)
+        DataGridView2.DataSource = DTABLE
+        TextBox29.Text = 0
+        For T As Integer = 0 To DataGridView2.RowCount - 1
+            TextBox29.Text = Val(TextBox29.Text) + Val(DataGridView2.Item(4, T).Value)
+        Next
+        connection.Close()
+        ListView3.Visible = False
+    End Sub
+
     Private Sub TextBox21_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox21.KeyPress
         If Asc(e.KeyChar) = HTTOPLEFT Then
             If TextBox21.Text = "" Then
@@ -379,7 +433,7 @@ Partial Public Class Purchase
                     Command.CommandText = selectstatement
                     Command.Parameters.AddWithValue("@Slno", DataGridView2.Item(0, k).Value)
                     Command.Parameters.AddWithValue("@ItemName", DataGridView2.Item(1, k).Value)
-                    Command.Parameters.AddWithValue("@Quantity", DataGridView2.Item(3, k).Value)
+                    Command.Parameters.AddWithValue("@Quantity", quantity)
                     Command.Parameters.AddWithValue("@Amount", DataGridView2.Item(2, k).Value)
                     Command.Parameters.AddWithValue("@TotalAmount", DataGridView2.Item(4, k).Value)
                     Command.Parameters.AddWithValue("@WhereItemName", DataGridView2.Item(1, k).Value)

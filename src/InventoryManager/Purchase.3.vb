@@ -445,10 +445,20 @@ Partial Public Class Purchase
         resizeDir = ResizeDirection.None
     End Sub
 
-    Private Sub Purchase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Purchase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RadioButton2.Checked = True
+        ' The registered dealers are the clients; both tabs list them.
+        Command.Connection = connection
+        Command.CommandText = "select name from Clint order by name"
+        dataadapter.SelectCommand = Command
+        Dim dealers As New DataTable
+        dataadapter.Fill(dealers)
+        ComboBox1.DataSource = dealers
+        ComboBox1.DisplayMember = "name"
+        ComboBox2.DataSource = dealers.Copy()
+        ComboBox2.DisplayMember = "name"
     End Sub
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MyBase.MouseDown
         If e.Button = System.Windows.Forms.MouseButtons.Left And Me.WindowState <> FormWindowState.Maximized Then
             ResizeForm(resizeDir)
         End If
@@ -458,7 +468,7 @@ Partial Public Class Purchase
     ''' With the left button held the window is moved. Otherwise the pointer position picks the
     ''' resize direction.
     ''' </summary>
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MyBase.MouseMove
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             MoveForm()
         End If

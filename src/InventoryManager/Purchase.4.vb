@@ -128,7 +128,7 @@ Partial Public Class Purchase
 
     End Sub
 
-    Private Sub Purchase_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Purchase_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ComboBox1.Text = ""
         ComboBox2.Text = ""
     End Sub

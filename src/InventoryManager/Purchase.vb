@@ -24,10 +24,22 @@ Partial Public Class Purchase
     Friend WithEvents PurchaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 
-    Dim connection As OleDbConnection
-    Dim Command As OleDbCommand
-    Dim dataadapter As OleDbDataAdapter
-    Dim dt As DataTable
+    Dim connection As New OleDbConnection(My.Settings.InventoryManagerConnectionString1)
+    Dim Command As New OleDbCommand
+    Dim dataadapter As New OleDbDataAdapter
+    Dim dt As New DataTable
+    Dim dt2 As New DataTable
+
+    Private _resizeDir As ResizeDirection = ResizeDirection.None
+    Public Declare Function ReleaseCapture Lib "user32" () As Boolean
+    Public Declare Function SendMessage Lib "user32" (ByVal hWnd As IntPtr, ByVal Msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+    Private Const WM_NCLBUTTONDOWN As Integer = &HA1
+    Private Const HTLEFT As Integer = 10
+    Private Const HTRIGHT As Integer = 11
+    Private Const HTTOP As Integer = 12
+    Private Const HTTOPRIGHT As Integer = 14
+    Private Const HTBOTTOM As Integer = 15
+    Private Const HTBOTTOMRIGHT As Integer = 17
 
     Private Sub TextBox1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         ' Character code 13 is the Enter key, so the bill list only opens when Enter is pressed in

@@ -127,6 +127,8 @@ Partial Public Class SalesbyVehicle
         End If
 
     End Sub
+    Public Declare Function ReleaseCapture Lib "user32" () As Boolean
+    Public Declare Function SendMessage Lib "user32" (ByVal hWnd As IntPtr, ByVal Msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     Const WM_NCLBUTTONDOWN As Int32 = &HA1
     Const HTBORDER As Integer = 18
     Const HTBOTTOM As Integer = 15
@@ -136,7 +138,7 @@ Partial Public Class SalesbyVehicle
     Const HTTOP As Integer = 12
     Const HTTOPLEFT As Integer = 13
     Const HTTOPRIGHT As Integer = 14
-    Private Sub TextBox34_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox34_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox34.KeyPress
         ' Character 13 is the Enter key.
         If Asc(e.KeyChar) = 13 Then
             ListView3.Visible = True
@@ -144,28 +146,28 @@ Partial Public Class SalesbyVehicle
         End If
     End Sub
 
-    Private Sub TextBox34_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox34_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox34.MouseDoubleClick
         ListView3.Visible = True
         ListView3.Focus()
     End Sub
 
-    Private Sub TextBox34_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox34_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox34.TextChanged
 
     End Sub
 
-    Private Sub TextBox35_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox35_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox35.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ListView4.Visible = True
             ListView4.Focus()
         End If
     End Sub
 
-    Private Sub TextBox35_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox35_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox35.MouseDoubleClick
         ListView4.Visible = True
         ListView4.Focus()
     End Sub
 
-    Private Sub TextBox35_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox35_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox35.TextChanged
 
     End Sub
 
@@ -173,141 +175,141 @@ Partial Public Class SalesbyVehicle
     ''' The lookup lists act as pop-ups. Each is shown on Enter or double-click in its text box and
     ''' hidden as soon as it loses focus.
     ''' </summary>
-    Private Sub ListView3_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListView3_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView3.LostFocus
         ListView3.Visible = False
     End Sub
 
-    Private Sub ListView4_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListView4_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView4.LostFocus
         ListView4.Visible = False
     End Sub
 
-    Private Sub TextBox32_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox32_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox32.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ListView2.Visible = True
             ListView2.Focus()
         End If
     End Sub
 
-    Private Sub TextBox32_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox32_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox32.MouseDoubleClick
         ListView2.Visible = True
         ListView2.Focus()
     End Sub
 
-    Private Sub TextBox32_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox32_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox32.TextChanged
 
     End Sub
 
-    Private Sub ListView2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListView2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView2.LostFocus
         ListView2.Visible = False
     End Sub
 
-    Private Sub TextBox37_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox37_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox37.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ListView7.Visible = True
             ListView7.Focus()
         End If
     End Sub
 
-    Private Sub TextBox37_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox37_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox37.MouseDoubleClick
         ListView7.Visible = True
         ListView7.Focus()
     End Sub
 
-    Private Sub TextBox37_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox37_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox37.TextChanged
 
     End Sub
 
-    Private Sub ListView7_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListView7_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView7.LostFocus
         ListView7.Visible = False
     End Sub
 
-    Private Sub TextBox36_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox36_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox36.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ListView6.Visible = True
             ListView6.Focus()
         End If
     End Sub
 
-    Private Sub TextBox36_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox36_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox36.MouseDoubleClick
         ListView6.Visible = True
         ListView6.Focus()
     End Sub
 
-    Private Sub TextBox36_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox36_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox36.TextChanged
 
     End Sub
 
-    Private Sub ListView6_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListView6_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView6.LostFocus
         ListView6.Visible = False
     End Sub
 
     ''' <summary>
     ''' TextBox31 and TextBox32 open the same list, ListView2.
     ''' </summary>
-    Private Sub TextBox31_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox31_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox31.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ListView2.Visible = True
             ListView2.Focus()
         End If
     End Sub
 
-    Private Sub TextBox31_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox31_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox31.MouseDoubleClick
         ListView2.Visible = True
         ListView2.Focus()
     End Sub
 
-    Private Sub TextBox31_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox31_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox31.TextChanged
 
     End Sub
 
-    Private Sub TextBox52_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox52_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox52.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ListView8.Visible = True
             ListView8.Focus()
         End If
     End Sub
 
-    Private Sub TextBox52_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox52_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox52.MouseDoubleClick
         ListView8.Visible = True
         ListView8.Focus()
     End Sub
 
-    Private Sub TextBox52_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox52_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox52.TextChanged
 
     End Sub
 
     ''' <summary>
     ''' TextBox51 and TextBox52 share ListView8.
     ''' </summary>
-    Private Sub TextBox51_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox51_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox51.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ListView8.Visible = True
             ListView8.Focus()
         End If
     End Sub
 
-    Private Sub TextBox51_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox51_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox51.MouseDoubleClick
         ListView8.Visible = True
         ListView8.Focus()
     End Sub
 
-    Private Sub TextBox51_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox51_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox51.TextChanged
 
     End Sub
 
-    Private Sub ListView8_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListView8_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView8.LostFocus
         ListView8.Visible = False
     End Sub
 
-    Private Sub TabPage2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TabPage2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage2.Click
 
     End Sub
-    Private Sub btnclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnclose.Click
         Me.Close()
 
     End Sub
 
-    Private Sub btnmaximize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnmaximize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnmaximize.Click
         ' Toggles between maximized and normal. Dragging and edge resizing only work in the normal
         ' state.
         If Me.WindowState = Windows.Forms.FormWindowState.Maximized Then
@@ -317,10 +319,13 @@ Partial Public Class SalesbyVehicle
         End If
     End Sub
 
-    Private Sub btnminimize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnminimize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnminimize.Click
         Me.WindowState = Windows.Forms.FormWindowState.Minimized
     End Sub
-    Dim connection As OleDbConnection
+    Dim connection As New OleDbConnection(My.Settings.InventoryManagerConnectionString1)
+    Dim Command As New OleDbCommand
+    Dim dataadapter As New OleDbDataAdapter
+    Dim dt As New DataTable
     Dim clintname As String
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
@@ -393,21 +398,21 @@ Partial Public Class SalesbyVehicle
         Button1.BackgroundImage = My.Resources.addButton
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Return
     End Sub
 
-    Private Sub Button2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Button2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button2.MouseClick
         Me.Cursor = Cursors.Arrow
         Button2.BackgroundImage = My.Resources.tick__1_
     End Sub
 
-    Private Sub Button2_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.MouseEnter
         Me.Cursor = Cursors.Arrow
         Button2.BackgroundImage = My.Resources.tickactive
     End Sub
 
-    Private Sub Button2_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.MouseLeave
         Me.Cursor = Cursors.Arrow
         Button2.BackgroundImage = My.Resources.tick__1_
     End Sub
@@ -498,53 +503,53 @@ Partial Public Class SalesbyVehicle
         Button10.BackgroundImage = My.Resources.Refresh
     End Sub
 
-    Private Sub btnclose_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnclose_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnclose.MouseClick
         Me.Cursor = Cursors.Arrow
         btnclose.BackgroundImage = My.Resources.closebutton
     End Sub
 
-    Private Sub btnclose_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnclose_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnclose.MouseEnter
         Me.Cursor = Cursors.Arrow
         btnclose.BackgroundImage = My.Resources.closebutton1
     End Sub
 
-    Private Sub btnclose_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnclose_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnclose.MouseLeave
         Me.Cursor = Cursors.Arrow
         btnclose.BackgroundImage = My.Resources.closebutton
     End Sub
 
-    Private Sub btnmaximize_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnmaximize_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnmaximize.MouseClick
         Me.Cursor = Cursors.Arrow
         btnmaximize.BackgroundImage = My.Resources.maximize_button
 
     End Sub
 
-    Private Sub btnmaximize_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnmaximize_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnmaximize.MouseEnter
 
         Me.Cursor = Cursors.Arrow
         btnmaximize.BackgroundImage = My.Resources.maximize_buttonacctive
 
     End Sub
 
-    Private Sub btnmaximize_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnmaximize_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnmaximize.MouseLeave
         Me.Cursor = Cursors.Arrow
         btnmaximize.BackgroundImage = My.Resources.maximize_button
 
     End Sub
 
-    Private Sub btnminimize_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnminimize_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnminimize.MouseClick
         Me.Cursor = Cursors.Arrow
         btnminimize.BackgroundImage = My.Resources._2024895475923021781
 
     End Sub
 
-    Private Sub btnminimize_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnminimize_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnminimize.MouseEnter
         Me.Cursor = Cursors.Arrow
         btnminimize.BackgroundImage = My.Resources._2024895475923021781active
 
     End Sub
 
-    Private Sub btnminimize_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnminimize_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnminimize.MouseLeave
         Me.Cursor = Cursors.Arrow
         btnminimize.BackgroundImage = My.Resources._2024895475923021781
 
@@ -566,14 +571,14 @@ Partial Public Class SalesbyVehicle
 
     End Sub
 
-    Private Sub SalesbyVehicle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SalesbyVehicle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Disposing a tab page removes it from TabControl1, so the page that was second moves to
         ' index 0 and the same call removes it too. After load the first two pages are gone, and
         ' every SelectTab index below counts from the pages that remain.
         Me.TabControl1.TabPages.Item(0).Dispose()
         Me.TabControl1.TabPages.Item(0).Dispose()
     End Sub
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
 
         ' No resizing happens while maximized. resizeDir here is whatever the last MouseMove left.
         If e.Button = MouseButtons.Left And Me.WindowState <> FormWindowState.Maximized Then
@@ -582,7 +587,7 @@ Partial Public Class SalesbyVehicle
 
     End Sub
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         ' Dragging with the left button held moves the window. The edge test still runs afterwards
         ' and updates the cursor.
         If e.Button = MouseButtons.Left Then
@@ -623,7 +628,7 @@ Partial Public Class SalesbyVehicle
 
     End Sub
 
-    Private Sub TabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs)
+    Private Sub TabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles TabControl1.DrawItem
         Dim g As Graphics = e.Graphics
         Dim oBrush As Brush
 
@@ -686,28 +691,28 @@ Partial Public Class SalesbyVehicle
 
     End Enum
 
-    Private Sub TabControl1_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.MouseEnter
         Me.Cursor = Cursors.Arrow
     End Sub
-    Private Sub SalesbyVehicle_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SalesbyVehicle_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.MouseEnter
         Me.Cursor = Cursors.Arrow
     End Sub
 
-    Private Sub TabControl1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TabControl1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabControl1.MouseMove
         If e.Button = MouseButtons.Left Then
             MoveForm()
         End If
     End Sub
 
-    Private Sub TabPage1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TabPage1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabPage1.MouseMove
         Cursor = Cursors.Arrow
     End Sub
 
-    Private Sub TabPage3_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TabPage3_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabPage3.MouseMove
         Cursor = Cursors.Arrow
     End Sub
 
-    Private Sub TabPage2_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TabPage2_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabPage2.MouseMove
         Cursor = Cursors.Arrow
     End Sub
 
@@ -739,7 +744,7 @@ Partial Public Class SalesbyVehicle
     ''' This handler and RadioButton1's keep exactly one of ComboBox1 and TextBox17 visible. Button1
     ''' reads the name from the same pair.
     ''' </summary>
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         If RadioButton2.Checked = True Then
             ComboBox1.Visible = True
             TextBox17.Visible = False
@@ -749,7 +754,7 @@ Partial Public Class SalesbyVehicle
         End If
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         If RadioButton1.Checked = True Then
             ComboBox1.Visible = False
             TextBox17.Visible = True
@@ -759,7 +764,7 @@ Partial Public Class SalesbyVehicle
         End If
     End Sub
 
-    Private Sub ListView1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ListView1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListView1.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ' A row must be selected; pressing Enter with nothing selected makes SelectedItems(0)
             ' throw. Sub-item 0 goes to TextBox3 and sub-item 1 to TextBox4, so the list columns
@@ -771,7 +776,7 @@ Partial Public Class SalesbyVehicle
 
     End Sub
 
-    Private Sub ListView1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ListView1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView1.MouseDoubleClick
         ' Same selection and column rule as the Enter handler.
         TextBox3.Text = ListView1.SelectedItems(0).SubItems.Item(0).Text
         TextBox4.Text = ListView1.SelectedItems(0).SubItems.Item(1).Text
@@ -779,7 +784,7 @@ Partial Public Class SalesbyVehicle
 
     End Sub
 
-    Private Sub TabPage1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TabPage1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage1.Enter
         connection.Open()
         ' Opens the shared connection for this read; it is closed again at the end of the handler.
         Dim tempadapter As New OleDb.OleDbDataAdapter
@@ -808,12 +813,12 @@ Partial Public Class SalesbyVehicle
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         AddressEntry.ShowDialog()
     End Sub
 
-    Private Sub TextBox17_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox17_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox17.KeyPress
         ' No address dialog is offered until a new customer name has been typed.
         If TextBox17.Text = "" Then
             Return
@@ -823,7 +828,7 @@ Partial Public Class SalesbyVehicle
         End If
     End Sub
 
-    Private Sub TextBox17_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox17_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox17.LostFocus
         ' Leaving the box with text in it opens the address dialog every time; an empty box skips
         ' it.
         If TextBox17.Text = "" Then

@@ -25,7 +25,7 @@ Partial Public Class SalesbyVehicle
     Friend WithEvents TextBox55 As System.Windows.Forms.TextBox
     Friend WithEvents Label59 As System.Windows.Forms.Label
 
-    Private Sub TabControl1_Enter(sender As Object, e As System.EventArgs)
+    Private Sub TabControl1_Enter(sender As Object, e As System.EventArgs) Handles TabControl1.Enter
         Me.RadioButton2.Checked = True
     End Sub
 
@@ -44,17 +44,17 @@ Partial Public Class SalesbyVehicle
         Me.ListView5.Focus()
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub TextBox1_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox1.TextChanged
     End Sub
 
     ''' <summary>
     ''' The pick list stays visible only while it holds focus.
     ''' </summary>
-    Private Sub ListView5_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub ListView5_LostFocus(sender As Object, e As System.EventArgs) Handles ListView5.LostFocus
         Me.ListView5.Visible = False
     End Sub
 
-    Private Sub TextBox3_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox3_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
         If Asc(e.KeyChar) = 13 Then
             If Me.TextBox3.Text = "" Then
                 connection.Open()
@@ -100,7 +100,7 @@ Partial Public Class SalesbyVehicle
         connection.Close()
     End Sub
 
-    Private Sub TextBox3_MouseDoubleClick(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox3_MouseDoubleClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles TextBox3.MouseDoubleClick
         connection.Open()
         If Me.TextBox3.Text = "" Then
             Command.Connection = connection
@@ -138,14 +138,14 @@ Partial Public Class SalesbyVehicle
         connection.Close()
     End Sub
 
-    Private Sub TextBox3_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub TextBox3_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox3.TextChanged
     End Sub
 
-    Private Sub ListView1_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub ListView1_LostFocus(sender As Object, e As System.EventArgs) Handles ListView1.LostFocus
         Me.ListView1.Visible = False
     End Sub
 
-    Private Sub TextBox4_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox4_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
         If Asc(e.KeyChar) = 13 Then
             If Me.TextBox4.Text = "" Then
                 ' Fill opens a closed connection itself and closes it again when done, so this
@@ -188,7 +188,7 @@ Partial Public Class SalesbyVehicle
         End If
     End Sub
 
-    Private Sub TextBox4_MouseDoubleClick(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox4_MouseDoubleClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles TextBox4.MouseDoubleClick
         ' Double-clicking runs the same lookup as pressing Enter, so either one opens the list.
         If Me.TextBox4.Text = "" Then
             Command.Connection = connection
@@ -224,7 +224,7 @@ Partial Public Class SalesbyVehicle
         End If
     End Sub
 
-    Private Sub TextBox4_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub TextBox4_TextChanged(sender As Object, e As System.EventArgs) Handles TextBox4.TextChanged
     End Sub
 End Class
 End Namespace

@@ -363,6 +363,9 @@ Partial Public Class frmInvoiceRetail
     ''' A non-numeric quantity becomes 0, and that change raises this event again.
     ''' </summary>
     Private Sub dgvInvoice_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInvoice.CellValueChanged
+        ' Calculations writes the line totals (column 7) back into the grid, and Mono raises this
+        ' event for every write, so those writes must not start the calculations again.
+        If e.ColumnIndex = 7 Then Exit Sub
         Try
             If IsNumeric(dgvInvoice.Item(5, dgvInvoice.CurrentRow.Index).Value) = False Then
                 dgvInvoice.Item(5, dgvInvoice.CurrentRow.Index).Value = "0"

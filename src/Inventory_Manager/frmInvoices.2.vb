@@ -87,6 +87,8 @@ Partial Public Class frmInvoices
 
                 Me.dpkInv.Value = Today.Date
                 Me.txtNotesOnInv.Text = Me.DsGetMyInfo.tblPreferences.Rows(0).Item("InvNotes")
+                ' The entry line is a row of its own (the grid adds none), so its marker is kept.
+                Me.dgvInvoice.RowCount = 1
                 ' "Click Me" in column 1 marks a line with no product yet. CellEnter skips the
                 ' stock lookup for it.
                 Me.dgvInvoice.Rows(0).Cells(1).Value = "Click Me"
@@ -261,6 +263,12 @@ Partial Public Class frmInvoices
                     Me.dgvInvoice(4, vrRowNo).Value = vrCatMarkPO
                     Me.dgvInvoice(6, vrRowNo).Value = vrUPriceInv
                     Me.dgvInvoice(8, vrRowNo).Value = 0
+                    ' A product put on the entry line gets a new entry line below it.
+                    If vrRowNo = Me.dgvInvoice.RowCount - 1 Then
+                        Me.dgvInvoice.RowCount = Me.dgvInvoice.RowCount + 1
+                        Me.dgvInvoice(1, Me.dgvInvoice.RowCount - 1).Value = "Click Me"
+                        Me.dgvInvoice(8, Me.dgvInvoice.RowCount - 1).Value = 0
+                    End If
 
                     Me.dgvStockView(0, 0).Value = vrProductIDPublicInv
                     Me.dgvStockView(1, 0).Value = vrStoreInv
@@ -396,9 +404,6 @@ Partial Public Class frmInvoices
     Private Sub dgvInvoice_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvInvoice.UserAddedRow
 
         'On new row addition Actions:
-        ' Mono's grid also raises this when the current cell first lands on the empty entry row,
-        ' before any row is added; there is nothing to number then.
-        If Me.dgvInvoice.RowCount < 2 Then Exit Sub
 
         Me.dgvInvoice.Rows(Me.dgvInvoice.RowCount - 2).Cells(0).Value = Me.dgvInvoice.RowCount - 1
 
@@ -416,9 +421,6 @@ Partial Public Class frmInvoices
     End Sub
 
     Private Sub dgvInvoice_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvInvoice.UserDeletedRow
-        ' Mono's grid also raises this when it drops the untouched entry row; only a row the user
-        ' deleted (UserDeletingRow) has stock to give back.
-        If Len(vrCurrentPIDDel) = 0 Then Exit Sub
         taUpdPriceSelling.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         ' vrCurrentPIDDel and vrQntyBeingDeleted must already hold the deleted line's product and
         ' quantity. There is no Try here, so a product with no article row throws at Rows(0).
@@ -434,7 +436,6 @@ Partial Public Class frmInvoices
             ' saved.
             Me.taUpdPriceSelling.Update(DsUpdPriceSelling.tblArticles)
         End With
-        vrCurrentPIDDel = ""
 
         ' Rows are renumbered before the totals are recalculated and the article collection is
         ' refreshed.

@@ -254,6 +254,9 @@ Partial Public Class frmInvoices
     End Sub
 
     Private Sub dgvInvoice_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInvoice.CellValueChanged
+        ' Calculations writes the line totals (column 7) back into the grid, and Mono raises this
+        ' event for every write, so those writes must not start the calculations again.
+        If e.ColumnIndex = 7 Then Exit Sub
         Dim vrCurrentBalance As String
         Try
             If Not IsNumeric(dgvInvoice.Item(5, dgvInvoice.CurrentRow.Index).Value) Then

@@ -233,6 +233,7 @@ Partial Class frmInvoices
         '
         'dgvInvoice
         '
+        Me.dgvInvoice.AllowUserToAddRows = False
         Me.dgvInvoice.AllowUserToResizeRows = False
         Me.dgvInvoice.BackgroundColor = System.Drawing.SystemColors.Info
         Me.dgvInvoice.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -78,6 +78,7 @@ Partial Class frmMachinePartDetail
         Me.dgvPartName.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvPartName.ColumnHeadersVisible = False
         Me.dgvPartName.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn3})
+        Me.dgvPartName.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
         Me.dgvPartName.GridColor = System.Drawing.Color.Maroon
         Me.dgvPartName.Location = New System.Drawing.Point(706, 113)
         Me.dgvPartName.Name = "dgvPartName"
@@ -112,6 +113,7 @@ Partial Class frmMachinePartDetail
         Me.dgvPartNo.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvPartNo.ColumnHeadersVisible = False
         Me.dgvPartNo.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2})
+        Me.dgvPartNo.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
         Me.dgvPartNo.GridColor = System.Drawing.Color.Maroon
         Me.dgvPartNo.Location = New System.Drawing.Point(502, 113)
         Me.dgvPartNo.Name = "dgvPartNo"

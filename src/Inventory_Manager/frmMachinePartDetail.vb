@@ -49,11 +49,13 @@ Public Class frmMachinePartDetail
     End Sub
 
     Private Sub dgvPartNo_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvPartNo.CellEnter
-        dgvPartNo.BeginEdit(True)
+        ' The grid starts editing as a cell is entered (EditMode EditOnEnter); BeginEdit here as well
+        ' adds blank rows and keeps the keyboard in this grid under Mono.
     End Sub
 
     Private Sub dgvPartName_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvPartName.CellEnter
-        dgvPartName.BeginEdit(True)
+        ' The grid starts editing as a cell is entered (EditMode EditOnEnter); BeginEdit here as well
+        ' adds blank rows and keeps the keyboard in this grid under Mono.
     End Sub
 
     Private Sub frmMachinePartDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -71,7 +71,7 @@ Public Class frmPartsTree
         End Try
     End Sub
 
-    Private Sub dgvSubFolder_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgvSubFolder.SelectionChanged
+    Private Sub dgvSubFolder_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgvSubFolder.SelectionChanged, dgvSubFolder.Click
         Try
             v = 0
 
