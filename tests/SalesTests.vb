@@ -55,12 +55,6 @@ Public Class SalesTests
         GetType(Control).GetMethod(vrEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
-    ' The program's windows get Activated back when a dialog closes; without a window manager the
-    ' test says so itself.
-    Private Shared Sub Activated(ByVal f As Form)
-        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
-    End Sub
-
     ' New > Invoice for C-1: two of A-1 at 4 and three of A-2 at 15, saved.
     Private Shared Sub MakeInvoice()
         flgExistingInv = 0
@@ -68,14 +62,12 @@ Public Class SalesTests
         f.Show()
         WhenShown(Of frmViewCustomers)(Sub(c) Pick(c.lvVendors, "C-1"))
         Raise(f.cmdCustomer, "OnClick")
-        Activated(f)
         Dim vrLines As String()() = {New String() {"A-1", "2"}, New String() {"A-2", "3"}}
         For i As Integer = 0 To 1
             Dim vrPID As String = vrLines(i)(0)
             f.dgvInvoice.CurrentCell = f.dgvInvoice(1, i)
             WhenShown(Of frmViewArticles)(Sub(c) Pick(c.lvVendors, vrPID))
             Raise(f.dgvInvoice, "OnClick")
-            Activated(f)
             f.dgvInvoice(5, i).Value = vrLines(i)(1)
         Next
         Assert.Equal("53.00", f.lblGrandTotal.Text)
@@ -124,7 +116,6 @@ Public Class SalesTests
         f.txtReceived.Text = vrReceived
         WhenShown(Of frmInvoiceRetailView)(Sub(v) v.Close())
         Raise(f.cmdPrint, "OnClick")
-        Activated(f)
     End Sub
 
     <Fact>
@@ -141,14 +132,10 @@ Public Class SalesTests
         Assert.Equal("2", f.txtInvNo.Text)
 
         ' A credit bill for the buyer picked: owed in full, taken off the buyer's limit.
-        Console.WriteLine("after bill fe=" & f.Enabled)
         f.rbCredit.Checked = True
         Raise(f.rbCredit, "OnClick")
         WhenShown(Of frmViewCustomers)(Sub(c) Pick(c.lvVendors, "C-1"))
         Raise(f.cmdCustomer, "OnClick")
-        Activated(f)
-        Application.DoEvents()
-        Console.WriteLine("pub=" & vrCustomerIDPublic & " lbl=" & f.lblCustomerID.Text & " mode=" & f.lblSalesMode.Text & " fe=" & f.Enabled & " be=" & f.cmdPrint.Enabled)
         Assert.True(f.cmdPrint.Enabled)
         Bill(f, "A-2", "1", "0")
         Assert.Equal("15", Scalar(vrDir, "dbInvoices.sdf", "SELECT Balance FROM tblInvSummary WHERE InvNo='RT-2' AND CustomerID='C-1'"))
@@ -172,7 +159,7 @@ Public Class SalesTests
         v.Dispose()
         vrInvNoRetail = "RT-99"
         v = New frmInvoiceRetailView()
-        v.Show()
+        v.ShowDialog()
         Assert.Equal("Record for given Invoice No. not found!", TestSupport.LastMessage())
     End Sub
 
@@ -185,7 +172,7 @@ Public Class SalesTests
             vrCallForSalesReport = 0
             Dim c As New frmInvoiceCriteria()
             c.Show()
-            CType(c.GetType().GetProperty(vrRadio, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(c), RadioButton).Checked = True
+            If vrRadio = "rbSelectedCustomers" Then c.rbSelectedCustomers.Checked = True Else c.rbAllBWDates.Checked = True
             c.cmbCustomerID.SelectedItem = "C-1"
             WhenShown(Of frmViewInvoices)(Sub(v)
                                               vrShown.Add(v.lblHeader.Text & ": " & v.dgvInvoices.RowCount & " " & v.dgvInvoices(0, 0).Value & " " & v.dgvInvoices(6, 0).Value)

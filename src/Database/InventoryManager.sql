@@ -429,8 +429,8 @@ CREATE TABLE rptbalancesheet (
     edate       TEXT COLLATE NOCASE,
     SLNO        TEXT COLLATE NOCASE,
     TYPE        TEXT COLLATE NOCASE,
-    LIABILITIES REAL,
-    ASSETS      REAL
+    ASSETS      REAL,
+    LIABILITIES REAL
 );
 -- Nothing in the code fills the client, daybook and ledger reports' sources: they are queries over the tables.
 CREATE VIEW ClintReport AS SELECT * FROM Clint;

@@ -94,7 +94,6 @@ Partial Class Addtype
         '
         'Button1
         '
-        Me.Button1.BackColor = System.Drawing.Color.Transparent
         Me.Button1.BackgroundImage = My.Resources.Resources.tick__1_
         Me.Button1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Button1.FlatAppearance.BorderSize = 0

@@ -315,7 +315,7 @@ Public Class Balancesheet
                 ' debit 500 put 300 under assets.
                 If Val(dataset2.Rows(0)("scredit")) - Val(dataset2.Rows(0)("sdebit")) > 0 Then
                     ' Values are inserted in column order: start date, end date, blank SLNO, TYPE,
-                    ' liabilities, then assets. The dates are stored as short date strings in the
+                    ' assets, then liabilities. The dates are stored as short date strings in the
                     ' current culture format.
                     SetQuery(Command, "insert into rptbalancesheet values(?,?,'','Opening Balance',0,?)", Date.Now.ToShortDateString, Date.Now.ToShortDateString, Val(dataset2.Rows(0)("scredit")) - Val(dataset2.Rows(0)("sdebit")))
                     Command.ExecuteNonQuery()

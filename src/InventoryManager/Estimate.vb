@@ -121,10 +121,8 @@ Public Class Estimate
     Dim Command As New OleDbCommand
     Dim dataadapter As New OleDbDataAdapter
     Dim dt, dt2 As New DataTable
-    Dim dealer, qty As Integer
-    Dim tax1, cess1, total1 As Double
-    Dim Estimateno As Integer
-    Dim command5 As New OleDbCommand
+    Dim dealer As Integer
+    Dim tax1, cess1 As Double
 
     ''' <summary>
     ''' EstimateTMP is the shared staging table for unsaved lines. It is emptied on close so the next

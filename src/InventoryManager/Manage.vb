@@ -147,6 +147,8 @@ Public Class Manage
         ' Positions 2, 3 and 4 are used as quantity, amount and total, so the Inventory column
         ' order must keep that layout. For example, 5 × 20 gives 100.
         For dv = 0 To Me.DataGridView1.RowCount - 1
+            ' The new-row placeholder is left alone: Mono turns a value written there into a blank row.
+            If Me.DataGridView1.Rows(dv).IsNewRow Then Exit For
             Me.DataGridView1.Item(4, dv).Value = Me.DataGridView1.Item(2, dv).Value * Me.DataGridView1.Item(3, dv).Value
         Next
         ' An empty first cell means there is no stored data to snapshot, so o1 = 1 turns off the
@@ -172,6 +174,11 @@ Public Class Manage
         ' This commits the cell being edited so the values read below, and the recomputed total,
         ' are current.
         Me.DataGridView1.EndEdit()
+        ' Under Mono a click on the new row leaves a blank added row above the one typed in; it is
+        ' dropped before anything is written.
+        For Each blank As DataRow In set1.Tables("Inventory").Select("ItemName is null and Slno is null", "", DataViewRowState.Added)
+            blank.Delete()
+        Next
         ' The last grid row is the new-row placeholder while adding is allowed, so RowCount - 2 is
         ' the last real row. The loop walks back from it, one row per counted addition.
         Dim datarowcount As Integer = DataGridView1.RowCount - 1 - 1
@@ -302,6 +309,9 @@ Public Class Manage
         ' Any error from Update, such as a required column left empty, jumps to l and shows the
         ' fill-all-fields message instead of the success message.
         On Error GoTo l
+        For Each blank As DataRow In set2.Tables("Clint").Select("Name is null and Address is null", "", DataViewRowState.Added)
+            blank.Delete()
+        Next
         dataadapter2.Update(set2, "Clint")
         GoTo yu
 l:
@@ -626,6 +636,7 @@ v:
         ' Recomputes every row on any cell change, so column 4 always equals column 2 × column 3.
         ' Resume Next skips rows whose values cannot be multiplied.
         For dv1 = 0 To Me.DataGridView1.RowCount - 1
+            If Me.DataGridView1.Rows(dv1).IsNewRow Then Exit For
             Me.DataGridView1.Item(4, dv1).Value = Me.DataGridView1.Item(2, dv1).Value * Me.DataGridView1.Item(3, dv1).Value
         Next
     End Sub

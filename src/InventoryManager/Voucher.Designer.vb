@@ -70,7 +70,6 @@ Partial Class Voucher
         Me.GroupBox1.Controls.Add(Me.TextBox3)
         Me.GroupBox1.Controls.Add(Me.Label8)
         Me.GroupBox1.Controls.Add(Me.TextBox4)
-        Me.GroupBox1.Controls.Add(Me.Button1)
         Me.GroupBox1.Location = New System.Drawing.Point(2, 21)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(375, 280)
@@ -222,7 +221,6 @@ Partial Class Voucher
         '
         'Button1
         '
-        Me.Button1.BackColor = System.Drawing.Color.Transparent
         Me.Button1.BackgroundImage = My.Resources.Resources.tick__1_
         Me.Button1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Button1.FlatAppearance.BorderSize = 0
@@ -231,12 +229,12 @@ Partial Class Voucher
         Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button1.ForeColor = System.Drawing.Color.Transparent
-        Me.Button1.Location = New System.Drawing.Point(310, 236)
+        Me.Button1.Location = New System.Drawing.Point(312, 257)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(32, 30)
         Me.Button1.TabIndex = 8
         Me.ToolTip1.SetToolTip(Me.Button1, "Save")
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.Button1.UseVisualStyleBackColor = True
         '
         'TypeBindingSource
         '
@@ -289,6 +287,7 @@ Partial Class Voucher
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(381, 305)
         Me.ControlBox = False
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.btnclose)
         Me.Controls.Add(Me.GroupBox1)

@@ -6,6 +6,7 @@ Public Class frmAbout
     End Sub
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -115,6 +115,7 @@ Public Class frmAddCustomers
                         ' In add mode the form stays open for further buyers.
                         cmdCancel.Text = "Close"
                         If vrCustomerEditCall = 1 Then
+                            Me.Close()
                             Me.Dispose()
                         End If
                     End If
@@ -125,6 +126,7 @@ Public Class frmAddCustomers
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -169,6 +169,7 @@ Public Class frmAddProduct
 
     Private Sub cmdCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         ' Closes the form without saving. Unsaved field values are discarded.
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -75,6 +75,7 @@ Public Class frmAddVendor
                 ' In add mode the form stays open for further vendors.
                 cmdCancel.Text = "Close"
                 If vrVendorEditCall = 1 Then
+                    Me.Close()
                     Me.Dispose()
                 End If
             End If
@@ -84,6 +85,7 @@ Public Class frmAddVendor
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -102,6 +102,7 @@ Public Class frmInvoiceCriteria
 
         ' Every choice is copied into the shared variables above before the form is disposed, so
         ' the invoice list reads them after this form is gone.
+        Close()
         Dispose()
         frmViewInvoices.ShowDialog()
 

@@ -542,6 +542,8 @@ Partial Public Class frmInvoiceRetail
         lblCustomer.Visible = False
         vrCallComesFromInvoice = 1
         frmViewCustomers.ShowDialog()
+        ' Without a window manager Mono raises no Activated when the dialog closes.
+        frmInvoiceRetail_Activated(Me, EventArgs.Empty)
         lblCreditLimit.Visible = True
     End Sub
 
@@ -590,6 +592,7 @@ Partial Public Class frmInvoiceRetail
         vrInvNoRetail = "RT-" & txtInvNo.Text
         SaveInvoice()
         frmInvoiceRetailView.ShowDialog()
+        frmInvoiceRetail_Activated(Me, EventArgs.Empty)
 
     End Sub
 End Class

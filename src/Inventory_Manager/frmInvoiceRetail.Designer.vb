@@ -183,9 +183,9 @@ Partial Class frmInvoiceRetail
         Me.GroupBox2.Controls.Add(Me.rbCredit)
         Me.GroupBox2.Controls.Add(Me.rbCash)
         Me.GroupBox2.ForeColor = System.Drawing.Color.Maroon
-        Me.GroupBox2.Location = New System.Drawing.Point(640, 4)
+        Me.GroupBox2.Location = New System.Drawing.Point(640, 2)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(290, 45)
+        Me.GroupBox2.Size = New System.Drawing.Size(290, 40)
         Me.GroupBox2.TabIndex = 1
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Sales Mode"
@@ -196,7 +196,7 @@ Partial Class frmInvoiceRetail
         Me.rbCash.Checked = True
         Me.rbCash.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.rbCash.ForeColor = System.Drawing.Color.Black
-        Me.rbCash.Location = New System.Drawing.Point(20, 18)
+        Me.rbCash.Location = New System.Drawing.Point(20, 15)
         Me.rbCash.Name = "rbCash"
         Me.rbCash.TabIndex = 0
         Me.rbCash.TabStop = True
@@ -208,7 +208,7 @@ Partial Class frmInvoiceRetail
         Me.rbCredit.AutoSize = True
         Me.rbCredit.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.rbCredit.ForeColor = System.Drawing.Color.Black
-        Me.rbCredit.Location = New System.Drawing.Point(150, 18)
+        Me.rbCredit.Location = New System.Drawing.Point(150, 15)
         Me.rbCredit.Name = "rbCredit"
         Me.rbCredit.TabIndex = 1
         Me.rbCredit.Text = "Credit"
@@ -800,24 +800,24 @@ Partial Class frmInvoiceRetail
         Me.LineShape1.Name = "LineShape1"
         Me.LineShape1.X1 = 12
         Me.LineShape1.X2 = 930
-        Me.LineShape1.Y1 = 46
-        Me.LineShape1.Y2 = 46
+        Me.LineShape1.Y1 = 1
+        Me.LineShape1.Y2 = 1
         '
         'LineShape2
         '
         Me.LineShape2.Name = "LineShape2"
         Me.LineShape2.X1 = 12
         Me.LineShape2.X2 = 930
-        Me.LineShape2.Y1 = 578
-        Me.LineShape2.Y2 = 578
+        Me.LineShape2.Y1 = 4
+        Me.LineShape2.Y2 = 4
         '
         'ShapeContainer1
         '
-        Me.ShapeContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.ShapeContainer1.Location = New System.Drawing.Point(0, 44)
         Me.ShapeContainer1.Margin = New System.Windows.Forms.Padding(0)
         Me.ShapeContainer1.Name = "ShapeContainer1"
         Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me.LineShape2, Me.LineShape1})
-        Me.ShapeContainer1.Size = New System.Drawing.Size(943, 613)
+        Me.ShapeContainer1.Size = New System.Drawing.Size(943, 6)
         Me.ShapeContainer1.TabIndex = 22
         Me.ShapeContainer1.TabStop = False
         '

@@ -47,7 +47,7 @@ Public Class frmInvoiceRetailView
                 Me.ReportViewer1.RefreshReport()
             Else
                 MsgBox("Record for given Invoice No. not found!", MsgBoxStyle.Critical)
-                Me.Dispose()
+                Me.Close()
             End If
         Catch ex As Exception
             MsgBox("Record for given Invoice No. not found!", MsgBoxStyle.Critical)

@@ -205,8 +205,6 @@ Partial Public Class frmInvoices
                 i = 0
             End If
 
-            ' The stock panel works on its row 0, which the grid does not make by itself.
-            Me.dgvStockView.RowCount = 1
             RowNoFixer()
             CalculationsLoad()
 
@@ -232,6 +230,8 @@ Partial Public Class frmInvoices
     ''' </summary>
     Private Sub frmInvoices_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         If flgLoadDone = 1 Then
+            ' Mono leaves the caller disabled when a dialog ends with Dispose instead of Close.
+            Me.Enabled = True
             Try
                 'Buyer returned by frmViewCustomers
                 If Len(vrCustomerIDPublic) > 0 And Me.lblCustomerID.Text <> vrCustomerIDPublic Then
@@ -270,6 +270,8 @@ Partial Public Class frmInvoices
                         Me.dgvInvoice(8, Me.dgvInvoice.RowCount - 1).Value = 0
                     End If
 
+                    ' The stock panel works on its row 0, which the grid does not make by itself.
+                    Me.dgvStockView.RowCount = 1
                     Me.dgvStockView(0, 0).Value = vrProductIDPublicInv
                     Me.dgvStockView(1, 0).Value = vrStoreInv
                     Me.dgvStockView(2, 0).Value = vrStockinHandsInv
@@ -385,6 +387,8 @@ Partial Public Class frmInvoices
                     vrStoreInv = ""
 
                     frmViewArticles.ShowDialog()
+                    ' Without a window manager Mono raises no Activated when the dialog closes.
+                    frmInvoices_Activated(Me, EventArgs.Empty)
                 End If
             Else
                 MsgBox("Please select the customer ID to make invoice for", MsgBoxStyle.Critical)
@@ -470,6 +474,8 @@ Partial Public Class frmInvoices
         ' The invoice is saved before Dispose closes the form, so the form's data is still there
         ' while saving.
         SaveInvoice()
+        ' Closed first: under Mono a dialog that is only disposed leaves its caller disabled.
+        Me.Close()
         Me.Dispose()
     End Sub
 #End Region

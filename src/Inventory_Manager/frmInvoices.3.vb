@@ -438,6 +438,8 @@ Partial Public Class frmInvoices
                         vrStockinHandsInv = ""
                         vrStoreInv = ""
                         frmViewArticles.ShowDialog()
+                        ' Without a window manager Mono raises no Activated when the dialog closes.
+                        frmInvoices_Activated(Me, EventArgs.Empty)
                     End If
                 Else
                     MsgBox("Please select the customer ID to make invoice for", MsgBoxStyle.Critical, Nothing)

@@ -148,6 +148,8 @@ Partial Public Class frmInvoices
         ' Set before ShowDialog because the dialog reads it while this form waits.
         vrCallComesFromInvoice = 1
         frmViewCustomers.ShowDialog()
+        ' Without a window manager Mono raises no Activated when the dialog closes.
+        frmInvoices_Activated(Me, EventArgs.Empty)
     End Sub
 
     ''' <summary>
@@ -213,6 +215,7 @@ Partial Public Class frmInvoices
         vrInvNoReport = txtInvNo.Text
         SaveInvoice()
         frmRepinvoice.ShowDialog()
+        Close()
         Dispose()
     End Sub
 

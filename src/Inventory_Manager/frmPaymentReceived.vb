@@ -122,6 +122,7 @@ Public Class frmPaymentReceived
         End If
 
         MsgBox("Payment of " & vrCrn & " " & Format(vrRecNow, "######0.00") & " received against Invoice No. " & vrInvNoForPaymentRec, MsgBoxStyle.Information)
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

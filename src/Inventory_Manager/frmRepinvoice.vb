@@ -26,7 +26,8 @@ Public Class frmRepinvoice
         ' The comparison ignores case.
         If UCase(vrProcIDToCompareInv) <> UCase(processId) Then
             MsgBox("This action is allowed on main computer only", MsgBoxStyle.Critical)
-            Me.Dispose()
+            ' Closed, not disposed, while loading: under Mono disposing here throws in the caller.
+            Me.Close()
             Exit Sub
         End If
         Try
@@ -112,7 +113,7 @@ Public Class frmRepinvoice
                 Me.ReportViewer1.RefreshReport()
             Else
                 MsgBox("Record for given Invoice No. not found!", MsgBoxStyle.Critical)
-                Me.Dispose()
+                Me.Close()
             End If
         Catch ex As Exception
             ' Any failure, including empty preferences or a bad parameter, shows this same

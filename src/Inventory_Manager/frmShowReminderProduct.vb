@@ -2,6 +2,7 @@ Namespace Inventory_Manager
 Public Class frmShowReminderProduct
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

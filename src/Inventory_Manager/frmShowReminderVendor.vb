@@ -11,6 +11,7 @@ Public Class frmShowReminderVendor
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -23,6 +23,7 @@ Public Class frmViewArticles
 
 
     Private Sub CloseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CloseToolStripMenuItem.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -96,6 +97,7 @@ Public Class frmViewArticles
                 ' Disposing closes the picker, but the rest of this routine still runs. The caller
                 ' flags are cleared and the code is added to ComboPOArticles, so picking it again
                 ' hits the "already entered" branch.
+                Me.Close()
                 Me.Dispose()
                 vrCallComesFromPO = 0
                 vrCallComesFromInvoice = 0
@@ -149,6 +151,7 @@ Public Class frmViewArticles
                 vrStoreInv = DsPickProductInfo.tblArticles.Rows.Item(0).Item("StorageLocation")
                 ' Same handoff as the PO path: close the picker, clear both caller flags, and
                 ' record the code in ComboInvoiceArticles to stop duplicates.
+                Me.Close()
                 Me.Dispose()
                 vrCallComesFromPO = 0
                 vrCallComesFromInvoice = 0

@@ -23,6 +23,7 @@ Public Class frmViewCustomers
     'The Purpose of this function is to simply close the form when someone clicks on 'Close' in the toolstrip
     Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
 
+        Me.Close()
         Me.Dispose()
 
     End Sub
@@ -85,6 +86,7 @@ Public Class frmViewCustomers
 
                     ' The invoice variables are already set, so closing here hands them back to
                     ' the caller. The assignment after Dispose still runs.
+                    Me.Close()
                     Me.Dispose()
                     vrCallComesFromPO = 0
 

@@ -19,6 +19,7 @@ Public Class frmViewVendors
 
     Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         ' Disposing closes this form.
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -48,6 +49,7 @@ Public Class frmViewVendors
                     ' The ID, reminder, payment and delivery values are all set before the form
                     ' closes. The flag is cleared so that a later LoadVendorList shows the normal
                     ' label.
+                    Me.Close()
                     Me.Dispose()
                     vrCallComesFromPO = 0
                 Else

@@ -25,7 +25,9 @@ Namespace My
             MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
             Me.IsSingleInstance = False
             Me.EnableVisualStyles = True
-            Me.SaveMySettingsOnExit = True
+            ' Mono writes the user-scoped connection string back empty on exit, and nothing in this
+            ' program changes a setting, so none is saved.
+            Me.SaveMySettingsOnExit = False
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
 
