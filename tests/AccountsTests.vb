@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports Mono.Data.Sqlite
 Imports InventoryManager
 
@@ -20,6 +21,14 @@ Public Class AccountsTests
         End Using
     End Sub
 
+    ' The program's own main window, My.Forms.InventoryManager1: the print forms take it as their MdiParent.
+    Private Function MainWindow() As InventoryManager1
+        Dim vrForms As Object = GetType(InventoryManager1).Assembly.GetType("My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Dim frmMain As InventoryManager1 = vrForms.InventoryManager1
+        frmMain.Show()
+        Return frmMain
+    End Function
+
     Private Sub Ledger(ByVal vrDate As Date, ByVal vrType As String, ByVal vrAccount As String, ByVal vrDebit As Double, ByVal vrCredit As Double)
         Sql("insert into Ledjure values(?,'1',?,1,0,?,?,?,0,?)", vrDate.ToString("yyyy-MM-dd"), vrType, vrType, vrDebit, vrCredit, vrAccount)
     End Sub
@@ -34,8 +43,7 @@ Public Class AccountsTests
         Ledger(vrStart.AddMonths(3), "Purchase Return", "", 0, 100)
         Ledger(vrStart.AddDays(-1), "Sales", "", 0, 5000)
         Ledger(vrStart.AddMonths(4), "Rent", "P&L", 300, 0)
-        Dim frmMain As New InventoryManager1
-        frmMain.Show()
+        Dim frmMain As InventoryManager1 = MainWindow()
         frmMain.TradingToolStripMenuItem.PerformClick()
         Dim frm As Trading = frmMain.MdiChildren.OfType(Of Trading).Single()
         Assert.Equal("GROSS PROFFIT :", frm.Label7.Text)
@@ -62,8 +70,7 @@ Public Class AccountsTests
         Ledger(vrStart.AddMonths(1), "Sales", "", 0, 2000)
         Ledger(vrStart.AddMonths(2), "Rent", "P&L", 200, 0)
         Ledger(vrStart.AddMonths(3), "Commission", "P&L", 0, 50)
-        Dim frmMain As New InventoryManager1
-        frmMain.Show()
+        Dim frmMain As InventoryManager1 = MainWindow()
         frmMain.ProfitAndLossToolStripMenuItem.PerformClick()
         Dim frm As pandl = frmMain.MdiChildren.OfType(Of pandl).Single()
         Assert.Equal("Rs 500", frm.Label8.Text)
@@ -71,7 +78,7 @@ Public Class AccountsTests
         Assert.Equal("Rs 350", frm.Label9.Text)
         frm.Button4.PerformClick()
         Dim frmPrint As Inventorypandl = frmMain.MdiChildren.OfType(Of Inventorypandl).Single()
-        Assert.Equal("Gross Proffit|Rent|Commission", String.Join("|", frmPrint.InventoryManagerLedger.rptpandl.Select(Function(r) r("TYPE"))))
+        Assert.Equal("Gross Proffit|Rent|Commission", String.Join("|", frmPrint.InventoryManagerLedger.rptpandl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TYPE")))))
         frmMain.Close()
     End Sub
 
@@ -85,15 +92,14 @@ Public Class AccountsTests
         Ledger(vrStart.AddMonths(2), "Rent", "P&L", 200, 0)
         Ledger(vrStart.AddDays(-1), "Sales", "", 0, 7000)
         Ledger(Date.Today, "Capital", "Balance Sheet", 0, 1000)
-        Dim frmMain As New InventoryManager1
-        frmMain.Show()
+        Dim frmMain As InventoryManager1 = MainWindow()
         frmMain.BalanceSheetToolStripMenuItem.PerformClick()
         Dim frm As Balancesheet = frmMain.MdiChildren.OfType(Of Balancesheet).Single()
         Assert.Equal("Rs 300", frm.Label8.Text)
         Assert.Equal("1300", frm.TextBox1.Text)
         frm.Button4.PerformClick()
         Dim frmPrint As Inventorybalancesheet = frmMain.MdiChildren.OfType(Of Inventorybalancesheet).Single()
-        Assert.Equal("Opening Balance 300|Capital 1000", String.Join("|", frmPrint.InventoryManagerLedger.rptbalancesheet.Select(Function(r) r("TYPE") & " " & r("LIABILITIES"))))
+        Assert.Equal("Opening Balance 300|Capital 1000", String.Join("|", frmPrint.InventoryManagerLedger.rptbalancesheet.Rows.Cast(Of DataRow).Select(Function(r) r("TYPE") & " " & r("LIABILITIES"))))
         frmMain.Close()
     End Sub
 
@@ -103,12 +109,11 @@ Public Class AccountsTests
         TestSupport.FreshDatabases()
         Sql("insert into Daybook (Date1,ItemName,Quantity,Amount,billno) values(?,?,?,?,?)", Date.Today.ToString("yyyy-MM-dd"), "Bolt", 2, 20, 1)
         Ledger(Date.Today, "Sales", "", 0, 20)
-        Dim frmMain As New InventoryManager1
-        frmMain.Show()
+        Dim frmMain As InventoryManager1 = MainWindow()
         frmMain.DaybookToolStripMenuItem.PerformClick()
         frmMain.LedgerToolStripMenuItem.PerformClick()
-        Assert.Equal("Bolt", frmMain.MdiChildren.OfType(Of InventoryDaybook).Single().InventoryManagerLedger.rptdaybook.Single()("ItemName"))
-        Assert.Equal(20.0, frmMain.MdiChildren.OfType(Of InventoryLedger).Single().InventoryManagerLedger.rptledger.Single()("Credit"))
+        Assert.Equal("Bolt", frmMain.MdiChildren.OfType(Of InventoryDaybook).Single().InventoryManagerLedger.rptdaybook.Rows.Cast(Of DataRow).Single()("ItemName"))
+        Assert.Equal(20.0, frmMain.MdiChildren.OfType(Of InventoryLedger).Single().InventoryManagerLedger.rptledger.Rows.Cast(Of DataRow).Single()("Credit"))
         frmMain.Close()
     End Sub
 
@@ -121,8 +126,7 @@ Public Class AccountsTests
         Directory.CreateDirectory(vrBackupDir)
         Sql("update Backup set Dir=?, Autosave=1", vrBackupDir)
         Dim vrFile As String = vrBackupDir & Date.Today.Day & "-" & Date.Today.Month & "-" & Date.Today.Year & ".accdb"
-        Dim frmMain As New InventoryManager1
-        frmMain.Show()
+        Dim frmMain As InventoryManager1 = MainWindow()
         frmMain.BackupToolStripMenuItem1.PerformClick()
         Assert.True(File.Exists(vrFile))
         Assert.Equal("Successfully Backuped", TestSupport.LastMessage())

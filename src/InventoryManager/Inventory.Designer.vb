@@ -555,9 +555,8 @@ Partial Class Inventory
         'TextBox10
         '
         Me.TextBox10.Location = New System.Drawing.Point(910, 23)
-        Me.TextBox10.Mask = "0000"
         Me.TextBox10.Name = "TextBox10"
-        Me.TextBox10.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
+        Me.TextBox10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.TextBox10.Size = New System.Drawing.Size(140, 22)
         Me.TextBox10.TabIndex = 12
         '
@@ -1039,11 +1038,11 @@ Partial Class Inventory
         Me.Controls.Add(Me.TabControl1)
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
-        Me.MinimumSize = New System.Drawing.Size(1000, 650)
         Me.Name = "Inventory"
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Inventory"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.TabControl1.ResumeLayout(False)
         Me.TabPage1.ResumeLayout(False)
         Me.GroupBox1.ResumeLayout(False)

@@ -60,7 +60,7 @@ Partial Class InventoryManager1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BillingToolStripMenuItem, Me.PurchaseToolStripMenuItem, Me.MasterToolStripMenuItem, Me.ReportsToolStripMenuItem, Me.AccountsToolStripMenuItem, Me.BackupToolStripMenuItem, Me.right1, Me.page, Me.left1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BillingToolStripMenuItem, Me.PurchaseToolStripMenuItem, Me.MasterToolStripMenuItem, Me.ReportsToolStripMenuItem, Me.AccountsToolStripMenuItem, Me.BackupToolStripMenuItem, Me.left1, Me.page, Me.right1})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1008, 27)
@@ -236,7 +236,6 @@ Partial Class InventoryManager1
         '
         'right1
         '
-        Me.right1.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.right1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.right1.Image = My.Resources.Resources.right
         Me.right1.Name = "right1"
@@ -246,7 +245,6 @@ Partial Class InventoryManager1
         '
         'page
         '
-        Me.page.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.page.Name = "page"
         Me.page.Size = New System.Drawing.Size(60, 23)
         Me.page.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -255,7 +253,6 @@ Partial Class InventoryManager1
         '
         'left1
         '
-        Me.left1.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.left1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.left1.Image = My.Resources.Resources.left
         Me.left1.Name = "left1"

@@ -174,14 +174,21 @@ Public Class Manage
         ' This commits the cell being edited so the values read below, and the recomputed total,
         ' are current.
         Me.DataGridView1.EndEdit()
-        ' Under Mono a click on the new row leaves a blank added row above the one typed in; it is
-        ' dropped before anything is written.
+        ' Under Mono a click on the new row leaves a blank added row next to the one typed in; it is
+        ' committed with the rest, then dropped before anything is written.
+        Me.BindingContext(set1, "Inventory").EndCurrentEdit()
         For Each blank As DataRow In set1.Tables("Inventory").Select("ItemName is null and Slno is null", "", DataViewRowState.Added)
             blank.Delete()
         Next
+        ' Mono raises no RowsAdded for the rows typed into the grid, so the rows added since loading
+        ' are counted from the table.
+        add1 = set1.Tables("Inventory").Select("", "", DataViewRowState.Added).Length
         ' The last grid row is the new-row placeholder while adding is allowed, so RowCount - 2 is
         ' the last real row. The loop walks back from it, one row per counted addition.
         Dim datarowcount As Integer = DataGridView1.RowCount - 1 - 1
+        ' Mono can show an empty row with no table row behind it, so the last real row is taken from
+        ' the table's rows as the grid lists them.
+        datarowcount = set1.Tables("Inventory").DefaultView.Count - 1
         ' newtotal works out to RowCount - add1 + 1, so this test reads RowCount + 1 > RowCount -
         ' 1 and always holds. Whether purchase rows are written depends only on add1; with add1 =
         ' 0 the loop runs zero times.
@@ -309,6 +316,7 @@ Public Class Manage
         ' Any error from Update, such as a required column left empty, jumps to l and shows the
         ' fill-all-fields message instead of the success message.
         On Error GoTo l
+        Me.BindingContext(set2, "Clint").EndCurrentEdit()
         For Each blank As DataRow In set2.Tables("Clint").Select("Name is null and Address is null", "", DataViewRowState.Added)
             blank.Delete()
         Next

@@ -289,9 +289,9 @@ Partial Public Class Purchase
         Else
             connection.Open()
             Command.Connection = connection
-            ' Qty is reduced by the entered quantity, not replaced. The other columns are
-            ' overwritten.
-            selectstatement = "update PurchaseRtTMP set Prise=?,Qty=Qty-?,Amount=?,Dis=?,DisAmt=?,Tax=?,TaxAmt=?,Cess=?,CessAmt=? where Slno=?"
+            ' Qty and Amount are reduced by the entered quantity and its amount, not replaced.
+            ' The other columns are overwritten.
+            selectstatement = "update PurchaseRtTMP set Prise=?,Qty=Qty-?,Amount=Amount-?,Dis=?,DisAmt=?,Tax=?,TaxAmt=?,Cess=?,CessAmt=? where Slno=?"
             Command.CommandText = selectstatement
             Command.Parameters.Clear()
             Command.Parameters.AddWithValue("@Prise", TextBox19.Text)
@@ -313,8 +313,9 @@ Partial Public Class Purchase
             dataadapter.SelectCommand = Command
             dataadapter.Fill(dt)
             DataGridView2.DataSource = dt
+            TextBox29.Text = 0
             For i = 0 To DataGridView2.RowCount - 1
-                TextBox29.Text = Val(TextBox29.Text) - Val(TextBox6.Text)
+                TextBox29.Text = Val(TextBox29.Text) + Val(DataGridView2.Item(4, i).Value)
             Next
             TextBox21.Text = ""
             TextBox20.Text = ""

@@ -59,8 +59,6 @@ Partial Public Class frmInvoiceRetail
     ''' </summary>
     Private Sub frmInvoiceRetail_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         If flgLoadDone = 1 Then
-            ' Mono leaves the caller disabled when a dialog ends with Dispose instead of Close.
-            Me.Enabled = True
             If vrCashOrCredit = "Credit" Then
                 If Len(vrCustomerIDPublic) > 0 And lblCustomerID.Text <> vrCustomerIDPublic Then
                     taGetCustInfoRR.Connection.ConnectionString = taGetCustInfoRR.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"

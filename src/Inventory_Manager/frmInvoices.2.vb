@@ -230,8 +230,6 @@ Partial Public Class frmInvoices
     ''' </summary>
     Private Sub frmInvoices_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         If flgLoadDone = 1 Then
-            ' Mono leaves the caller disabled when a dialog ends with Dispose instead of Close.
-            Me.Enabled = True
             Try
                 'Buyer returned by frmViewCustomers
                 If Len(vrCustomerIDPublic) > 0 And Me.lblCustomerID.Text <> vrCustomerIDPublic Then

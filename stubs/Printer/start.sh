@@ -45,7 +45,8 @@ if ! lpstat -r 2>/dev/null | grep -q "is running"; then
 fi
 lpstat -r 2>/dev/null | grep -q "is running" || { echo "cupsd did not start; see $state/cupsd.log" >&2; exit 1; }
 
-lpadmin -p InventoryPDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
+# (lpadmin warns that printer drivers are deprecated; the PPD still works with this CUPS.)
+lpadmin -p InventoryPDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>>"$state/lpadmin.log"
 lpadmin -d InventoryPDF
 cupsenable InventoryPDF
 cupsaccept InventoryPDF
