@@ -76,7 +76,9 @@ Public Class BillingTests
         Assert.Equal(85.0, Scalar(vrDir, "select sum(Credit) from Ledjure where Type='Sales'"))
         Assert.Equal(1L, Scalar(vrDir, "select max(Billno) from Billno"))
         ' The bill form is opened afresh, with the next number.
-        Assert.Equal("2", CType(DefaultInstance("Inventory"), Inventory).TextBox10.Text)
+        Dim vrNext As Inventory = CType(DefaultInstance("Inventory"), Inventory)
+        Assert.Equal("2", vrNext.TextBox10.Text)
+        vrNext.Close()
     End Sub
 
     <Fact>
@@ -132,16 +134,13 @@ Public Class BillingTests
     <Fact>
     Public Sub ClientSavedFromClientTab()
         Dim vrDir As String = TestSupport.FreshDatabases()
-        Sql(vrDir, "insert into Clint (Name, Address, Place, PhNo, Discount, Tin, Pin) values('Ravi','Old Street','Kochi','123',0,'','')",
-            "insert into Clint (Name, Address, Place, PhNo, Discount, Tin, Pin) values('Anu','Hill Road','Kochi','456',5,'','')")
+        Sql(vrDir, "insert into Clint (Name, Address, Place, PhNo, Discount, Tin, Pin) values('Ravi','Old Street','Kochi','123',0,'','')")
         Module1.admin = 1
         Dim f As Inventory = OpenInventory()
         f.TabControl1.SelectTab(1)
         f.CheckBox2.Checked = True
         f.DataGridView2.CurrentCell = f.DataGridView2.Item("Address", 0)
         f.DataGridView2.Item("Address", 0).Value = "New Street"
-        ' Moving to the next row ends the edited row's edit.
-        f.DataGridView2.CurrentCell = f.DataGridView2.Item("Address", 1)
         f.Button5.PerformClick()
         Module1.admin = 0
         Assert.Equal("New Street", Scalar(vrDir, "select Address from Clint where Name='Ravi'"))

@@ -263,6 +263,8 @@ L1:
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' The row being edited is ended first (Mono keeps it pending when the button is clicked).
+        Me.BindingContext(DataGridView1.DataSource, DataGridView1.DataMember).EndCurrentEdit()
         If RadioButton1.Checked = True Then
             ' The save goes through whichever data set the grid is bound to under the active
             ' filter. With no filter chosen, it uses the full set1.
@@ -335,6 +337,7 @@ L1:
         ' Saves the client grid through the command builder made in Load, as Manage saves its
         ' clients.
         On Error GoTo l
+        Me.BindingContext(set2, "Clint").EndCurrentEdit()
         dataadapter2.Update(set2, "Clint")
         GoTo yu
 l:
