@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Starts Inventory Manager (bash start.sh) or InventoryManager (bash start.sh InventoryManager) under Mono.
 # With no display it runs under Xvfb with a window manager (openbox); take screenshots with
-# `import -window root x.png` on the display it prints. As root it also starts the SMTP stand-in.
+# `import -window root x.png` on the display it prints. As root it also starts the SMTP and printer stand-ins.
 set -e
 cd "$(dirname "$0")/src"
 case "${1:-App}" in
@@ -11,7 +11,10 @@ esac
 dotnet build "$proj.vbproj" -nologo -v q -clp:ErrorsOnly
 out="${BUILDROOT:+$BUILDROOT/bin/$proj}"
 out="${out:-bin/$proj}/Debug/net48"
-[ "$(id -u)" = 0 ] && bash ../stubs/Smtp/start.sh "${SMTP_STANDIN_MAIL:-/tmp/inventory-mail}" >/dev/null
+if [ "$(id -u)" = 0 ]; then
+  bash ../stubs/Smtp/start.sh "${SMTP_STANDIN_MAIL:-/tmp/inventory-mail}" >/dev/null
+  bash ../stubs/Printer/start.sh "${PRINTER_STANDIN_PDF:-/tmp/inventory-print}" >/dev/null
+fi
 export PATH="$PWD/../stubs/Calc/path:$PATH" MONO_IOMAP=all
 if [ -n "$DISPLAY" ]; then exec mono "$out/$exe"; fi
 n=90; while [ -e /tmp/.X$n-lock ]; do n=$((n+1)); done

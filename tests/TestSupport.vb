@@ -12,7 +12,12 @@ Public Module TestSupport
     Private tmrDialogs As System.Threading.Timer
 
     ' Copies the databases that the build made beside the tests into a new folder and points |DataDirectory| at it.
+    ' The windows an earlier test left open are closed first, so each test starts with none.
     Public Function FreshDatabases() As String
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
+            f.Dispose()
+        Next
         Dim vrDir As String = Path.Combine(Path.GetTempPath(), "imtest-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(vrDir)
         For Each vrFile As String In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
