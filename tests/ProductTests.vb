@@ -4,18 +4,6 @@ Imports Inventory_Manager
 ' Issue 5: products, vendors and buyers, through their forms opened with the menu's flags.
 Public Class ProductTests
 
-    ' Acts on the dialog of type T once the program has shown it (the caller then opens it modally).
-    Friend Shared Sub WhenShown(Of T As Form)(ByVal act As Action(Of T))
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                 If f Is Nothing OrElse Not f.Visible Then Return
-                                 tmr.Stop()
-                                 act(f)
-                             End Sub
-        tmr.Start()
-    End Sub
-
     ' A mouse click (or double click) on the list row of the given ID.
     Friend Shared Sub ClickRow(ByVal lv As ListView, ByVal id As String, Optional ByVal vrEvent As String = "OnClick")
         lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = id).Selected = True

@@ -50,18 +50,6 @@ Public Class PurchaseTests
         GetType(Control).GetMethod(vrEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
-    ' Acts on the dialog of type T once the form under test has opened it modally.
-    Private Shared Sub WhenShown(Of T As Form)(ByVal act As Action(Of T))
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                 If f Is Nothing OrElse Not f.Visible Then Return
-                                 tmr.Stop()
-                                 act(f)
-                             End Sub
-        tmr.Start()
-    End Sub
-
     ' Double-clicks the list row of the given ID in a picker.
     Private Shared Sub PickRow(ByVal lv As ListView, ByVal id As String)
         lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = id).Selected = True

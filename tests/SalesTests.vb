@@ -33,18 +33,6 @@ Public Class SalesTests
         Return vrDir
     End Function
 
-    ' Acts on the dialog of type T once the program has shown it (the caller then opens it modally).
-    Private Shared Sub WhenShown(Of T As Form)(ByVal act As Action(Of T))
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                 If f Is Nothing OrElse Not f.Visible Then Return
-                                 tmr.Stop()
-                                 act(f)
-                             End Sub
-        tmr.Start()
-    End Sub
-
     ' A double click on the picker's row of the given ID.
     Private Shared Sub Pick(ByVal lv As ListView, ByVal id As String)
         lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = id).Selected = True

@@ -20,19 +20,6 @@ Public Class ShellTests
         End Using
     End Function
 
-    ' Acts on the first form shown that the test picks; the returned timer is stopped if none shows.
-    Private Shared Function WhenShown(Of T As Form)(ByVal act As Action(Of T), Optional ByVal vrPick As Func(Of Form, Boolean) = Nothing) As Timer
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) TypeOf x Is T AndAlso x.Visible AndAlso (vrPick Is Nothing OrElse vrPick(x)))
-                                 If f Is Nothing Then Return
-                                 tmr.Stop()
-                                 act(CType(f, T))
-                             End Sub
-        tmr.Start()
-        Return tmr
-    End Function
-
     Private Shared vrProceedEnabled As Boolean
 
     ' Logs in on the start form; returns the trial warning's "logins left" text, "" when it did not show.

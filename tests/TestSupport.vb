@@ -18,6 +18,16 @@ Public Module TestSupport
             f.Close()
             f.Dispose()
         Next
+        ' The programs' default form instances (My.Forms) are made anew, as at a fresh start.
+        For Each vrProgram As Type In {GetType(Inventory_Manager.frmMenu), GetType(InventoryManager.InventoryManager1)}
+            Dim vrMy As Type = vrProgram.Assembly.GetType("My.MyProject")
+            Dim vrForms As Object = vrMy.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
+            For Each fi As FieldInfo In vrForms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+                If Not GetType(Form).IsAssignableFrom(fi.FieldType) Then Continue For
+                If fi.GetValue(vrForms) IsNot Nothing Then CType(fi.GetValue(vrForms), Form).Dispose()
+                fi.SetValue(vrForms, Nothing)
+            Next
+        Next
         Dim vrDir As String = Path.Combine(Path.GetTempPath(), "imtest-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(vrDir)
         For Each vrFile As String In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
@@ -36,6 +46,25 @@ Public Module TestSupport
     Public Sub Answer(ByVal vrResult As DialogResult)
         vrAnswer = vrResult
     End Sub
+
+    ' Acts on the first form of type T shown (and picked by vrPick), once the program has opened it, modally
+    ' or not; while its lists are still filling (the act finds no row yet) it tries again at the next tick.
+    ' The returned timer is stopped if none shows.
+    Public Function WhenShown(Of T As Form)(ByVal act As Action(Of T), Optional ByVal vrPick As Func(Of Form, Boolean) = Nothing) As System.Windows.Forms.Timer
+        Dim tmr As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) TypeOf x Is T AndAlso x.Visible AndAlso (vrPick Is Nothing OrElse vrPick(x)))
+                                 If f Is Nothing Then Return
+                                 tmr.Stop()
+                                 Try
+                                     act(CType(f, T))
+                                 Catch ex As InvalidOperationException
+                                     tmr.Start()
+                                 End Try
+                             End Sub
+        tmr.Start()
+        Return tmr
+    End Function
 
     Public Function LastMessage() As String
         SyncLock Messages
