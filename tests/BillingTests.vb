@@ -81,6 +81,23 @@ Public Class BillingTests
         vrNext.Close()
     End Sub
 
+    ' Issue 16: EXISTING, once chosen, stays while the user works on the page (Mono raises the page's Enter again
+    ' when focus moves inside it), so the bill keeps the client.
+    <Fact>
+    Public Sub BillForExistingClientKeepsClient()
+        Dim vrDir As String = TestSupport.FreshDatabases()
+        Seed(vrDir)
+        Sql(vrDir, "insert into Clint (Name, Address, Place, PhNo, Discount, Tin, Pin) values('Ravi','Old Street','Kochi','123',0,'','')")
+        Dim f As Inventory = OpenInventory()
+        Assert.True(f.RadioButton8.Checked)
+        f.RadioButton7.PerformClick()
+        f.ComboBox8.Text = "Ravi"
+        AddLine(f, "S1", "3")
+        AddLine(f, "S2", "2")
+        f.Button8.PerformClick()
+        Assert.Equal(2L, Scalar(vrDir, "select count(*) from Daybook where billno=1 and ClintName='Ravi'"))
+    End Sub
+
     <Fact>
     Public Sub TaxAboveThresholdOnlyWithCess()
         Dim vrDir As String = TestSupport.FreshDatabases()
@@ -146,5 +163,39 @@ Public Class BillingTests
         Assert.Equal("New Street", Scalar(vrDir, "select Address from Clint where Name='Ravi'"))
         Assert.Contains("Successfully Saved", TestSupport.Messages)
         f.Close()
+    End Sub
+
+    ' Types rows into a grid of Master > Item and Client as a user does: the given column of the new row is
+    ' clicked, each value typed in the current cell and committed by going on to the next cell, and each row
+    ' left for the next one down.
+    Private Shared Sub TypeRows(ByVal g As DataGridView, ByVal vrColumn As Integer, ByVal ParamArray vrRows As String()())
+        g.CurrentCell = g.Item(vrColumn, g.NewRowIndex)
+        For Each vrRow As String() In vrRows
+            For c As Integer = 0 To vrRow.Length - 1
+                If c > 0 Then g.CurrentCell = g.Item(g.CurrentCell.ColumnIndex + 1, g.CurrentCell.RowIndex)
+                g.BeginEdit(True)
+                g.EditingControl.Text = vrRow(c)
+            Next
+            g.CurrentCell = g.Item(vrColumn, g.CurrentCell.RowIndex + 1)
+        Next
+    End Sub
+
+    ' Issue 16: under Mono the grids started a new row only once a visit, so the second row typed was lost.
+    <Fact>
+    Public Sub ManageSavesEveryRowTypedInOneVisit()
+        Dim vrDir As String = TestSupport.FreshDatabases()
+        Dim vrMain As InventoryManager1 = CType(DefaultInstance("InventoryManager1"), InventoryManager1)
+        vrMain.Show()
+        vrMain.ManageToolStripMenuItem.PerformClick()
+        Dim f As Manage = CType(DefaultInstance("Manage"), Manage)
+        f.TabControl1.SelectTab(1)
+        TypeRows(f.DataGridView2, 1, {"Ravi", "Main", "Kochi", "123", "5", "T1", "682001"}, {"Anu", "Park", "Pune", "456", "0", "T2", "411001"})
+        f.Button2.PerformClick()
+        f.TabControl1.SelectTab(0)
+        TypeRows(f.DataGridView1, 0, {"P1", "Pen", "50", "10"}, {"P2", "Book", "20", "45"})
+        f.Button1.PerformClick()
+        Assert.Equal("Anu,Ravi", Scalar(vrDir, "select group_concat(ifnull(Name, '')) from (select Name from Clint order by Name)"))
+        Assert.Equal("Book,Pen", Scalar(vrDir, "select group_concat(ItemName) from (select ItemName from Inventory order by ItemName)"))
+        Assert.Equal(2L, Scalar(vrDir, "select count(*) from Ledjure where Type='Purchase'"))
     End Sub
 End Class

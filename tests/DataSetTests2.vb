@@ -46,15 +46,15 @@ Public Class DataSetTests2
         Assert.Equal(0, DsGetVendors.tblVendors.Rows.Count)
     End Sub
 
-    ' tblMachineParts: parts saved twice as frmMachinePartDetail does (delete the machine's rows, add
-    ' the grid's) are shown by frmPartsTree's machine, sub-folder and part fills.
+    ' tblMachineParts: parts saved twice as frmMachinePartDetail does (delete the machine's rows of that
+    ' sub folder, add the grid's) are shown by frmPartsTree's machine, sub-folder and part fills.
     <Fact>
     Public Sub MachinePartsSavedAreShownInTheTree()
         TestSupport.FreshDatabases()
         Dim DsMachineParts As New dsMachineParts
         Dim taMachineParts As New dsMachinePartsTableAdapters.tblMachinePartsTableAdapter
         For Each vrPartNo As String In {"P-9", "P-1"}
-            taMachineParts.Fill(DsMachineParts.tblMachineParts, "Lathe")
+            taMachineParts.Fill(DsMachineParts.tblMachineParts, "Lathe", "Spindle")
             For m As Integer = 0 To DsMachineParts.tblMachineParts.Rows.Count - 1
                 DsMachineParts.tblMachineParts.Rows(m).Delete()
             Next

@@ -153,6 +153,28 @@ Public Class PurchaseTests
         vrRefPaymentMadeLoadCall = 0
     End Sub
 
+    ' Accounts > Amount Payable: a double click on the payable pays 17.50; the screen shows it at once.
+    <Fact>
+    Public Sub PayablesShowPaymentRightAfterIt()
+        Dim vrDir As String = Seed()
+        Exec(vrDir, "dbPOs.sdf", "INSERT INTO tblPayables (Reference, RefDate, Amount, Paid, Balance, PaymentDate, PaymentRef, Vendor, Currency) VALUES ('1001', @p1, '65', '0', '65', @p1, '', 'V-1', '$')", Today)
+        Dim f As New frmPayables()
+        f.Show()
+        Raise(f.cmbBName, "OnClick")
+        f.cmbBName.SelectedItem = "V-1"
+        f.dgvPayments.CurrentCell = f.dgvPayments(0, 0)
+        WhenShown(Of frmPaymentsMade)(Sub(p)
+                                          p.txtPaid.Text = "17.50"
+                                          p.cmbMode.Text = "Cash"
+                                          p.cmdSave.PerformClick()
+                                          p.cmdClose.PerformClick()
+                                      End Sub)
+        Raise(f.dgvPayments, "OnDoubleClick")
+        Assert.Equal("17.50 47.50", f.dgvPayments(4, 0).Value & " " & f.dgvPayments(5, 0).Value)
+        Assert.Equal("Total Paid: $  17.50|Balance Due: $  47.50", f.lblRec.Text & "|" & f.lblBal.Text)
+        f.Dispose()
+    End Sub
+
     <Fact>
     Public Sub GoodsInWithoutPO()
         Dim vrDir As String = Seed()

@@ -71,6 +71,8 @@ Public Class SalesTests
         ' The buyer's available limit drops by the invoice total.
         Assert.Equal("947", Scalar(vrDir, "dbMaster.sdf", "SELECT BalanceLimit FROM tblCustomer WHERE CustomerID='C-1'"))
         Assert.Equal("53", Scalar(vrDir, "dbInvoices.sdf", "SELECT Balance FROM tblInvSummary WHERE InvNo='20201'"))
+        ' The three delivery lines of the buyer are kept.
+        Assert.Equal("St 1|Town|Land", Scalar(vrDir, "dbInvoices.sdf", "SELECT DAddress1 || '|' || DAddress2 || '|' || DAddress3 FROM tblInvoices WHERE InvoiceNo='20201'"))
 
         ' Edit > Invoice opens it with its lines.
         flgExistingInv = 1 : vrInvNoWrite = "20201"
@@ -170,6 +172,56 @@ Public Class SalesTests
         Next
         Assert.Equal("Open Invoices Of C-1: 1 20201 53.00", vrShown(0))
         Assert.EndsWith(": 1 20201 53.00", vrShown(1))
+    End Sub
+
+    <Fact>
+    Public Sub EditInvoiceListsTheChosenInvoiceAndOpensIt()
+        Shop()
+        MakeInvoice()
+        Dim vrShown As String = ""
+        ' Edit > Invoice opens the criteria with ShowDialog; Show opens the list, Edit the invoice.
+        vrCallForSalesReport = 0 : vrInvEditCall = 1
+        WhenShown(Of frmInvoiceCriteria)(Sub(c)
+                                             c.rbInvoiceNo.Checked = True
+                                             c.cmbInvoiceNo.Text = "20201"
+                                             Raise(c.cmdShow, "OnClick")
+                                         End Sub)
+        WhenShown(Of frmViewInvoices)(Sub(v)
+                                          vrShown = v.lblHeader.Text & ": " & v.dgvInvoices(0, 0).Value
+                                          v.dgvInvoices.CurrentCell = v.dgvInvoices(0, 0)
+                                          WhenShown(Of frmInvoices)(Sub(i)
+                                                                        vrShown &= " " & i.lblCustomerID.Text
+                                                                        i.Close()
+                                                                    End Sub)
+                                          Raise(v.cmdEdit, "OnClick")
+                                          v.Close()
+                                      End Sub)
+        ' A criteria window that closes itself before the list never shows it, and this ShowDialog
+        ' then waits for good (Mono's modal loop of a destroyed window).
+        Dim f As New frmInvoiceCriteria()
+        f.ShowDialog()
+        vrInvEditCall = 0
+        Assert.Equal("Invoice No. 20201: 20201 C-1", vrShown)
+    End Sub
+
+    ' Accounts > Amounts Receivable: a double click on the invoice pays 20; the screen shows it at once.
+    <Fact>
+    Public Sub ReceivableShowsPaymentRightAfterIt()
+        Shop()
+        MakeInvoice()
+        Dim f As New frmRepAmntRA()
+        f.Show()
+        Raise(f.cmbBName, "OnClick")
+        f.cmbBName.SelectedItem = "C-1"
+        f.dgvPayments.CurrentCell = f.dgvPayments(0, 0)
+        WhenShown(Of frmPaymentReceived)(Sub(p)
+                                             p.txtAmount.Text = "20"
+                                             Raise(p.cmdSave, "OnClick")
+                                         End Sub)
+        Raise(f.dgvPayments, "OnDoubleClick")
+        Assert.Equal("20.00 33.00", f.dgvPayments(4, 0).Value & " " & f.dgvPayments(5, 0).Value)
+        Assert.EndsWith("33.00", f.lblBal.Text)
+        f.Dispose()
     End Sub
 
     <Fact>

@@ -255,4 +255,41 @@ Public Class ShellTests
             SmtpStandIn(If(String.IsNullOrEmpty(Environment.GetEnvironmentVariable("SMTP_STANDIN_MAIL")), "stop", vrMail))
         End Try
     End Sub
+
+    ' This repository's stubs folder.
+    Private Shared Function StubsFolder(<CallerFilePath> Optional ByVal vrSource As String = "") As String
+        Return Path.Combine(Path.GetDirectoryName(Path.GetDirectoryName(vrSource)), "stubs")
+    End Function
+
+    ' A process this one started whose command line holds vrText: its id, else 0.
+    Private Shared Function ChildWith(ByVal vrText As String) As Integer
+        For Each d As String In Directory.GetDirectories("/proc")
+            Try
+                If File.ReadAllText(Path.Combine(d, "stat")).Split(")"c).Last().Split(" "c)(2) = CStr(Process.GetCurrentProcess().Id) AndAlso File.ReadAllText(Path.Combine(d, "cmdline")).Contains(vrText) Then Return CInt(Path.GetFileName(d))
+            Catch ex As Exception
+            End Try
+        Next
+        Return 0
+    End Function
+
+    ' Issue 17: Tools > Windows Calculator runs calc.exe from the PATH, the calculator stand-in (stubs/Calc/path),
+    ' which runs the calculator where the build put it (with no CALC_EXE, as from start.sh).
+    <Fact>
+    Public Sub WindowsCalculatorOpensTheCalculator()
+        TestSupport.FreshDatabases()
+        Environment.SetEnvironmentVariable("PATH", StubsFolder() & "/Calc/path:" & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("CALC_EXE", Nothing)
+        Dim m As New frmMenu()
+        m.Show()
+        m.WindowsCalculatorToolStripMenuItem.PerformClick()
+        m.Dispose()
+        Dim vrPid As Integer = 0
+        Dim vrUntil As Date = Now.AddSeconds(10)
+        Do While vrPid = 0 AndAlso Now < vrUntil
+            Threading.Thread.Sleep(200)
+            vrPid = ChildWith("/Calc/Debug/net48/calc.exe")
+        Loop
+        Assert.NotEqual(0, vrPid)
+        Process.GetProcessById(vrPid).Kill()
+    End Sub
 End Class

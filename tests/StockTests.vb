@@ -58,6 +58,25 @@ Public Class StockTests
         f.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub ByProductListsEveryProductOnEachOpening()
+        Dim vrDir As String = TestSupport.FreshDatabases()
+        AddArticles(vrDir, New String() {"A-1", "Acme", "12", "2.5", "4", "V-1"},
+                    New String() {"A-2", "Zeta", "3", "10", "15.25", "V-2"})
+        ' View > Stock Status > By Product twice: the menu shows its one form again.
+        Dim vrMenu As New frmMenu()
+        For i As Integer = 1 To 2
+            Dim vrCodes As String = ""
+            WhenShown(Of frmStockByIndvArt)(Sub(f)
+                                                vrCodes = String.Join(",", f.cmbArticleNo.Items.Cast(Of Object)())
+                                                f.Close()
+                                            End Sub)
+            vrMenu.ByArticleToolStripMenuItem.PerformClick()
+            Assert.Equal("A-1,A-2", vrCodes)
+        Next
+        vrMenu.Dispose()
+    End Sub
+
     Private Shared Sub SaveMachine(ByVal vrFolder As String, ByVal ParamArray parts As String())
         Dim f As New frmMachinePartDetail()
         f.Show()
@@ -93,5 +112,8 @@ Public Class StockTests
         Assert.Equal("Spindle:Bearing/No-Bearing,Belt/No-Belt", PartsInTree())
         SaveMachine("Spindle", "Chuck")
         Assert.Equal("Spindle:Chuck/No-Chuck", PartsInTree())
+        ' A second sub folder of the machine leaves the first one in place.
+        SaveMachine("Tailstock", "Quill", "Centre")
+        Assert.Equal("Spindle,Tailstock:Chuck/No-Chuck", PartsInTree())
     End Sub
 End Class

@@ -322,11 +322,11 @@ Partial Public Class Inventory
     End Sub
 
     ''' <summary>
-    ''' RadioButton8 is checked again each time the third page is entered, replacing the last
-    ''' choice.
+    ''' RadioButton8 is checked again each time the third page is selected, replacing the last
+    ''' choice (not on Enter: Mono raises that again as focus moves inside the page).
     ''' </summary>
-    Private Sub TabPage3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.Enter
-        RadioButton8.Checked = True
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        If TabControl1.SelectedTab Is TabPage3 Then RadioButton8.Checked = True
     End Sub
 
     Private Sub TabPage3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.MouseEnter

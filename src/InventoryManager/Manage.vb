@@ -51,6 +51,10 @@ Public Class Manage
     ''' </summary>
     Dim o1 As Integer
     Dim newname(100) As String
+    ''' <summary>
+    ''' newcolumn is the column of the new-row placeholder cell the user last went to.
+    ''' </summary>
+    Dim newcolumn As Integer
 
     ''' <summary>
     ''' These are the Win32 WM_NCLBUTTONDOWN message and hit-test codes, and the values must match
@@ -174,8 +178,10 @@ Public Class Manage
         ' This commits the cell being edited so the values read below, and the recomputed total,
         ' are current.
         Me.DataGridView1.EndEdit()
-        ' Under Mono a click on the new row leaves a blank added row next to the one typed in; it is
-        ' committed with the rest, then dropped before anything is written.
+        ' Under Mono going to the new row starts a row at once, so one left blank is committed with
+        ' the rest, then dropped before anything is written (with no current cell, so that dropping
+        ' it does not put the grid on the new row again).
+        Me.DataGridView1.CurrentCell = Nothing
         Me.BindingContext(set1, "Inventory").EndCurrentEdit()
         For Each blank As DataRow In set1.Tables("Inventory").Select("ItemName is null and Slno is null", "", DataViewRowState.Added)
             blank.Delete()
@@ -316,6 +322,7 @@ Public Class Manage
         ' Any error from Update, such as a required column left empty, jumps to l and shows the
         ' fill-all-fields message instead of the success message.
         On Error GoTo l
+        Me.DataGridView2.CurrentCell = Nothing
         Me.BindingContext(set2, "Clint").EndCurrentEdit()
         For Each blank As DataRow In set2.Tables("Clint").Select("Name is null and Address is null", "", DataViewRowState.Added)
             blank.Delete()
@@ -706,6 +713,26 @@ v:
         ' Counts one per event regardless of e.RowCount. The new-row placeholder appearing or
         ' vanishing when AllowUserToAddRows changes also moves this count.
         add1 = add1 + 1
+    End Sub
+
+    Private Sub DataGridView1_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView1.UserAddedRow, DataGridView2.UserAddedRow
+        ' The new row is committed at once. Mono then adds one more empty grid row, which is dropped,
+        ' and puts the cell back in the column the user went to (it takes column 0 in an empty grid).
+        Me.BindingContext(sender.DataSource, sender.DataMember).EndCurrentEdit()
+        If sender.RowCount > Me.BindingContext(sender.DataSource, sender.DataMember).Count + 1 Then sender.Rows.RemoveAt(sender.NewRowIndex - 1)
+        sender.CurrentCell = sender.Item(newcolumn, sender.NewRowIndex - 1)
+    End Sub
+
+    ''' <summary>
+    ''' Mono starts a new row only while no other new row is open, so each time the new-row
+    ''' placeholder is entered the row before it is committed and the grid's new row is reset.
+    ''' </summary>
+    Private Sub DataGridView1_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.RowEnter, DataGridView2.RowEnter
+        If e.RowIndex = sender.NewRowIndex Then
+            If e.RowIndex = Me.BindingContext(sender.DataSource, sender.DataMember).Count Then newcolumn = e.ColumnIndex
+            Me.BindingContext(sender.DataSource, sender.DataMember).EndCurrentEdit()
+            sender.CancelEdit()
+        End If
     End Sub
 
     Private Sub DataGridView1_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView1.RowsRemoved

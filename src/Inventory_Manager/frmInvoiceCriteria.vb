@@ -100,11 +100,12 @@ Public Class frmInvoiceCriteria
         vrCustomerIDViewInvoice = cmbCustomerID.Text
         vrIndicatorHeader = vrCriteriaInvoice ' to remember the type of criteria for view in Data Grid 13 Dec 2007
 
-        ' Every choice is copied into the shared variables above before the form is disposed, so
-        ' the invoice list reads them after this form is gone.
+        ' Every choice is copied into the shared variables above, so the invoice list reads them
+        ' while this form is hidden; closed first, under Mono it would end the list at once.
+        Hide()
+        frmViewInvoices.ShowDialog()
         Close()
         Dispose()
-        frmViewInvoices.ShowDialog()
 
 
     End Sub

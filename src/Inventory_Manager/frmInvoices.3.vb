@@ -67,8 +67,8 @@ Partial Public Class frmInvoices
                 newCustomer.Item("BAddress2") = DsGetCustomerInfo.tblCustomer.Rows(0).Item("BAddress2")
                 newCustomer.Item("BAddress3") = DsGetCustomerInfo.tblCustomer.Rows(0).Item("BAddress3")
                 newCustomer.Item("DAddress1") = vrShippingAddress1
-                newCustomer.Item("DAddress2") = vrShippingAddress1
-                newCustomer.Item("DAddress3") = vrShippingAddress1
+                newCustomer.Item("DAddress2") = vrShippingAddress2
+                newCustomer.Item("DAddress3") = vrShippingAddress3
                 newCustomer.Item("PaymentTerm") = txtPaymentTerm.Text
                 newCustomer.Item("TermOfDelivery") = txtDeliveryTerm.Text
                 newCustomer.Item("InvDate") = Format(dpkInv.Value, "dd-MMM-yyyy")

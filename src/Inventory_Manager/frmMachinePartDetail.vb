@@ -12,8 +12,8 @@ Public Class frmMachinePartDetail
             i = dgvPartName.Rows.Count()
         End If
         taMachineParts.Connection.ConnectionString += ";Password=<password>"
-        ' Loads only this machine's stored rows; the adapter clears the table first.
-        taMachineParts.Fill(DsMachineParts.tblMachineParts, Me.txtMachineName.Text)
+        ' Loads only this machine's stored rows of this sub folder; the adapter clears the table first.
+        taMachineParts.Fill(DsMachineParts.tblMachineParts, Me.txtMachineName.Text, Me.txtSubFolder.Text)
         m = 0
         ' Delete only marks rows as deleted, so Count stays the same and walking by index reaches
         ' every row.

@@ -76,7 +76,7 @@ Public Class frmPayables
         End Try
     End Sub
     ''' <summary>
-    ''' This runs on every activation, including the return from the payment details dialog, so the
+    ''' This runs on every activation and on the return from the payment details dialog, so the
     ''' grid picks up changes. It shows no message, so activating the form with no vendor chosen
     ''' stays quiet.
     ''' </summary>
@@ -137,6 +137,8 @@ Public Class frmPayables
             vrRefPaymentMadeLoadCall = 1
             vrRefNoForPaymentMade = dgvPayments(0, dgvPayments.CurrentRow.Index).Value
             frmPaymentsMade.ShowDialog()
+            ' Without a window manager Mono raises no Activated when the dialog closes.
+            frmRepAmntRA_Activated(Me, EventArgs.Empty)
             vrRefPaymentMadeLoadCall = 0
             vrCallFromPA = 1
         Catch ex As Exception

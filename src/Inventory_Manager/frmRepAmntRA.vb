@@ -135,13 +135,15 @@ Public Class frmRepAmntRA
         Try
             vrInvNoForPaymentRec = dgvPayments.Item(0, dgvPayments.CurrentRow.Index).Value
             frmPaymentReceived.ShowDialog()
+            ' Without a window manager Mono raises no Activated when the dialog closes.
+            frmRepAmntRA_Activated(Me, EventArgs.Empty)
         Catch ex As Exception
         End Try
         vrInvPaymentLoadCall = 0
         vrCallFromRA = 0
     End Sub
     ''' <summary>
-    ''' Runs on every activation, including the return from the payment dialog, so the grid and
+    ''' Runs on every activation and on the return from the payment dialog, so the grid and
     ''' totals show payments just entered. It uses the silent loader so that activating with no
     ''' buyer chosen shows no message.
     ''' </summary>

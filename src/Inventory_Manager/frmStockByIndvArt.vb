@@ -5,6 +5,7 @@ Public Class frmStockByIndvArt
     Private Sub frmStockByIndvArt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         cmbArticleNo.Items.Clear()
+        r = 0
         Me.taGetAllArt.Connection.ConnectionString += ";Password=YOUR_DB_PASSWORD"
         taGetAllArt.Fill(DsGetAllArt.tblArticles)
         If DsGetAllArt.tblArticles.Rows.Count > 0 Then

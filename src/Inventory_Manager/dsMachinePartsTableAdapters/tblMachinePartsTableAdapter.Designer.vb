@@ -167,20 +167,27 @@ Namespace Inventory_Manager.dsMachinePartsTableAdapters
             Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT PK, Name, Folder, PartName, PartNo FROM tblMachineParts Where Name=@Name"
+            Me._commandCollection(0).CommandText = "SELECT PK, Name, Folder, PartName, PartNo FROM tblMachineParts Where Name=@Name a"& _ 
+                "nd Folder=@Folder"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@Name", Global.System.Data.SqlDbType.NVarChar, 100, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "Name", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@Folder", Global.System.Data.SqlDbType.NVarChar, 100, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "Folder", Global.System.Data.DataRowVersion.Current, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overridable Overloads Function Fill(ByVal dataTable As dsMachineParts.tblMachinePartsDataTable, ByVal Name As String) As Integer
+        Public Overridable Overloads Function Fill(ByVal dataTable As dsMachineParts.tblMachinePartsDataTable, ByVal Name As String, ByVal Folder As String) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (Name Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
             Else
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(Name,String)
+            End If
+            If (Folder Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(Folder,String)
             End If
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
@@ -192,12 +199,17 @@ Namespace Inventory_Manager.dsMachinePartsTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overridable Overloads Function GetData(ByVal Name As String) As dsMachineParts.tblMachinePartsDataTable
+        Public Overridable Overloads Function GetData(ByVal Name As String, ByVal Folder As String) As dsMachineParts.tblMachinePartsDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (Name Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
             Else
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(Name,String)
+            End If
+            If (Folder Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(Folder,String)
             End If
             Dim dataTable As dsMachineParts.tblMachinePartsDataTable = New dsMachineParts.tblMachinePartsDataTable()
             Me.Adapter.Fill(dataTable)
