@@ -221,9 +221,14 @@ Public Class ShellTests
         Assert.Equal("", Sql(vrDir, "dbMaster.sdf", "SELECT IFNULL(CompanyName, '') FROM tblPreferences"))
     End Sub
 
+    ' This repository's stubs folder.
+    Private Shared Function StubsFolder(<CallerFilePath> Optional ByVal vrSource As String = "") As String
+        Return Path.Combine(Path.GetDirectoryName(Path.GetDirectoryName(vrSource)), "stubs")
+    End Function
+
     ' Issue 13: the SMTP stand-in (stubs/Smtp/start.sh) keeps each message it receives in a folder.
-    Private Shared Sub SmtpStandIn(ByVal vrArg As String, <CallerFilePath> Optional ByVal vrSource As String = "")
-        Dim vrScript As String = Path.Combine(Path.GetDirectoryName(Path.GetDirectoryName(vrSource)), "stubs", "Smtp", "start.sh")
+    Private Shared Sub SmtpStandIn(ByVal vrArg As String)
+        Dim vrScript As String = Path.Combine(StubsFolder(), "Smtp", "start.sh")
         Using p As Process = Process.Start(New ProcessStartInfo("bash", """" & vrScript & """ """ & vrArg & """") With {.UseShellExecute = False})
             p.WaitForExit()
         End Using
@@ -255,11 +260,6 @@ Public Class ShellTests
             SmtpStandIn(If(String.IsNullOrEmpty(Environment.GetEnvironmentVariable("SMTP_STANDIN_MAIL")), "stop", vrMail))
         End Try
     End Sub
-
-    ' This repository's stubs folder.
-    Private Shared Function StubsFolder(<CallerFilePath> Optional ByVal vrSource As String = "") As String
-        Return Path.Combine(Path.GetDirectoryName(Path.GetDirectoryName(vrSource)), "stubs")
-    End Function
 
     ' A process this one started whose command line holds vrText: its id, else 0.
     Private Shared Function ChildWith(ByVal vrText As String) As Integer
