@@ -3,6 +3,7 @@ Namespace InventoryManager
 Public Class AddressEntry
     Dim connectionstring As String = My.Settings.InventoryManagerConnectionString1
     Dim connection As OleDbConnection = New OleDbConnection(connectionstring)
+    Private okPressed As Boolean = False
     ''''''''''''''''''''''''''''''''''''''''for moving form
     Declare Function ReleaseCapture Lib "user32.dll" () As Boolean
     Declare Function SendMessage Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal Msg As Int32, ByVal wParam As Int32, ByVal lParam As Int32) As Int32
@@ -15,6 +16,7 @@ Public Class AddressEntry
         clintaddress = TextBox1.Text
         clintplace = TextBox4.Text
         clintphno = TextBox3.Text
+        okPressed = True
 
         ' Errors from the other screens are ignored, so Close is still reached.
         On Error Resume Next
@@ -46,16 +48,19 @@ Public Class AddressEntry
     End Sub
 
     Private Sub AddressEntry_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Runs on every close, including Cancel and the close button. Inventory then gets whatever
-        ' address Load fetched, even when OK was never pressed.
-        Inventory.TextBox11.Text = clintaddress
+        ' Runs on every close, including Cancel and the close button. Inventory only gets the
+        ' address when OK was pressed.
+        If okPressed Then
+            Inventory.TextBox11.Text = clintaddress
+        End If
     End Sub
 
     Private Sub AddressEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim str As String
         Dim nameValue As String
+        okPressed = False
         ' Any failure below is skipped. With no matching customer, reading Rows(0) fails and the
-        ' earlier clintaddress, clintphno and clintplace are shown again.
+        ' three boxes are left blank.
         On Error Resume Next
         TextBox1.Focus()
         ' The screens are checked in this order, so Purchase wins when several are open.
@@ -122,6 +127,9 @@ Public Class AddressEntry
         ' Fill opens the shared connection itself and closes it again afterwards.
         adapter.Fill(dt)
         On Error Resume Next
+        clintaddress = ""
+        clintphno = ""
+        clintplace = ""
         clintaddress = dt.Rows(0).Item("Address")
         clintphno = dt.Rows(0).Item("Phno")
         clintplace = dt.Rows(0).Item("Place")
