@@ -28,9 +28,10 @@ Public Class Addtype
             ' to them.
             Voucher.TypeTableAdapter.ClearBeforeFill = True
             Voucher.TypeTableAdapter.Fill(Voucher.InventoryManagerDataSet8.Type)
-        Catch
-            ' Every exception from the open, insert or refresh comes here.
-            MsgBox("This Type Already Exists", MsgBoxStyle.Critical, "Failed")
+        Catch ex As Exception
+            ' Every exception from the open, insert or refresh comes here. A database error with the
+            ' connection open is the insert's, refused for a type that is already there.
+            MsgBox(If(TypeOf ex Is OleDbException AndAlso connection.State = ConnectionState.Open, "This Type Already Exists", ex.Message), MsgBoxStyle.Critical, "Failed")
         Finally
             ' Closing on every path lets the next click open the connection again.
             connection.Close()
