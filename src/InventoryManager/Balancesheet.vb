@@ -232,9 +232,9 @@ Public Class Balancesheet
         tdate = Date.Now.AddYears(-1)
         sdate = New Date(tdate.Year, 4, 1)
         edate = New Date(Date.Now.Year, 3, 31)
-        ' This is true only from January up to 31 March itself. Date.Now carries a time of day
-        ' while edate is at midnight, so later on 31 March this already takes the Else branch.
-        If Date.Now <= edate Then
+        ' This is true only from January up to 31 March itself. The time of day is dropped before
+        ' the comparison, so all of 31 March stays in this branch.
+        If Date.Now.Date <= edate Then
             ' The connection is opened once for all the statements below. Fill leaves an already
             ' open connection open, and it is closed by hand at the end of each branch.
             connection.Open()
@@ -294,8 +294,8 @@ Public Class Balancesheet
                 Catch
 
                     Try
-                        Me.TextBox1.Text = dataset2.Rows(0)("sbcredit")
-                        Me.TextBox2.Text = dataset3.Rows(0)("sbcredit")
+                        Me.TextBox1.Text = dataset3.Rows(0)("sbcredit")
+                        Me.TextBox2.Text = dataset3.Rows(0)("sbdebit")
                     Catch
                         ' The last fallback shows zero in both totals.
                         Me.TextBox1.Text = 0
@@ -381,8 +381,8 @@ Public Class Balancesheet
                 Catch
 
                     Try
-                        Me.TextBox1.Text = dataset2.Rows(0)("sbcredit")
-                        Me.TextBox2.Text = dataset3.Rows(0)("sbcredit")
+                        Me.TextBox1.Text = dataset3.Rows(0)("sbcredit")
+                        Me.TextBox2.Text = dataset3.Rows(0)("sbdebit")
                     Catch
                         Me.TextBox1.Text = 0
                         Me.TextBox2.Text = 0
@@ -496,7 +496,7 @@ Public Class Balancesheet
         ' For example, a From date in February of year Y gives 1 April Y-1 to 31 March Y. A From
         ' date in June of Y gives the same range, but takes the Else branch.
         edate = New Date(DateTimePicker1.Value.Year, 3, 31)
-        If DateTimePicker1.Value <= edate Then
+        If DateTimePicker1.Value.Date <= edate Then
             connection.Open()
             Try
 
@@ -541,8 +541,8 @@ Public Class Balancesheet
                 Catch
 
                     Try
-                        Me.TextBox1.Text = dataset2.Rows(0)("sbcredit")
-                        Me.TextBox2.Text = dataset3.Rows(0)("sbcredit")
+                        Me.TextBox1.Text = dataset3.Rows(0)("sbcredit")
+                        Me.TextBox2.Text = dataset3.Rows(0)("sbdebit")
                     Catch
                         Me.TextBox1.Text = 0
                         Me.TextBox2.Text = 0
@@ -613,8 +613,8 @@ Public Class Balancesheet
                 Catch
 
                     Try
-                        Me.TextBox1.Text = dataset2.Rows(0)("sbcredit")
-                        Me.TextBox2.Text = dataset3.Rows(0)("sbcredit")
+                        Me.TextBox1.Text = dataset3.Rows(0)("sbcredit")
+                        Me.TextBox2.Text = dataset3.Rows(0)("sbdebit")
                     Catch
                         Me.TextBox1.Text = 0
                         Me.TextBox2.Text = 0
@@ -691,7 +691,10 @@ Public Class Balancesheet
     Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
         ' Ctrl+C also reaches this through the menu item's shortcut. It copies the current cell's
         ' value only.
-        Clipboard.SetText(DataGridView1.CurrentCell.Value)
+        If DataGridView1.CurrentCell IsNot Nothing Then
+            Dim cellText As String = Convert.ToString(DataGridView1.CurrentCell.Value)
+            If cellText.Length > 0 Then Clipboard.SetText(cellText)
+        End If
 
     End Sub
 
