@@ -19,7 +19,7 @@ Public Class Currentstock
     End Sub
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        On Error Resume Next
+        On Error GoTo LoadFailed
 
         connection.Open()
 
@@ -44,11 +44,19 @@ Public Class Currentstock
 
         ' Margins are in hundredths of an inch, so 200 leaves 2 inches on each side; on A4, about
         ' 8.27 inches wide, that leaves about 4.27 inches.
-        ReportViewer1.SetPageSettings(New Margins(200, 200, 200, 200), System.Drawing.Printing.PaperKind.A4)
+        Dim reportpage As New PageSettings()
+        reportpage.Margins = New Margins(200, 200, 200, 200)
+        reportpage.PaperSize = New PaperSize("A4", 827, 1169)
+        ReportViewer1.SetPageSettings(reportpage)
         ' Estimate lets the viewer show pages before counting them all.
         Me.ReportViewer1.PageCountMode = Microsoft.Reporting.WinForms.PageCountMode.Estimate
 
         Me.ReportViewer1.RefreshReport()
+        Exit Sub
+
+LoadFailed:
+        connection.Close()
+        MsgBox(Err.Description)
 
     End Sub
 

@@ -59,16 +59,6 @@ Namespace Microsoft.Reporting.WinForms
             _pageSettings = pageSettings
         End Sub
 
-        ''' <summary>The margins and paper kind Currentstock asks for, kept as the page settings.</summary>
-        Public Sub SetPageSettings(ByVal margins As Margins, ByVal paperKind As PaperKind)
-            Dim settings As New PageSettings()
-            settings.Margins = margins
-            Dim size As New PaperSize()
-            size.RawKind = CInt(paperKind)
-            settings.PaperSize = size
-            _pageSettings = settings
-        End Sub
-
         ' The text box has the focus and the mouse, so its key and mouse events are the viewer's.
         Private Sub txtReport_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtReport.KeyPress
             Me.OnKeyPress(e)
