@@ -19,16 +19,19 @@ Public Class EstimateReport
         Dim tempcontents As String = "delete * from TempContents"
         Com = New OleDbCommand(tempcontents, connection)
         connection.Open()
-        clintaddress = ""
-        clintplace = ""
-        clintphno = ""
-        Com.ExecuteNonQuery()
-        Com.Connection = connection
-        Com.CommandText = "delete * from Common"
-        Com.ExecuteNonQuery()
-        Com.CommandText = "delete * from TempCommon"
-        Com.ExecuteNonQuery()
-        connection.Close()
+        Try
+            clintaddress = ""
+            clintplace = ""
+            clintphno = ""
+            Com.ExecuteNonQuery()
+            Com.Connection = connection
+            Com.CommandText = "delete * from Common"
+            Com.ExecuteNonQuery()
+            Com.CommandText = "delete * from TempCommon"
+            Com.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' FormClosing runs before FormClosed, so TempCommon is already empty when FormClosed deletes
@@ -39,8 +42,11 @@ Public Class EstimateReport
         Dim deletingtempdata As String = "delete * from TempCommon"
         Com = New OleDbCommand(deletingtempdata, connection)
         connection.Open()
-        Com.ExecuteNonQuery()
-        connection.Close()
+        Try
+            Com.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
 
         Me.WindowState = FormWindowState.Normal
     End Sub
