@@ -4,6 +4,7 @@
 -- Column order follows the code's positional inserts ("insert into X values(...)"); names follow its SQL,
 -- DataRow("...") reads and the typed DataSets. Text columns are COLLATE NOCASE because Access compares text
 -- without case. Dates are DATETIME and hold the stand-in's sortable date text ("yyyy-MM-dd[ HH:mm:ss]").
+-- Fractions are DOUBLE, as in Access, so that a value read back matches the stored one when a row is updated.
 
 PRAGMA foreign_keys = OFF;
 
@@ -14,8 +15,8 @@ CREATE TABLE Inventory (
     Slno        TEXT COLLATE NOCASE,
     ItemName    TEXT COLLATE NOCASE NOT NULL PRIMARY KEY,
     Quantity    INTEGER,
-    Amount      REAL,
-    TotalAmount REAL
+    Amount      DOUBLE,
+    TotalAmount DOUBLE
 );
 CREATE INDEX Inventory_Slno ON Inventory(Slno);
 
@@ -33,8 +34,8 @@ CREATE TABLE Clint (
 
 -- Tax settings: totals above Amount are taxed at Percentage; cessenable = 1 adds a cess of 1% of the tax.
 CREATE TABLE Tax (
-    Amount     REAL,
-    Percentage REAL,
+    Amount     DOUBLE,
+    Percentage DOUBLE,
     cessenable INTEGER
 );
 
@@ -86,13 +87,13 @@ CREATE TABLE TempContents (
     Place      TEXT COLLATE NOCASE,
     Phno       TEXT COLLATE NOCASE,
     ItemName   TEXT COLLATE NOCASE NOT NULL PRIMARY KEY,
-    UnitPrice  REAL,
+    UnitPrice  DOUBLE,
     Quantity   INTEGER,
-    Amount     REAL,
-    tax        REAL,
-    taxamount  REAL,
-    cess       REAL,
-    cessamount REAL,
+    Amount     DOUBLE,
+    tax        DOUBLE,
+    taxamount  DOUBLE,
+    cess       DOUBLE,
+    cessamount DOUBLE,
     billno     INTEGER,
     Slno       TEXT COLLATE NOCASE,
     Tin        TEXT COLLATE NOCASE,
@@ -106,13 +107,13 @@ CREATE TABLE TempContentVH (
     Place      TEXT COLLATE NOCASE,
     Phno       TEXT COLLATE NOCASE,
     ItemName   TEXT COLLATE NOCASE,
-    UnitPrice  REAL,
+    UnitPrice  DOUBLE,
     Quantity   INTEGER,
-    Amount     REAL,
-    tax        REAL,
-    taxamount  REAL,
-    cess       REAL,
-    cessamount REAL,
+    Amount     DOUBLE,
+    tax        DOUBLE,
+    taxamount  DOUBLE,
+    cess       DOUBLE,
+    cessamount DOUBLE,
     billno     INTEGER,
     Slno       TEXT COLLATE NOCASE,
     Tin        TEXT COLLATE NOCASE,
@@ -121,20 +122,20 @@ CREATE TABLE TempContentVH (
 -- Bill totals: insert into Common values(date, discount, tax, total, cess).
 CREATE TABLE Common (
     "Date"   DATETIME,
-    Discount REAL,
-    Tax      REAL,
-    Total    REAL,
-    Cess     REAL
+    Discount DOUBLE,
+    Tax      DOUBLE,
+    Total    DOUBLE,
+    Cess     DOUBLE
 );
 -- Bill header of the bill reports: insert into TempCommon values(date, Inventory.TextBox8 | ' asd ', discount, tax,
 -- total, cess).
 CREATE TABLE TempCommon (
     "Date"   DATETIME,
     Remarks  TEXT COLLATE NOCASE,
-    Discount REAL,
-    Tax      REAL,
-    Total    REAL,
-    Cess     REAL
+    Discount DOUBLE,
+    Tax      DOUBLE,
+    Total    DOUBLE,
+    Cess     DOUBLE
 );
 -- Bill lines of the bill reports (insert into SalesReport select ... from Tempcontents, 20 columns).
 CREATE TABLE SalesReport (
@@ -144,16 +145,16 @@ CREATE TABLE SalesReport (
     Place      TEXT COLLATE NOCASE,
     Phno       TEXT COLLATE NOCASE,
     Quantity   INTEGER,
-    UnitPrice  REAL,
-    Amount     REAL,
-    tax        REAL,
-    taxamount  REAL,
-    cess       REAL,
-    cessamount REAL,
+    UnitPrice  DOUBLE,
+    Amount     DOUBLE,
+    tax        DOUBLE,
+    taxamount  DOUBLE,
+    cess       DOUBLE,
+    cessamount DOUBLE,
     billno     INTEGER,
     Slno       TEXT COLLATE NOCASE,
     amtinword  TEXT COLLATE NOCASE,
-    total      REAL,
+    total      DOUBLE,
     invoiceno  INTEGER,
     Tin        TEXT COLLATE NOCASE,
     Pin        TEXT COLLATE NOCASE,
@@ -168,16 +169,16 @@ CREATE TABLE Daybook (
     Place      TEXT COLLATE NOCASE,
     Phno       TEXT COLLATE NOCASE,
     Quantity   INTEGER,
-    UnitPrice  REAL,
-    Amount     REAL,
-    tax        REAL,
-    taxamount  REAL,
-    cess       REAL,
-    cessamount REAL,
+    UnitPrice  DOUBLE,
+    Amount     DOUBLE,
+    tax        DOUBLE,
+    taxamount  DOUBLE,
+    cess       DOUBLE,
+    cessamount DOUBLE,
     billno     INTEGER,
     Slno       TEXT COLLATE NOCASE,
     amtinword  TEXT COLLATE NOCASE,
-    total      REAL,
+    total      DOUBLE,
     invoiceno  INTEGER,
     Tin        TEXT COLLATE NOCASE,
     Pin        TEXT COLLATE NOCASE
@@ -191,12 +192,12 @@ CREATE TABLE Ledjure (
     DATE      DATETIME,
     Slno      TEXT COLLATE NOCASE,
     ItemName  TEXT COLLATE NOCASE,
-    Quantity  REAL,
-    UnitPrice REAL,
+    Quantity  DOUBLE,
+    UnitPrice DOUBLE,
     Type      TEXT COLLATE NOCASE,
-    Debit     REAL,
-    Credit    REAL,
-    Balance   REAL,
+    Debit     DOUBLE,
+    Credit    DOUBLE,
+    Balance   DOUBLE,
     Account   TEXT COLLATE NOCASE DEFAULT ''
 );
 CREATE INDEX Ledjure_DATE ON Ledjure(DATE);
@@ -213,17 +214,17 @@ CREATE TABLE PurchaseTMP (
     Phno       TEXT COLLATE NOCASE,
     Slno       TEXT COLLATE NOCASE,
     ItemName   TEXT COLLATE NOCASE NOT NULL PRIMARY KEY,
-    Prise      REAL,
+    Prise      DOUBLE,
     Qty        INTEGER,
-    Amount     REAL,
-    Dis        REAL,
-    DisAmt     REAL,
-    Tax        REAL,
-    TaxAmt     REAL,
-    Cess       REAL,
-    CessAmt    REAL,
-    Total      REAL,
-    GTotal     REAL
+    Amount     DOUBLE,
+    Dis        DOUBLE,
+    DisAmt     DOUBLE,
+    Tax        DOUBLE,
+    TaxAmt     DOUBLE,
+    Cess       DOUBLE,
+    CessAmt    DOUBLE,
+    Total      DOUBLE,
+    GTotal     DOUBLE
 );
 -- Posted purchases (insert into purchase select ... ,? as Dealer from PurchaseTMP); Dealer 1 = registered dealer.
 CREATE TABLE Purchase (
@@ -235,17 +236,17 @@ CREATE TABLE Purchase (
     Phno       TEXT COLLATE NOCASE,
     Slno       TEXT COLLATE NOCASE,
     ItemName   TEXT COLLATE NOCASE,
-    Prise      REAL,
+    Prise      DOUBLE,
     Qty        INTEGER,
-    Amount     REAL,
-    Dis        REAL,
-    DisAmt     REAL,
-    Tax        REAL,
-    TaxAmt     REAL,
-    Cess       REAL,
-    CessAmt    REAL,
-    Total      REAL,
-    GTotal     REAL,
+    Amount     DOUBLE,
+    Dis        DOUBLE,
+    DisAmt     DOUBLE,
+    Tax        DOUBLE,
+    TaxAmt     DOUBLE,
+    Cess       DOUBLE,
+    CessAmt    DOUBLE,
+    Total      DOUBLE,
+    GTotal     DOUBLE,
     Dealer     INTEGER
 );
 -- Return being made: a return number and the purchase line it takes back.
@@ -259,17 +260,17 @@ CREATE TABLE PurchaseRtTMP (
     Phno       TEXT COLLATE NOCASE,
     Slno       TEXT COLLATE NOCASE,
     ItemName   TEXT COLLATE NOCASE,
-    Prise      REAL,
+    Prise      DOUBLE,
     Qty        INTEGER,
-    Amount     REAL,
-    Dis        REAL,
-    DisAmt     REAL,
-    Tax        REAL,
-    TaxAmt     REAL,
-    Cess       REAL,
-    CessAmt    REAL,
-    Total      REAL,
-    GTotal     REAL
+    Amount     DOUBLE,
+    Dis        DOUBLE,
+    DisAmt     DOUBLE,
+    Tax        DOUBLE,
+    TaxAmt     DOUBLE,
+    Cess       DOUBLE,
+    CessAmt    DOUBLE,
+    Total      DOUBLE,
+    GTotal     DOUBLE
 );
 -- Posted returns (insert into purchaseRt select ... from PurchaseRtTMP).
 CREATE TABLE PurchaseRt (
@@ -282,17 +283,17 @@ CREATE TABLE PurchaseRt (
     Phno       TEXT COLLATE NOCASE,
     Slno       TEXT COLLATE NOCASE,
     ItemName   TEXT COLLATE NOCASE,
-    Prise      REAL,
+    Prise      DOUBLE,
     Qty        INTEGER,
-    Amount     REAL,
-    Dis        REAL,
-    DisAmt     REAL,
-    Tax        REAL,
-    TaxAmt     REAL,
-    Cess       REAL,
-    CessAmt    REAL,
-    Total      REAL,
-    GTotal     REAL,
+    Amount     DOUBLE,
+    Dis        DOUBLE,
+    DisAmt     DOUBLE,
+    Tax        DOUBLE,
+    TaxAmt     DOUBLE,
+    Cess       DOUBLE,
+    CessAmt    DOUBLE,
+    Total      DOUBLE,
+    GTotal     DOUBLE,
     Dealer     INTEGER
 );
 
@@ -399,7 +400,7 @@ CREATE TABLE InventoryReport (
     Slno     TEXT COLLATE NOCASE,
     ItemName TEXT COLLATE NOCASE,
     Quantity INTEGER,
-    Amount   REAL
+    Amount   DOUBLE
 );
 -- Filled by pandl, Trading and Balancesheet for their printouts (sdate and edate: the period, as date text).
 CREATE TABLE rptpandl (
@@ -407,30 +408,30 @@ CREATE TABLE rptpandl (
     edate    TEXT COLLATE NOCASE,
     SLNO     TEXT COLLATE NOCASE,
     ITEMNAME TEXT COLLATE NOCASE,
-    QUANTITY REAL,
-    UNITPRICE REAL,
+    QUANTITY DOUBLE,
+    UNITPRICE DOUBLE,
     TYPE     TEXT COLLATE NOCASE,
-    CREDIT   REAL,
-    DEBIT    REAL
+    CREDIT   DOUBLE,
+    DEBIT    DOUBLE
 );
 CREATE TABLE rpttrading (
     sdate    TEXT COLLATE NOCASE,
     edate    TEXT COLLATE NOCASE,
     SLNO     TEXT COLLATE NOCASE,
     ITEMNAME TEXT COLLATE NOCASE,
-    QUANTITY REAL,
-    UNITPRICE REAL,
+    QUANTITY DOUBLE,
+    UNITPRICE DOUBLE,
     TYPE     TEXT COLLATE NOCASE,
-    CREDIT   REAL,
-    DEBIT    REAL
+    CREDIT   DOUBLE,
+    DEBIT    DOUBLE
 );
 CREATE TABLE rptbalancesheet (
     sdate       TEXT COLLATE NOCASE,
     edate       TEXT COLLATE NOCASE,
     SLNO        TEXT COLLATE NOCASE,
     TYPE        TEXT COLLATE NOCASE,
-    ASSETS      REAL,
-    LIABILITIES REAL
+    ASSETS      DOUBLE,
+    LIABILITIES DOUBLE
 );
 -- Nothing in the code fills the client, daybook and ledger reports' sources: they are queries over the tables.
 CREATE VIEW ClintReport AS SELECT * FROM Clint;

@@ -13,18 +13,18 @@ Partial Public Class Inventory
         ' Closed first because every step below calls Open itself, and Open on a connection that
         ' is already open throws.
         connection.Close()
-        ' From here on, a statement that fails is skipped and the handler carries on with the next
-        ' one.
-        On Error Resume Next
+        ' From here on, a statement that fails stops the save and shows the error, except where a
+        ' step below skips its own failures.
+        On Error GoTo SaveFailed
         ' The insert-select statements below read TempContents, not the grid, so any edits not yet
         ' pushed here would be left out of the saved bill.
         dataadapter5.Update(set5, "TempContents")
-        stramtcalc(Val(TextBox7.Text))
         totalamountcalc()
         actualtotamountcalc()
         cess()
         ' TextBox7 must hold the final total before the Common and TempCommon inserts read it.
         TextBox7.Text = actualtotalamount
+        stramtcalc(Val(TextBox7.Text))
         ' A minimized report window means a bill is still open from an earlier save. It is
         ' restored and this save stops, so the same bill is not written twice.
         If SalesReport.WindowState = FormWindowState.Minimized Or SalesReportInvoice.WindowState = FormWindowState.Minimized Then
@@ -103,6 +103,7 @@ Partial Public Class Inventory
         Command5.CommandText = "insert into Billno values (" & billno & ")"
         On Error Resume Next
         Command5.ExecuteNonQuery()
+        On Error GoTo SaveFailed
         ' One Sales row per bill line, with the line amount in Credit.
         Command5.CommandText = "insert into Ledjure select DATE,Slno,ItemName,Quantity,UnitPrice,'Sales' as Type,0 as Debit,Amount as Credit,0 as Balance,'' as Account from tempcontents"
         Command5.ExecuteNonQuery()
@@ -120,7 +121,10 @@ Partial Public Class Inventory
         Command5.CommandText = "insert into Ledjure values('" & dtpicker.Value & "' ,'','',0,0,'Discount',?,0,0,'')"
         Command5.Parameters.Clear()
         Command5.Parameters.AddWithValue("?", TextBox5.Text)
+        ' The discount box is empty until a discount is given; that row is skipped.
+        On Error Resume Next
         Command5.ExecuteNonQuery()
+        On Error GoTo SaveFailed
         Command5.Parameters.Clear()
         connection.Close()
 
@@ -160,6 +164,7 @@ Partial Public Class Inventory
             ' Only the first row with that item name is lowered. If no row matches, this line
             ' fails, is skipped, and stock is left as it was.
             dataTableDataSet2.Rows(0).Item("Quantity") = dataTableDataSet2.Rows(0).Item("Quantity") - Val(DataGridView3.Item(7, I).Value)
+            On Error GoTo SaveFailed
             dataadapter4.Update(dataTableDataSet2)
             connection.Close()
         Next
@@ -204,6 +209,9 @@ Partial Public Class Inventory
                 Call Button10_Click(sender, e)
             End If
         End If
+SaveCleanup:
+        ' The report table is emptied and the autosave started even after a failed save.
+        On Error Resume Next
         Dim command As OleDbCommand
         command = New OleDbCommand
         connection.Open()
@@ -214,6 +222,11 @@ Partial Public Class Inventory
         InventoryManager1.BackgroundWorker1.RunWorkerAsync()
         ProgressBar1.Value = 100
         Button8.Enabled = True
+        Exit Sub
+SaveFailed:
+        connection.Close()
+        MsgBox(Err.Description, MsgBoxStyle.Critical, "Error")
+        Resume SaveCleanup
     End Sub
 
     Private Sub DataGridView3_RowsAdded(ByVal sender As Object, _
