@@ -93,7 +93,9 @@ Partial Public Class Inventory
 
 
             ' Column 4 is column 2 times column 3, so values of 4 and 2.5 give 10.
-            DataGridView1.Item(4, i).Value = DataGridView1.Item(2, i).Value * DataGridView1.Item(3, i).Value
+            Dim total As Object = Nothing
+            total = DataGridView1.Item(2, i).Value * DataGridView1.Item(3, i).Value
+            DataGridView1.Item(4, i).Value = total
 
 
         Next
@@ -285,6 +287,7 @@ Partial Public Class Inventory
             Next
             m_streams = Nothing
         End If
+        MyBase.Dispose()
     End Sub
     ''' <summary>
     ''' Runs on the worker thread. The sales report is loaded before the temporary tables are
@@ -300,6 +303,7 @@ Partial Public Class Inventory
         Dim cmd1 As OleDb.OleDbCommand = New OleDbCommand(del, connection)
         ' The connection stays open for all three deletes and is closed at the end of this method.
         connection.Open()
+        Try
 
         cmd1.ExecuteNonQuery()
         cmd1.Connection = connection
@@ -309,7 +313,9 @@ Partial Public Class Inventory
         cmd1.CommandText = "delete * from TempCommon"
         cmd1.ExecuteNonQuery()
 
+        Finally
         connection.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -324,6 +330,7 @@ Partial Public Class Inventory
         Dim del As String = "delete * from TempContents"
         Dim cmd1 As OleDb.OleDbCommand = New OleDbCommand(del, connection)
         connection.Open()
+        Try
 
         cmd1.ExecuteNonQuery()
         cmd1.Connection = connection
@@ -343,7 +350,9 @@ Partial Public Class Inventory
             invoice += 1
             invoicesave()
         End If
+        Finally
         connection.Close()
+        End Try
     End Sub
 
     Private Sub Inventory_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
