@@ -220,7 +220,7 @@ L1:
         j = Val(DataGridView1.RowCount.ToString)
         Dim query1 As String
         Dim com1 As OleDbCommand
-        For i = 0 To j
+        For i = 0 To j - 1
             query1 = "insert into InventoryReport values(?,?,?,?)"
             com1 = New OleDbCommand(query1, connection)
             ' Each of the first four cells is joined to an empty string, so it is stored as text.
