@@ -237,6 +237,7 @@ Partial Public Class Inventory
             Dim rec As New RectangleF(TabControl1.Left, TabControl1.Top, TabControl1.Width, tabPage.Bounds.Top - 2)
             br = New SolidBrush(Me.BackColor)
             graphic.FillRectangle(br, rec)
+            br.Dispose()
         End If
 
         If (TabControl1.SelectedIndex = e.Index) Then
@@ -244,11 +245,13 @@ Partial Public Class Inventory
             br1 = New SolidBrush(Color.WhiteSmoke)
             br = New SolidBrush(Me.BackColor)
             graphic.FillRectangle(br, e.Bounds)
+            br.Dispose()
             tabTextArea.Offset(0, 1)
             br = New SolidBrush(Me.BackColor)
             graphic.FillRectangle(br, tabArea)
-            graphic.DrawString(tabText, TabControl1.Font, br, tabTextArea, stringFormat)
+            graphic.DrawString(tabText, TabControl1.Font, Brushes.Black, tabTextArea, stringFormat)
             br1.Dispose()
+            br.Dispose()
         Else
             br = New SolidBrush(Me.BackColor)
             tabTextArea = New RectangleF(e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height + 2)
@@ -610,11 +613,13 @@ Partial Public Class Inventory
                     TextBox15.Text = datatab.Rows(0).Item("Quantity")
                 Else
 
-                    ' No exact match: price and quantity show 0 and the serial box is emptied,
-                    ' which raises its TextChanged handler as well.
+                    ' No exact match: price and quantity show 0 and the serial box is emptied
+                    ' without running its TextChanged lookup, so the typed name is kept.
                     TextBox14.Text = 0
                     TextBox15.Text = 0
+                    RemoveHandler TextBox2.TextChanged, AddressOf TextBox2_TextChanged
                     TextBox2.Text = ""
+                    AddHandler TextBox2.TextChanged, AddressOf TextBox2_TextChanged
                     TextBox1.Text = 0
 
                 End If
@@ -662,7 +667,9 @@ Partial Public Class Inventory
 
                     TextBox14.Text = 0
                     TextBox15.Text = 0
+                    RemoveHandler combobox7.TextChanged, AddressOf combobox7_TextChanged
                     combobox7.Text = ""
+                    AddHandler combobox7.TextChanged, AddressOf combobox7_TextChanged
                     TextBox1.Text = 0
 
                 End If
