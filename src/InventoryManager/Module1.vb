@@ -138,6 +138,7 @@ last:
         connection.Open()
         tablename.Clear()
         sqladapter.Fill(tablename)
+        connection.Close()
 
         Dim checkamount As Double = Val(tablename.Rows(0)("Amount").ToString)
         If totalamount > checkamount Then
@@ -194,12 +195,14 @@ last:
             datatable.Clear()
             sqladapter.Fill(datatable)
             On Error GoTo finalstep
+            clintphno = ""
+            clintplace = ""
             clintaddress = datatable.Rows(0)("Address")
             clintphno = datatable.Rows(0)("Phno")
             clintplace = datatable.Rows(0)("Place")
             GoTo lastt
-' When no client row is found or a field is null, only clintaddress is cleared; clintphno and
-' clintplace keep earlier values.
+' When no client row is found or a field is null, clintaddress is cleared; clintphno and
+' clintplace were blanked first, so no earlier client's values are kept.
 finalstep:
             clintaddress = ""
 lastt:
@@ -255,6 +258,7 @@ lastt:
         Dim commandbuilder As New OleDbCommandBuilder(sqladapter)
         datatable.Clear()
         sqladapter.Fill(datatable)
+        connection.Close()
         dir = datatable.Rows(0)("Dir")
 
         If datatable.Rows(0)("Dir") = "" Then
@@ -473,7 +477,7 @@ noclint:
 
 
         If decimalval > 0 Then
-            decimalval = decimalval * 100
+            decimalval = Math.Round(CDbl(decimalval) * 100)
             ' Below ten paise, a single word is used: .05 gives " Five Paise".
             If decimalval < 10 Then
                 decstr = str & " And" & one(Int(decimalval)) & " Paise"
@@ -588,6 +592,7 @@ noclint:
 
         ' Draw the report content
         ev.Graphics.DrawImage(pageImage, adjustedRect)
+        pageImage.Dispose()
 
         ' Prepare for the next page. 
         m_currentPageIndex += 1
