@@ -28,6 +28,7 @@ Partial Public Class Purchase
     Private Sub DataGridView2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView2.KeyPress
         ' Enter and a double-click copy the same grid columns into the same fields. Change both
         ' together.
+        On Error Resume Next
         If Asc(e.KeyChar) = HTTOPLEFT Then
             Me.TextBox21.Text = DataGridView2.CurrentRow.Cells("Slno").Value
             Me.TextBox20.Text = DataGridView2.CurrentRow.Cells("ItemName").Value
