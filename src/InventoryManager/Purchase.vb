@@ -82,13 +82,14 @@ Partial Public Class Purchase
     End Sub
 
     Private Sub ListView5_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles ListView5.KeyPress
-        If Asc(e.KeyChar) = HTTOPLEFT Then
+        If Asc(e.KeyChar) = HTTOPLEFT AndAlso ListView5.SelectedItems.Count > 0 Then
             ' A row must be selected first. SelectedItems(0) throws when nothing is highlighted.
             TextBox1.Text = ListView5.SelectedItems(0).Text
             ' The date text shown in the list is turned back into a date. It must parse under the
             ' current culture, or the assignment throws.
             DateTimePicker1.Value = ListView5.SelectedItems(0).SubItems(1).Text
             connection.Open()
+            Try
             Command.Connection = connection
             ' OLE DB parameters are matched by position, not by name. They must be added in the
             ' same order as the ? marks: bill number first, then date.
@@ -127,6 +128,7 @@ Partial Public Class Purchase
             ' values.
             Command.Parameters.Clear()
             DataGridView1.DataSource = DTABLE
+            TextBox14.Text = 0
             For T = 0 To DataGridView1.RowCount - 1
                 ' Column 4 is Amount. Val reads the leading number in the text and gives 0 for
                 ' blank text. For example, amounts 50 and 30 add 80 to whatever TextBox14 holds.
@@ -134,7 +136,9 @@ Partial Public Class Purchase
             Next
             Button2.Enabled = False
             DataGridView1.AllowUserToDeleteRows = False
-            connection.Close()
+            Finally
+                connection.Close()
+            End Try
             ListView5.Visible = False
         End If
     End Sub
