@@ -17,10 +17,10 @@ Public Class Restore
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        OpenFileDialog1.ShowDialog()
-        ' The dialog result is ignored, so on Cancel the box keeps the default name imbackup.accdb
-        ' or the previous choice.
-        TextBox1.Text = OpenFileDialog1.FileName
+        ' Only a confirmed choice is copied into the box; on Cancel it keeps its previous contents.
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            TextBox1.Text = OpenFileDialog1.FileName
+        End If
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
