@@ -16,8 +16,11 @@ Public Class SalesReportPrevious
         Dim query As String = "delete * from SalesReport"
         Dim command99 As OleDb.OleDbCommand = New OleDb.OleDbCommand(query, connection)
         connection.Open()
-        command99.ExecuteNonQuery()
-        connection.Close()
+        Try
+            command99.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' FormClosing runs before FormClosed, so TempCommon is emptied here first and SalesReport
@@ -28,8 +31,11 @@ Public Class SalesReportPrevious
         Dim query As String = "delete * from TempCommon"
         Dim command99 As OleDb.OleDbCommand = New OleDb.OleDbCommand(query, connection)
         connection.Open()
-        command99.ExecuteNonQuery()
-        connection.Close()
+        Try
+            command99.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
         ' 0 is FormWindowState.Normal, so the window leaves its minimized or maximized state as it
         ' closes.
         Me.WindowState = 0
