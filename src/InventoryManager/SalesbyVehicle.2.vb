@@ -378,10 +378,13 @@ Partial Public Class SalesbyVehicle
         command.Parameters.AddWithValue("?", TextBox54.Text)
         command.Parameters.AddWithValue("?", TextBox55.Text)
         connection.Open()
+        Try
         ' The timeout is in seconds. It only has to be set before ExecuteNonQuery runs.
         command.CommandTimeout = 1000
         command.ExecuteNonQuery()
+        Finally
         connection.Close()
+        End Try
     End Sub
 
     Private Sub Button1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseClick
@@ -647,7 +650,7 @@ Partial Public Class SalesbyVehicle
         sHeaderText = oTabPage.Text
         ' State 0 is DrawItemState.None. In that case the strip above the pages is filled with the
         ' form's back colour.
-        If e.State = 0 Then Dim rect As New RectangleF(TabControl1.Left, TabControl1.Top, TabControl1.Width, oTabPage.Bounds.Top - 2) : oBrush = New SolidBrush(Me.BackColor) : g.FillRectangle(oBrush, rect)
+        If e.State = 0 Then Dim rect As New RectangleF(TabControl1.Left, TabControl1.Top, TabControl1.Width, oTabPage.Bounds.Top - 2) : oBrush = New SolidBrush(Me.BackColor) : g.FillRectangle(oBrush, rect) : oBrush.Dispose()
         ' Both branches paint the header in the form's back colour. Only the unselected branch
         ' draws its text in black, 3 pixels lower.
         If TabControl1.SelectedIndex = e.Index Then
@@ -655,10 +658,12 @@ Partial Public Class SalesbyVehicle
             b = New SolidBrush(Color.WhiteSmoke)
             oBrush = New SolidBrush(Me.BackColor)
             g.FillRectangle(oBrush, e.Bounds)
+            oBrush.Dispose()
             rtTabHeader.Offset(0, 1)
             oBrush = New SolidBrush(Me.BackColor)
             g.FillRectangle(oBrush, rtAllTabs)
-            g.DrawString(sHeaderText, TabControl1.Font, oBrush, rtTabHeader, oStringFormat)
+            oBrush.Dispose()
+            g.DrawString(sHeaderText, TabControl1.Font, b, rtTabHeader, oStringFormat)
             b.Dispose()
         Else
             oBrush = New SolidBrush(Me.BackColor)
@@ -765,9 +770,9 @@ Partial Public Class SalesbyVehicle
     End Sub
 
     Private Sub ListView1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListView1.KeyPress
-        If Asc(e.KeyChar) = 13 Then
-            ' A row must be selected; pressing Enter with nothing selected makes SelectedItems(0)
-            ' throw. Sub-item 0 goes to TextBox3 and sub-item 1 to TextBox4, so the list columns
+        If Asc(e.KeyChar) = 13 AndAlso ListView1.SelectedItems.Count > 0 Then
+            ' Enter does nothing when no row is selected.
+            ' Sub-item 0 goes to TextBox3 and sub-item 1 to TextBox4, so the list columns
             ' must keep that order.
             TextBox3.Text = ListView1.SelectedItems(0).SubItems.Item(0).Text
             TextBox4.Text = ListView1.SelectedItems(0).SubItems.Item(1).Text
@@ -786,6 +791,7 @@ Partial Public Class SalesbyVehicle
 
     Private Sub TabPage1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage1.Enter
         connection.Open()
+        Try
         ' Opens the shared connection for this read; it is closed again at the end of the handler.
         Dim tempadapter As New OleDb.OleDbDataAdapter
         Dim tempdatatable As New DataTable
@@ -809,7 +815,9 @@ Partial Public Class SalesbyVehicle
         ' and Select throws ArgumentOutOfRangeException.
         TextBox1.Select(4 - billno.ToString.Length, billno.ToString.Length)
         TextBox1.SelectedText = billno
+        Finally
         connection.Close()
+        End Try
 
     End Sub
 
