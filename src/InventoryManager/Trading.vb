@@ -93,6 +93,7 @@ Public Class Trading
     Private sdate As Date
     Private edate As Date
     Private tdate As Date
+    Private label8Color As Color
 
     ''' <summary>
     ''' Win32 message and hit-test codes passed to SendMessage in MoveForm and ResizeForm.
@@ -273,7 +274,8 @@ Public Class Trading
         edate = New Date(tdate.Year, 3, 31)
         Label2.Visible = True
         Label2.Text = "Trading Account for " + sdate.ToShortDateString + " To " + edate.ToShortDateString
-        ' The connection opens outside the Try. The Catch swallows every error, so the Close after
+        label8Color = Label8.ForeColor
+        ' The connection opens outside the Try. The Catch handles every error, so the Close after
         ' the Try is always reached once the Open succeeds.
         connection.Open()
 
@@ -351,8 +353,11 @@ Public Class Trading
                 Label8.Text = "Rs " + ((Val(dataset2.Rows(0)("sdebit")) - Val(dataset2.Rows(0)("scredit"))).ToString)
                 Label8.ForeColor = Color.DarkRed
             End If
-        Catch
+        Catch ex As Exception
             ' On any failure, the grid is unbound and every total shows zero.
+            If TypeOf ex Is OleDbException Then
+                MessageBox.Show(ex.Message)
+            End If
             DataGridView1.DataSource = Nothing
             TextBox1.Text = 0
             TextBox2.Text = 0
@@ -432,6 +437,7 @@ Public Class Trading
             If Convert.ToDouble(TextBox3.Text) > 0 Then
                 Label7.Text = "GROSS PROFFIT :"
                 Label8.Text = "Rs " + TextBox3.Text.ToString
+                Label8.ForeColor = label8Color
             Else
                 Label7.Text = "GROSS LOSS :"
                 Label8.Text = "Rs " + ((Val(dataset2.Rows(0)("sdebit")) - Val(dataset2.Rows(0)("scredit"))).ToString)
@@ -490,7 +496,10 @@ Public Class Trading
     End Sub
 
     Private Sub CopyToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopyToolStripMenuItem.Click
-        Clipboard.SetText(DataGridView1.CurrentCell.Value)
+        Dim cellText As String = If(DataGridView1.CurrentCell Is Nothing, "", Convert.ToString(DataGridView1.CurrentCell.Value))
+        If cellText <> "" Then
+            Clipboard.SetText(cellText)
+        End If
     End Sub
 
     Private Sub Ledjure_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
