@@ -247,14 +247,15 @@ Public Class pandl
     Dim sdate As Date
     Dim edate As Date
     Dim tdate As Date
+    Dim label8Color As Color
     Private Sub Ledjure_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The financial year runs 1 April to 31 March of the next year. Load always starts from
-        ' April of the current calendar year, whatever today's month. The strings are parsed in
-        ' the current culture, so they read as month/day only where the culture puts the month
-        ' first.
-        sdate = Convert.ToDateTime("04/01/" & Date.Now.Year.ToString())
+        ' April of the current calendar year, whatever today's month. The dates are built from
+        ' their parts, so the culture does not change them.
+        sdate = New Date(Date.Now.Year, 4, 1)
         tdate = Date.Now.AddYears(1)
-        edate = Convert.ToDateTime("03/31/" & tdate.Year.ToString())
+        edate = New Date(tdate.Year, 3, 31)
+        label8Color = Label8.ForeColor
 
         Label2.Visible = True
         Label2.Text = "P&&L Account for " & sdate.ToShortDateString & " To " & edate.ToShortDateString
@@ -286,6 +287,7 @@ Public Class pandl
             Else
                 Label7.Text = "GROSS PROFFIT :"
                 Label8.Text = "Rs " & (Val(dataset2.Rows(0).Item("scredit")) - Val(dataset2.Rows(0).Item("sdebit"))).ToString
+                Label8.ForeColor = label8Color
             End If
         Catch
         End Try
@@ -337,7 +339,12 @@ Public Class pandl
             Command.Parameters.Clear()
             Command.Parameters.Add("@sdate", OleDbType.VarWChar).Value = (sdate).ToShortDateString
             Command.Parameters.Add("@edate", OleDbType.VarWChar).Value = (edate).ToShortDateString
-            Command.ExecuteNonQuery()
+            Try
+                Command.ExecuteNonQuery()
+            Catch
+                connection.Close()
+                Throw
+            End Try
         End Try
 
         Try
@@ -383,6 +390,7 @@ Public Class pandl
                     If Val(TextBox3.Text) > 0 Then
                         Label10.Text = "NET PROFFIT :"
                         Label9.Text = "Rs " & TextBox3.Text
+                        Label9.ForeColor = Color.LightGreen
                     Else
                         Label10.Text = "NET LOSS :"
                         If Val(dataset3.Rows(0).Item("spcredit")) - Val(TextBox2.Text) < 0 Then
@@ -429,6 +437,7 @@ Public Class pandl
                     If Val(TextBox3.Text) > 0 Then
                         Label10.Text = "NET PROFFIT :"
                         Label9.Text = "Rs " & TextBox3.Text
+                        Label9.ForeColor = Color.LightGreen
 
                     Else
                         Label10.Text = "NET LOSS :"
@@ -445,6 +454,7 @@ Public Class pandl
                         TextBox2.Text = Val(dataset2.Rows(0).Item("scredit")) - Val(dataset2.Rows(0).Item("sdebit"))
                         Label10.Text = "NET PROFFIT :"
                         Label9.Text = "Rs " & TextBox2.Text
+                        Label9.ForeColor = Color.LightGreen
                     Catch
                         TextBox1.Text = 0
                         TextBox2.Text = 0
@@ -481,9 +491,9 @@ Public Class pandl
         ' Only the picker's year is used, since it displays yyyy alone. Example: 2023 gives 1
         ' April 2023 to 31 March 2024. Everything after this repeats Load, so changes to the
         ' statement must be made in both places.
-        sdate = Convert.ToDateTime("04/01/" & DateTimePicker1.Value.Year.ToString())
+        sdate = New Date(DateTimePicker1.Value.Year, 4, 1)
         tdate = DateTimePicker1.Value.AddYears(1)
-        edate = Convert.ToDateTime("03/31/" & tdate.Year.ToString())
+        edate = New Date(tdate.Year, 3, 31)
 
         Label2.Visible = True
         Label2.Text = "P&&L Account for " & sdate.ToShortDateString & " To " & edate.ToShortDateString
@@ -508,8 +518,11 @@ Public Class pandl
             Else
                 Label7.Text = "GROSS PROFFIT :"
                 Label8.Text = "Rs " & (Val(dataset2.Rows(0).Item("scredit")) - Val(dataset2.Rows(0).Item("sdebit"))).ToString
+                Label8.ForeColor = label8Color
             End If
         Catch
+            Label7.Text = ""
+            Label8.Text = ""
         End Try
         Try
             Command.CommandText = "select DATE,SLNO,ITEMNAME,QUANTITY,UNITPRICE,TYPE,CREDIT,DEBIT from Ledjure where date between ? and ?  and Account='P&L'"
@@ -580,6 +593,7 @@ Public Class pandl
                     If Val(TextBox3.Text) > 0 Then
                         Label10.Text = "NET PROFFIT :"
                         Label9.Text = "Rs " & TextBox3.Text
+                        Label9.ForeColor = Color.LightGreen
                     Else
                         Label10.Text = "NET LOSS :"
                         If Val(dataset3.Rows(0).Item("spcredit")) - Val(TextBox2.Text) < 0 Then
@@ -620,6 +634,7 @@ Public Class pandl
                     If Val(TextBox3.Text) > 0 Then
                         Label10.Text = "NET PROFFIT :"
                         Label9.Text = "Rs " & TextBox3.Text
+                        Label9.ForeColor = Color.LightGreen
 
                     Else
                         Label10.Text = "NET LOSS :"
@@ -636,6 +651,7 @@ Public Class pandl
                         TextBox2.Text = Val(dataset2.Rows(0).Item("scredit")) - Val(dataset2.Rows(0).Item("sdebit"))
                         Label10.Text = "NET PROFFIT :"
                         Label9.Text = "Rs " & TextBox2.Text
+                        Label9.ForeColor = Color.LightGreen
                     Catch
                         TextBox1.Text = 0
                         TextBox2.Text = 0
