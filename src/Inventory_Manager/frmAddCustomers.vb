@@ -49,6 +49,8 @@ Public Class frmAddCustomers
     ''' </summary>
     Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Dim DRSaveCustomers As DataRow
+        Dim vrOldCustomer As Object() = Nothing
+        Dim vrOldBalance As Double = 0
         If vrCustomerEditCall = 1 Then
             ' The credit limit is checked before the delete so a bad value leaves the stored buyer
             ' untouched.
@@ -59,6 +61,8 @@ Public Class frmAddCustomers
             taSaveCustomers.Connection.ConnectionString += ";Password=YOUR_DATABASE_PASSWORD"
             taSaveCustomers.Fill(DsSaveCustomers.tblCustomer, txtCustomerID.Text)
             If DsSaveCustomers.tblCustomer.Rows.Count > 0 Then
+                vrOldCustomer = DsSaveCustomers.tblCustomer.Rows(0).ItemArray
+                vrOldBalance = Val(DsSaveCustomers.tblCustomer.Rows(0)("BalanceLimit") & "")
                 DsSaveCustomers.tblCustomer.Rows(0).Delete()
                 taSaveCustomers.Update(DsSaveCustomers.tblCustomer)
             End If
@@ -100,14 +104,23 @@ Public Class frmAddCustomers
                             DRSaveCustomers("BalanceLimit") = txtCreditLimit.Text
                         Else
                             ' On edit, old limit 500 and new limit 800 give a difference of 300,
-                            ' and 300 + 500 stores 800, the new limit.
+                            ' and 300 is added to the stored balance.
                             Dim vrLimitToAdd As String = Val(txtCreditLimit.Text) - Val(vrPickCredLimToAdd)
-                            DRSaveCustomers("BalanceLimit") = Val(vrLimitToAdd) + Val(vrPickCredLimToAdd)
+                            DRSaveCustomers("BalanceLimit") = Val(vrLimitToAdd) + vrOldBalance
                         End If
                         DRSaveCustomers("CreditWarning") = vrCreditWarning
 
-                        DsSaveCustomers.tblCustomer.Rows.Add(DRSaveCustomers)
-                        taSaveCustomers.Update(DsSaveCustomers.tblCustomer)
+                        Try
+                            DsSaveCustomers.tblCustomer.Rows.Add(DRSaveCustomers)
+                            taSaveCustomers.Update(DsSaveCustomers.tblCustomer)
+                        Catch ex As Exception
+                            If vrOldCustomer IsNot Nothing Then
+                                If DRSaveCustomers.RowState <> DataRowState.Detached Then DsSaveCustomers.tblCustomer.Rows.Remove(DRSaveCustomers)
+                                DsSaveCustomers.tblCustomer.Rows.Add(vrOldCustomer)
+                                taSaveCustomers.Update(DsSaveCustomers.tblCustomer)
+                            End If
+                            Throw
+                        End Try
                         ' The ID is cleared so a second Save on the same entry stops at the
                         ' empty-ID message.
                         txtCustomerID.Clear()
