@@ -42,14 +42,18 @@ Public Class frmGoodsInNoPO
             txtGoodsIn.Focus()
             lblMessage.Text = ""
             taAddNewStock.Connection.ConnectionString &= ";Password=<db-password>"
-            ' If no article row comes back, Rows(0) throws. The empty Catch then leaves the
-            ' earlier brand, group, price and stock text in place.
+            ' If no article row comes back, Rows(0) throws. The Catch then clears the
+            ' brand, group, price and stock text.
             taAddNewStock.Fill(DsAddNewStock.tblArticles, cmbArticleNo.Text)
             txtBrand.Text = DsAddNewStock.tblArticles.Rows(0).Item("ProdBrand")
             txtGroup.Text = DsAddNewStock.tblArticles.Rows(0).Item("CategoryMark")
             txtPrice.Text = DsAddNewStock.tblArticles.Rows(0).Item("CostPrice")
             lblCurrentStock.Text = "Stock Before Updating: " & DsAddNewStock.tblArticles.Rows(0).Item("CurrentStock") & " pcs."
         Catch ex As Exception
+            txtBrand.Clear()
+            txtGroup.Clear()
+            txtPrice.Clear()
+            lblCurrentStock.Text = ""
         End Try
     End Sub
 
@@ -95,9 +99,9 @@ Public Class frmGoodsInNoPO
                 Exit Sub
             End If
             vrCurStock = DsAddNewStock.tblArticles.Rows(0).Item("CurrentStock")
-            ' Val reads only the leading number, so a stock of "12" plus a quantity of "5" gives
-            ' 17, and "3 boxes" counts as 3. The sum is stored back as text.
-            vrNewStock = Val(vrCurStock) + Val(txtGoodsIn.Text)
+            ' The stored stock is read with Val and the quantity with CDbl, so a stock of "12" plus
+            ' a quantity of "5" gives 17. The sum is stored back as text.
+            vrNewStock = Val(vrCurStock) + CDbl(txtGoodsIn.Text)
             DsAddNewStock.tblArticles.Rows(0).BeginEdit()
             DsAddNewStock.tblArticles.Rows(0).Item("CurrentStock") = vrNewStock
             DsAddNewStock.tblArticles.Rows(0).EndEdit()
@@ -157,8 +161,8 @@ Public Class frmGoodsInNoPO
         NewRecRow.Item("CatMark") = txtGroup.Text
         ' Line total is price × quantity, for example 2.50 × 4 = 10. The same amount goes into all
         ' three tables.
-        NewRecRow.Item("Total") = Val(txtPrice.Text) * Val(txtGoodsIn.Text)
-        NewRecRow.Item("GrandTotal") = Val(txtPrice.Text) * Val(txtGoodsIn.Text)
+        NewRecRow.Item("Total") = CDbl(txtPrice.Text) * CDbl(txtGoodsIn.Text)
+        NewRecRow.Item("GrandTotal") = CDbl(txtPrice.Text) * CDbl(txtGoodsIn.Text)
         DsUpdGoodsInTable.tblGoodsIn.Rows.Add(NewRecRow)
         taUpdGoodsInTable.Update(DsUpdGoodsInTable.tblGoodsIn)
 
@@ -168,10 +172,10 @@ Public Class frmGoodsInNoPO
         NewPayableRow = DsAddPayableRecord.tblPayables.NewRow
         NewPayableRow.Item("Reference") = "Direct Purchase-" & cmbVendor.Text
         NewPayableRow.Item("RefDate") = Today.Date
-        NewPayableRow.Item("Amount") = Val(txtPrice.Text) * Val(txtGoodsIn.Text)
+        NewPayableRow.Item("Amount") = CDbl(txtPrice.Text) * CDbl(txtGoodsIn.Text)
         ' Nothing is paid yet, so the balance equals the full amount.
         NewPayableRow.Item("Paid") = 0
-        NewPayableRow.Item("Balance") = Val(txtPrice.Text) * Val(txtGoodsIn.Text)
+        NewPayableRow.Item("Balance") = CDbl(txtPrice.Text) * CDbl(txtGoodsIn.Text)
         NewPayableRow.Item("PaymentDate") = Today.Date
         NewPayableRow.Item("PaymentRef") = ""
         NewPayableRow.Item("Vendor") = cmbVendor.Text
@@ -185,11 +189,11 @@ Public Class frmGoodsInNoPO
         NewRecRow2 = DsSavePaymentMadeNOPO.tblPaymentsMade.NewRow
         NewRecRow2.Item("RefNo") = "Direct Purchase-" & cmbVendor.Text
         NewRecRow2.Item("RefDate") = Today.Date
-        NewRecRow2.Item("TotalValue") = Val(txtPrice.Text) * Val(txtGoodsIn.Text)
+        NewRecRow2.Item("TotalValue") = CDbl(txtPrice.Text) * CDbl(txtGoodsIn.Text)
         NewRecRow2.Item("Paid") = 0
         NewRecRow2.Item("PaidBy") = ""
         NewRecRow2.Item("Mode") = ""
-        NewRecRow2.Item("Balance") = Val(txtPrice.Text) * Val(txtGoodsIn.Text)
+        NewRecRow2.Item("Balance") = CDbl(txtPrice.Text) * CDbl(txtGoodsIn.Text)
         NewRecRow2.Item("PaidDate") = Date.Today
         NewRecRow2.Item("Bank") = ""
         NewRecRow2.Item("VendorID") = cmbVendor.Text
