@@ -22,13 +22,13 @@ Partial Public Class frmInvoices
                     vrNewQntyNxt = dgvInvoice.Item(5, vrRowNxt).Value
                     ' A "Click Me" row has no article chosen yet, so there is nothing to look up.
                     If Not vrNewArtNxt = "Click Me" Then
-                        Me.taGetArticleInfoInvNow.Connection.ConnectionString = Me.taGetArticleInfoInvNow.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
+                        If Not Me.taGetArticleInfoInvNow.Connection.ConnectionString.Contains(";Password=YOUR_DB_PASSWORD") Then Me.taGetArticleInfoInvNow.Connection.ConnectionString = Me.taGetArticleInfoInvNow.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                         Me.taGetArticleInfoInvNow.Fill(Me.DsGetArticleInfoInvNow.tblArticles, vrNewArtNxt)
-                        dgvStockView.Item(0, 0).Value = vrNewArtNxt
 
                         ' Rows(0) assumes the lookup found the article; if not, this throws and
                         ' the Catch leaves the earlier cell values in place.
                         dgvStockView.Item(1, 0).Value = DsGetArticleInfoInvNow.tblArticles.Rows(0).Item("StorageLocation")
+                        dgvStockView.Item(0, 0).Value = vrNewArtNxt
                         dgvStockView.Item(2, 0).Value = DsGetArticleInfoInvNow.tblArticles.Rows(0).Item("CurrentStock")
                         ' Projected stock is current stock minus the row's quantity, for example
                         ' 40 - 5 = 35. Val gives 0 for empty text, so a blank quantity shows the
@@ -54,11 +54,11 @@ Partial Public Class frmInvoices
                     vrNewArtNxt = dgvInvoice.Item(1, vrRowNxt).Value
                     vrNewQntyNxt = dgvInvoice.Item(5, vrRowNxt).Value
                     If Not vrNewArtNxt = "Click Me" Then
-                        Me.taGetArticleInfoInvNow.Connection.ConnectionString = Me.taGetArticleInfoInvNow.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
+                        If Not Me.taGetArticleInfoInvNow.Connection.ConnectionString.Contains(";Password=YOUR_DB_PASSWORD") Then Me.taGetArticleInfoInvNow.Connection.ConnectionString = Me.taGetArticleInfoInvNow.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                         Me.taGetArticleInfoInvNow.Fill(Me.DsGetArticleInfoInvNow.tblArticles, vrNewArtNxt)
-                        dgvStockView.Item(0, 0).Value = vrNewArtNxt
 
                         dgvStockView.Item(1, 0).Value = DsGetArticleInfoInvNow.tblArticles.Rows(0).Item("StorageLocation")
+                        dgvStockView.Item(0, 0).Value = vrNewArtNxt
                         dgvStockView.Item(2, 0).Value = DsGetArticleInfoInvNow.tblArticles.Rows(0).Item("CurrentStock")
                         dgvStockView.Item(3, 0).Value = Val(DsGetArticleInfoInvNow.tblArticles.Rows(0).Item("CurrentStock")) - Val(vrNewQntyNxt)
                         dgvStockView.Item(4, 0).Value = DsGetArticleInfoInvNow.tblArticles.Rows(0).Item("Vendor")
@@ -119,7 +119,7 @@ Partial Public Class frmInvoices
     ''' </summary>
     Private Sub txtInvNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInvNo.LostFocus
         If flgPrintCall = 0 Then
-            Me.taSaveInv.Connection.ConnectionString = Me.taSaveInv.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
+            If Not Me.taSaveInv.Connection.ConnectionString.Contains(";Password=YOUR_DB_PASSWORD") Then Me.taSaveInv.Connection.ConnectionString = Me.taSaveInv.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
             Me.taSaveInv.Fill(Me.DsSaveInv.tblInvoices, txtInvNo.Text)
             If Me.DsSaveInv.tblInvoices.Rows.Count > 0 Then
                 ' Numeric numbers go up by one (1005 becomes 1006); others get "-1" appended
@@ -188,7 +188,7 @@ Partial Public Class frmInvoices
             vrDirectInvoice = 0
             dgvStockView.Enabled = True
             dgvInvoice.Item(1, dgvInvoice.CurrentRow.Index).ReadOnly = True
-            dgvInvoice.Item(1, dgvInvoice.CurrentRow.Index).Value = "Click Me  "
+            dgvInvoice.Item(1, dgvInvoice.CurrentRow.Index).Value = "Click Me"
             dgvInvoice.Item(4, dgvInvoice.CurrentRow.Index).ReadOnly = True
         End If
     End Sub
@@ -199,8 +199,8 @@ Partial Public Class frmInvoices
     ''' </summary>
     Private Sub dgvInvoice_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvInvoice.UserDeletingRow
 
-        vrQntyBeingDeleted = dgvInvoice.Item(8, dgvInvoice.CurrentRow.Index).Value
-        vrCurrentPIDDel = dgvInvoice.Item(1, dgvInvoice.CurrentRow.Index).Value
+        vrQntyBeingDeleted = dgvInvoice.Item(8, e.Row.Index).Value
+        vrCurrentPIDDel = dgvInvoice.Item(1, e.Row.Index).Value
         dgvHoldArts.RowCount = a + 1
         dgvHoldArts.Item(0, a).Value = vrCurrentPIDDel
         dgvHoldArts.Item(1, a).Value = vrQntyBeingDeleted
