@@ -50,8 +50,8 @@ Public Class frmOpeningStock
                 ' result throws here.
                 With DsUpdStockIn.tblArticles.Rows(0)
                     .BeginEdit()
-                    ' Val reads the leading number, e.g. " 42 " gives 42.
-                    .Item("CurrentStock") = Val(dgvOpStock.Item(2, op).Value)
+                    ' CDbl reads the whole number as the numeric check accepted it, e.g. " 42 " gives 42.
+                    .Item("CurrentStock") = CDbl(dgvOpStock.Item(2, op).Value)
                     .EndEdit()
                 End With
                 taUpdStockIn.Update(DsUpdStockIn.tblArticles)
