@@ -10,6 +10,7 @@ Public Class frmPartsTree
         Me.taLoadPartNo.Fill(Me.DsLoadPartNo.tblMachineParts)
         Try
             Me.taLoadMainMachine.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
+            Me.taLoadSubFolder.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
             Me.taLoadMainMachine.Fill(Me.DsLoadMainMachine.tblMachineParts)
 
             If Me.DsLoadMainMachine.tblMachineParts.Rows.Count > 0 Then
@@ -23,7 +24,7 @@ Public Class frmPartsTree
                 End While
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -37,7 +38,8 @@ Public Class frmPartsTree
             Me.taLoadSubFolder.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
             Me.taLoadSubFolder.Fill(Me.DsLoadSubFolder.tblMachineParts, Row)
 
-            ' On an empty result the grid is not cleared and keeps what it showed before.
+            ' The grid is cleared first so that an empty result leaves it empty.
+            dgvSubFolder.Rows.Clear()
             If Me.DsLoadSubFolder.tblMachineParts.Rows.Count > 0 Then
                 dgvSubFolder.Rows.Clear()
                 dgvSubFolder.RowCount = Me.DsLoadSubFolder.tblMachineParts.Rows.Count
@@ -57,6 +59,7 @@ Public Class frmPartsTree
             Dim Row As String = dgvOne.Item(0, dgvOne.CurrentRow.Index).Value
 
             Me.taLoadSubFolder.Fill(Me.DsLoadSubFolder.tblMachineParts, Row)
+            dgvSubFolder.Rows.Clear()
             If Me.DsLoadSubFolder.tblMachineParts.Rows.Count > 0 Then
                 dgvSubFolder.Rows.Clear()
                 dgvSubFolder.RowCount = Me.DsLoadSubFolder.tblMachineParts.Rows.Count
@@ -75,11 +78,14 @@ Public Class frmPartsTree
         Try
             v = 0
 
+            If dgvSubFolder.CurrentRow Is Nothing Then Exit Sub
             Dim Row As String = dgvSubFolder.Item(0, dgvSubFolder.CurrentRow.Index).Value
             Me.taLoadParts.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
             ' Parts are filtered by both the selected sub-folder and the selected main machine, so
             ' the machine grid must also have a current row.
             Me.taLoadParts.Fill(Me.DsLoadParts.tblMachineParts, Row, CStr(dgvOne.Item(0, dgvOne.CurrentRow.Index).Value))
+            dgvPartNo.Rows.Clear()
+            dgvPartName.Rows.Clear()
             If Me.DsLoadParts.tblMachineParts.Rows.Count > 0 Then
                 dgvPartNo.Rows.Clear()
                 dgvPartName.Rows.Clear()
@@ -95,7 +101,7 @@ Public Class frmPartsTree
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
