@@ -37,7 +37,9 @@ Public Class frmRepAmntRA
 
         ' Load the TableAdapter
 
-        Me.taLoadGridPayments.Connection.ConnectionString = taLoadGridPayments.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
+        If Not taLoadGridPayments.Connection.ConnectionString.Contains(";Password=YOUR_DB_PASSWORD") Then
+            Me.taLoadGridPayments.Connection.ConnectionString = taLoadGridPayments.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
+        End If
         ' Passes the selected buyer text and "Open" as the query parameters.
         Me.taLoadGridPayments.Fill(Me.DsLoadGridPayments.tblInvSummary, cmbBName.Text, "Open")
         ' Only this loader sets it, so it follows the last buyer picked.
@@ -69,6 +71,9 @@ Public Class frmRepAmntRA
             dgvPayments.Rows(0).Selected = False
         Else
             dgvPayments.RowCount = 0
+            lblTotal.Text = "Total Value: " + Format(vrTotalAmnt, "######0.00")
+            lblRec.Text = "Total Received: " + Format(vrAmntRec, "######0.00")
+            lblBal.Text = "Balance Due: " + Format(vrBalance, "######0.00")
             ' An empty buyer text leaves an empty grid with no message.
             If Len(cmbBName.Text) > 0 Then
                 MsgBox("Record not found for the given buyer!", MsgBoxStyle.Critical)
@@ -87,7 +92,9 @@ Public Class frmRepAmntRA
 
         ' Load the TableAdapter
 
-        Me.taLoadGridPayments.Connection.ConnectionString = taLoadGridPayments.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
+        If Not taLoadGridPayments.Connection.ConnectionString.Contains(";Password=YOUR_DB_PASSWORD") Then
+            Me.taLoadGridPayments.Connection.ConnectionString = taLoadGridPayments.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
+        End If
         Me.taLoadGridPayments.Fill(Me.DsLoadGridPayments.tblInvSummary, cmbBName.Text, "Open")
 
         'up to tbl.rows.count is the condition
@@ -113,6 +120,9 @@ Public Class frmRepAmntRA
             dgvPayments.Rows(0).Selected = False
         Else
             dgvPayments.RowCount = 0
+            lblTotal.Text = "Total Value: " + Format(vrTotalAmnt, "######0.00")
+            lblRec.Text = "Total Received: " + Format(vrAmntRec, "######0.00")
+            lblBal.Text = "Balance Due: " + Format(vrBalance, "######0.00")
             Exit Sub
         End If
 
