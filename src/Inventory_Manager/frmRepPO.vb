@@ -96,6 +96,7 @@ Public Class frmRepPO
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, vbCritical)
 
         End Try
     End Sub
