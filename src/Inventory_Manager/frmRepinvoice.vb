@@ -116,9 +116,14 @@ Public Class frmRepinvoice
                 Me.Close()
             End If
         Catch ex As Exception
-            ' Any failure, including empty preferences or a bad parameter, shows this same
-            ' message, and the form stays open.
-            MsgBox("Record for given Invoice No. not found!", MsgBoxStyle.Critical)
+            ' A missing invoice shows the not-found message; any other failure shows its own
+            ' message. The form then closes.
+            If TypeOf ex Is IndexOutOfRangeException AndAlso DsRepInvoiceView.tblInvoices.Rows.Count = 0 Then
+                MsgBox("Record for given Invoice No. not found!", MsgBoxStyle.Critical)
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+            End If
+            Me.Close()
         End Try
     End Sub
 End Class
