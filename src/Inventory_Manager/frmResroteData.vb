@@ -23,9 +23,9 @@ Public Class frmResroteData
             folderToCopyTo2 = vrApplicationPath & "dbMaster.sdf"
             folderToCopyTo3 = vrApplicationPath & "dbPOs.sdf"
 
-            filePathToCopyFrom1 &= "\dbInvoices.sdf"
-            filePathToCopyFrom2 &= "\dbMaster.sdf"
-            filePathToCopyFrom3 &= "\dbPOs.sdf"
+            filePathToCopyFrom1 = fbRestore.SelectedPath & "\dbInvoices.sdf"
+            filePathToCopyFrom2 = fbRestore.SelectedPath & "\dbMaster.sdf"
+            filePathToCopyFrom3 = fbRestore.SelectedPath & "\dbPOs.sdf"
 
             ':::::::File 1
             fileToCopyFrom1 = filePathToCopyFrom1
@@ -54,16 +54,22 @@ Public Class frmResroteData
     Private Sub CopyTheFile()
 
         Try
-            ' Nothing is deleted or copied unless dbMaster.sdf is in the application folder;
+            ' Nothing is deleted or copied unless dbMaster.sdf is in the backup folder;
             ' otherwise the click ends with no message.
-            If My.Computer.FileSystem.FileExists(vrApplicationPath & "dbMaster.sdf") Then
+            If My.Computer.FileSystem.FileExists(filePathToCopyFrom2) Then
 
                 targetFilePath1 = folderToCopyTo1
                 targetFilePath2 = folderToCopyTo2
                 targetFilePath3 = folderToCopyTo3
 
+                ' The backups are copied beside the live files first, so a missing or failed copy
+                ' leaves the live files as they are.
+                My.Computer.FileSystem.CopyFile(filePathToCopyFrom1, targetFilePath1 & ".restore", True)
+                My.Computer.FileSystem.CopyFile(filePathToCopyFrom2, targetFilePath2 & ".restore", True)
+                My.Computer.FileSystem.CopyFile(filePathToCopyFrom3, targetFilePath3 & ".restore", True)
+
                 ' Delete failures are ignored, so a missing file does not stop the restore; a file
-                ' left in place makes CopyFile throw, since it does not overwrite by default.
+                ' left in place makes MoveFile throw, since it does not overwrite by default.
                 Try
                     My.Computer.FileSystem.DeleteFile(vrApplicationPath & "dbInvoices.sdf")
                 Catch ex As Exception
@@ -82,11 +88,11 @@ Public Class frmResroteData
 
                 End Try
 
-                ' The copies run in order with no rollback, so if a later one fails the earlier
+                ' The moves run in order with no rollback, so if a later one fails the earlier
                 ' files stay replaced and the outer Catch reports failure.
-                My.Computer.FileSystem.CopyFile(filePathToCopyFrom1, targetFilePath1)
-                My.Computer.FileSystem.CopyFile(filePathToCopyFrom2, targetFilePath2)
-                My.Computer.FileSystem.CopyFile(filePathToCopyFrom3, targetFilePath3)
+                My.Computer.FileSystem.MoveFile(targetFilePath1 & ".restore", targetFilePath1)
+                My.Computer.FileSystem.MoveFile(targetFilePath2 & ".restore", targetFilePath2)
+                My.Computer.FileSystem.MoveFile(targetFilePath3 & ".restore", targetFilePath3)
 
                 MsgBox("Restoration of data files has been successful !" & vbCrLf & "Please re-login to continue.", MsgBoxStyle.Information)
                 Me.Dispose()
