@@ -40,6 +40,7 @@ Public Class frmReturns
 
         Label4.Text = "Select Refence Below To Which Given Article Belongs"
         vrPickRefNo = ""
+        cmdSave.Enabled = False
 
     End Sub
     Private Sub rbSR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbSR.Click
@@ -57,6 +58,7 @@ Public Class frmReturns
 
         Label4.Text = "Select Invoice No. Below To Which Given Article Belongs"
         vrPickRefNo = ""
+        cmdSave.Enabled = False
 
     End Sub
     ''' <summary>
@@ -78,7 +80,7 @@ Public Class frmReturns
                 ' returned becomes 42.
                 vrStockUPD = Val(vrCurrentStock) - Val(txtGoodsIn.Text)
 
-                If cmbBuyer.Text <> "Cash Sales" Then
+                If cmbVendor.Text <> "Cash Sales" Then
 
                     taUpdPAAfterRet.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                     ' Finds the payable by vendor and PO reference. Amount and Balance both drop
@@ -239,7 +241,7 @@ Public Class frmReturns
             Me.AcceptButton = Nothing
             MsgBox("Stock updated!" & vbNewLine & vbNewLine & "New stock is: " _
             & vrStockUPD & "  pcs." & vbNewLine & "Stock befor updating was: " _
-            & vrGetOldStock & "  pcs.")
+            & vrGetOldStock)
             Me.Close()
             Me.Dispose()
             txtGoodsIn.Clear()
@@ -347,6 +349,7 @@ Public Class frmReturns
         End While
 
         vrPickRefNo = ""
+        cmdSave.Enabled = False
 
     End Sub
 
@@ -367,6 +370,7 @@ Public Class frmReturns
         End While
 
         vrPickRefNo = ""
+        cmdSave.Enabled = False
 
     End Sub
 
@@ -463,6 +467,7 @@ Public Class frmReturns
         dgvSr.Rows.Clear()
         txtGoodsIn.Clear()
         vrPickRefNo = ""
+        cmdSave.Enabled = False
     End Sub
 
     Private Sub dgvPR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvPR.Click
@@ -512,6 +517,8 @@ Public Class frmReturns
     End Sub
 
     Private Sub txtGoodsIn_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGoodsIn.TextChanged
+
+        cmdSave.Enabled = False
 
         ' An empty box also fails this test. After any Clear the box therefore holds "0", and
         ' setting it raises this event once more, which then passes.
