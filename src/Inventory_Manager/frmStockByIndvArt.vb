@@ -22,7 +22,7 @@ Public Class frmStockByIndvArt
 
     Private Sub cmbArticleNo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbArticleNo.SelectedIndexChanged
 
-        Me.taShowStockByArt.Connection.ConnectionString += ";Password=YOUR_DB_PASSWORD"
+        If Not Me.taShowStockByArt.Connection.ConnectionString.Contains(";Password=YOUR_DB_PASSWORD") Then Me.taShowStockByArt.Connection.ConnectionString += ";Password=YOUR_DB_PASSWORD"
         ' ClearBeforeFill is set, so Rows(0) belongs to the chosen code. If no row matches, the
         ' labels keep the previous article's values.
         taShowStockByArt.Fill(DsShowStockByArt.tblArticles, cmbArticleNo.Text)
