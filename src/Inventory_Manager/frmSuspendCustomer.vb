@@ -10,12 +10,13 @@ Public Class frmSuspendCustomer
         ' ClearBeforeFill is True, so this second Fill leaves one copy of each row.
         taGetCustomers.Fill(DsGetCustomers.tblCustomer)
 
-        ' Grid row n is filled from table row n, and the click handler writes back by that same
-        ' index, so grid rows must stay in table order.
+        ' Each grid row keeps its table row in Tag, and the click handler writes back through that
+        ' Tag, so grid rows may be sorted.
         dgvSuspendCustomers.RowCount = DsGetCustomers.tblCustomer.Rows.Count
         While DsGetCustomers.tblCustomer.Rows.Count > n
             vrAddressCombined = (DsGetCustomers.tblCustomer.Rows(n)("BAddress1") + " " + DsGetCustomers.tblCustomer.Rows(n)("BAddress2") + " " + DsGetCustomers.tblCustomer.Rows(n)("BAddress3"))
             dgvSuspendCustomers.Item(0, n).Value = DsGetCustomers.tblCustomer.Rows(n).Item(0)
+            dgvSuspendCustomers.Rows(n).Tag = DsGetCustomers.tblCustomer.Rows(n)
             dgvSuspendCustomers.Item(1, n).Value = vrAddressCombined
             dgvSuspendCustomers.Item(2, n).Value = DsGetCustomers.tblCustomer.Rows(n).Item(2)
             If DsGetCustomers.tblCustomer.Rows(n)("HoldSales") = "Yes" Then
@@ -28,7 +29,7 @@ Public Class frmSuspendCustomer
 
     Private Sub cmdSuspendSelected_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSuspendSelected.Click
         While DsGetCustomers.tblCustomer.Rows.Count > r
-            With DsGetCustomers.tblCustomer.Rows(r)
+            With CType(dgvSuspendCustomers.Rows(r).Tag, System.Data.DataRow)
                 .BeginEdit()
                 ' Every row is rewritten; a box never ticked holds Nothing, which is not True, so
                 ' it saves "No".
