@@ -53,7 +53,7 @@ Public Class frmViewArticles
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -320,7 +320,7 @@ Public Class frmViewArticles
                 vrDescription(n) = DsGetArticles.tblArticles.Rows(n)("InvDesc")
                 vrStatus(n) = DsGetArticles.tblArticles.Rows(n)("SuspendSales")
 
-                If vrIfShowCostPriceWhenMakeInvoice = "Yes" Then
+                If vrIfShowCostPriceWhenMakeInvoice = "Yes" And vrCallComesFromInvoice = 1 Then
                     lvVendors.Columns(4).Text = "Cost"
                     vrCostPrice(n) = DsGetArticles.tblArticles.Rows(n)("CostPrice")
                     vrMOQOrg(n) = DsGetArticles.tblArticles.Rows(n)("MOQ")
@@ -348,7 +348,7 @@ Public Class frmViewArticles
             ' Redo the low-stock test with the real MOQ, overriding the result computed from cost.
             ' Example: cost 50, MOQ 5, stock 20. The first test gives 50 > 20 (red), and this one
             ' gives 5 > 20 false, so the row goes back to black with the flag at 0.
-            If vrIfShowCostPriceWhenMakeInvoice = "Yes" Then
+            If vrIfShowCostPriceWhenMakeInvoice = "Yes" And vrCallComesFromInvoice = 1 Then
 
                 If Val(vrMOQOrg(n)) > Val(vrStock(n)) Then
                     vrLI(n).ForeColor = Color.Red
@@ -478,6 +478,7 @@ Public Class frmViewArticles
                 ' No exits before the list is reloaded.
                 DsPickProductInfo.tblArticles.Rows(0).Delete()
                 taPickProductInfo.Update(DsPickProductInfo.tblArticles)
+                vrProductIDEditDelete = ""
 
             Else
                 MsgBox("Please click on the row that you want to delete Item for", MsgBoxStyle.Critical)
@@ -486,7 +487,7 @@ Public Class frmViewArticles
             Call ListLoader()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
 
@@ -498,6 +499,7 @@ Public Class frmViewArticles
         vrCallForEditProductID = 1
         frmAddProduct.ShowDialog()
         vrCallForEditProductID = 0
+        Call ListLoader()
 
     End Sub
 
@@ -522,6 +524,7 @@ Public Class frmViewArticles
                 ' Same delete sequence as the Remove Product menu item.
                 DsPickProductInfo.tblArticles.Rows(0).Delete()
                 taPickProductInfo.Update(DsPickProductInfo.tblArticles)
+                vrProductIDEditDelete = ""
 
             Else
                 MsgBox("Please click on the row that you want to delete Item for", MsgBoxStyle.Critical)
@@ -530,7 +533,7 @@ Public Class frmViewArticles
             Call ListLoader()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -538,6 +541,7 @@ Public Class frmViewArticles
         vrCallForEditProductID = 1
         frmAddProduct.ShowDialog()
         vrCallForEditProductID = 0
+        Call ListLoader()
     End Sub
 
     Private Sub lvVendors_ItemSelectionChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs) Handles lvVendors.ItemSelectionChanged
@@ -555,7 +559,8 @@ Public Class frmViewArticles
             taViewPic.Fill(DsViewPic.tblArticles, vrPID)
 
             ' If the product has no picture or no row comes back, this cast or index throws. The
-            ' empty Catch then leaves the previous picture in the box.
+            ' empty Catch then leaves the box empty.
+            picProdImage.Image = Nothing
             imageData = DsViewPic.tblArticles.Rows(0).Item("ProPic")
             vrMS = New MemoryStream(imageData)
 
