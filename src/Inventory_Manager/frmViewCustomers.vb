@@ -74,8 +74,8 @@ Public Class frmViewCustomers
                     'variable vrCustomerIDPublic
 
                     TblCustomerTableAdapter.Fill(Me.DsGetReminderCustomer.tblCustomer, vrCustomerIDPublic)
-                    ' Rows(0) needs Fill to return the buyer. If it returns none, the empty Catch
-                    ' swallows the error and the invoice variables keep their earlier values.
+                    ' Rows(0) needs Fill to return the buyer. If it returns none, the Catch
+                    ' reports the error and the invoice variables keep their earlier values.
                     vrReminderBuyerInv = Me.DsGetReminderCustomer.tblCustomer.Rows(0).Item("RemindMe")
                     vrPaymentTermInv = Me.DsGetReminderCustomer.tblCustomer.Rows(0).Item("PaymentTerm")
                     vrTermOfDeliveryInv = Me.DsGetReminderCustomer.tblCustomer.Rows(0).Item("TermOfDelivery")
@@ -106,6 +106,7 @@ Public Class frmViewCustomers
                 LoadCustomerList()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         End Try
 
@@ -167,6 +168,7 @@ Public Class frmViewCustomers
 
         ' Redraw is held off until EndUpdate so the list is not repainted for every added row.
         lvVendors.BeginUpdate()
+        Try
 
         While DsGetCustomerNames.tblCustomer.Rows.Count > n
             vrCustomerName(n) = DsGetCustomerNames.tblCustomer.Rows(n).Item("CustomerID")
@@ -192,7 +194,10 @@ Public Class frmViewCustomers
             End If
             n = n + 1
         End While
-        lvVendors.EndUpdate()
+        Finally
+            lvVendors.EndUpdate()
+            n = 0
+        End Try
 
         'I use form refresh because the codes sometimes take time to populate and sometimes it makes the 
         'user think that screen is frozen
@@ -219,13 +224,17 @@ Public Class frmViewCustomers
             cn = taGetCustIDEDDel.Connection()
             cn.ConnectionString = cn.ConnectionString + ";Password=YOUR_DB_PASSWORD"
 
-            ' The fetch runs before the empty-ID check, so it also runs when no row has been
-            ' clicked yet.
-            Me.taGetCustIDEDDel.Fill(Me.DsGetCustIDEDDel.tblCustomer, vrCustomerIDEditDelete)
             Dim Size As Integer
 
             ' Len of an unset string is 0, so no row clicked yet leads to the message below.
             Size = Len(vrCustomerIDEditDelete)
+
+            ' The fetch runs only once a row has been clicked. A buyer that no longer exists
+            ' returns no row and is treated the same way.
+            If Size > 0 Then
+                Me.taGetCustIDEDDel.Fill(Me.DsGetCustIDEDDel.tblCustomer, vrCustomerIDEditDelete)
+                Size = Me.DsGetCustIDEDDel.tblCustomer.Rows.Count
+            End If
 
             If Size > 0 Then
                 Dim ans As DialogResult
@@ -308,10 +317,14 @@ Public Class frmViewCustomers
             cn.ConnectionString = cn.ConnectionString + ";Password=YOUR_DB_PASSWORD"
 
             ' Same steps as the Delete Buyer menu item; both need to change together.
-            Me.taGetCustIDEDDel.Fill(Me.DsGetCustIDEDDel.tblCustomer, vrCustomerIDEditDelete)
             Dim Size As Integer
 
             Size = Len(vrCustomerIDEditDelete)
+
+            If Size > 0 Then
+                Me.taGetCustIDEDDel.Fill(Me.DsGetCustIDEDDel.tblCustomer, vrCustomerIDEditDelete)
+                Size = Me.DsGetCustIDEDDel.tblCustomer.Rows.Count
+            End If
 
             If Size > 0 Then
                 Dim ans As DialogResult
