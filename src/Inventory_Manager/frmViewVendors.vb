@@ -41,7 +41,7 @@ Public Class frmViewVendors
                     taGetReminderMessageVendor.Connection.ConnectionString = taGetReminderMessageVendor.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                     taGetReminderMessageVendor.Fill(DsGetReminderMessageVendor.tblVendors, vrVendorIDPublic)
                     ' Rows(0) needs Fill to return a row for this ID. If it returns none, the
-                    ' exception is swallowed and the form stays open with no vendor picked.
+                    ' error is shown and the form stays open.
                     vrReminderVendorPO = DsGetReminderMessageVendor.tblVendors.Rows(0).Item("RemindMe")
                     vrPaymentTermPO = DsGetReminderMessageVendor.tblVendors.Rows(0).Item("PaymentTerm")
                     vrTermOfDeliveryPO = DsGetReminderMessageVendor.tblVendors.Rows(0).Item("TermOfDelivery")
@@ -65,7 +65,7 @@ Public Class frmViewVendors
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub LoadVendorList()
@@ -172,6 +172,7 @@ Public Class frmViewVendors
                 ' Marks the fetched row as deleted, and Update writes that delete to the database.
                 DsGetVendorData.tblVendors.Rows(0).Delete()
                 taGetVendorData.Update(DsGetVendorData.tblVendors)
+                vrVendorIDEditDelete = ""
             Else
                 MsgBox("Please click on the row that you want to delete Item for", MsgBoxStyle.Critical)
             End If
@@ -179,7 +180,7 @@ Public Class frmViewVendors
             LoadVendorList()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -249,6 +250,7 @@ Public Class frmViewVendors
                 End If
                 DsGetVendorData.tblVendors.Rows(0).Delete()
                 taGetVendorData.Update(DsGetVendorData.tblVendors)
+                vrVendorIDEditDelete = ""
             Else
                 MsgBox("Please click on the row that you want to delete Item for", MsgBoxStyle.Critical)
             End If
@@ -256,7 +258,7 @@ Public Class frmViewVendors
             LoadVendorList()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
