@@ -564,7 +564,7 @@ Partial Public Class frmInvoiceRetail
             vrDirectInvoice = 0
             dgvStockView.Enabled = True
             dgvInvoice.Item(1, dgvInvoice.CurrentRow.Index).ReadOnly = True
-            dgvInvoice.Item(1, dgvInvoice.CurrentRow.Index).Value = "Click Me  "
+            dgvInvoice.Item(1, dgvInvoice.CurrentRow.Index).Value = "Click Me"
             dgvInvoice.Item(4, dgvInvoice.CurrentRow.Index).ReadOnly = True
         End If
     End Sub
@@ -575,8 +575,8 @@ Partial Public Class frmInvoiceRetail
     ''' </summary>
     Private Sub dgvInvoice_UserDeletingRow(sender As Object, e As DataGridViewRowCancelEventArgs) Handles dgvInvoice.UserDeletingRow
         ' Column 8 is the quantity that was taken from stock for this line.
-        vrQntyBeingDeleted = dgvInvoice.Item(8, dgvInvoice.CurrentRow.Index).Value
-        vrCurrentPIDDel = dgvInvoice.Item(1, dgvInvoice.CurrentRow.Index).Value
+        vrQntyBeingDeleted = dgvInvoice.Item(8, e.Row.Index).Value
+        vrCurrentPIDDel = dgvInvoice.Item(1, e.Row.Index).Value
         ' The removed product and quantity are also kept in dgvHoldArts at row a.
         dgvHoldArts.RowCount = a + 1
         dgvHoldArts.Item(0, a).Value = vrCurrentPIDDel

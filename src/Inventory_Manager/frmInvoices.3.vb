@@ -400,8 +400,8 @@ Partial Public Class frmInvoices
                 ' for Rows(0), is swallowed and leaves the stock view as it was.
                 taGetArticleInfoInvNow.Fill(DsGetArticleInfoInvNow.tblArticles, vrArticleID)
                 If Not (vrArticleID = "Click Me") Then
-                    dgvStockView.Item(0, 0).Value = vrArticleID
                     dgvStockView.Item(1, 0).Value = DsGetArticleInfoInvNow.tblArticles.Rows(0).Item("StorageLocation")
+                    dgvStockView.Item(0, 0).Value = vrArticleID
                     dgvStockView.Item(2, 0).Value = DsGetArticleInfoInvNow.tblArticles.Rows(0).Item("CurrentStock")
                     ' Projected stock is current stock less the quantity on the clicked row; 40 -
                     ' 8 = 32.
