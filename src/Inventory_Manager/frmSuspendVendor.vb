@@ -11,6 +11,7 @@ Public Class frmSuspendVendor
         While DsSuspendVendor.tblVendors.Rows.Count > n
             vrAddressCombined = DsSuspendVendor.tblVendors.Rows(n)("Address1") + " " + DsSuspendVendor.tblVendors.Rows(n)("Address2") + " " + DsSuspendVendor.tblVendors.Rows(n)("Address3") + " " + DsSuspendVendor.tblVendors.Rows(n)("Address4")
             dgvSuspendVendor.Item(0, n).Value = DsSuspendVendor.tblVendors.Rows(n)(1)
+            dgvSuspendVendor.Rows(n).Tag = DsSuspendVendor.tblVendors.Rows(n)
             dgvSuspendVendor.Item(1, n).Value = vrAddressCombined
             dgvSuspendVendor.Item(2, n).Value = DsSuspendVendor.tblVendors.Rows(n)(2)
             If (DsSuspendVendor.tblVendors.Rows(n)("HoldBuying") = "Yes") Then
@@ -25,10 +26,10 @@ Public Class frmSuspendVendor
 
     Private Sub cmdSuspendSelected_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSuspendSelected.Click
         While DsSuspendVendor.tblVendors.Rows.Count > r
-            With DsSuspendVendor.tblVendors.Rows(r)
+            With CType(dgvSuspendVendor.Rows(r).Tag, System.Data.DataRow)
                 .BeginEdit()
-                ' Grid row r is table row r because the load fills them in the same order; any
-                ' cell not True is saved as No.
+                ' Grid row r writes back to the table row kept in its Tag, so the grid may be
+                ' sorted; any cell not True is saved as No.
                 If dgvSuspendVendor.Rows(r).Cells("chkSuspend").Value = True Then
                     .Item("HoldBuying") = "Yes"
                 Else : .Item("HoldBuying") = "No"
