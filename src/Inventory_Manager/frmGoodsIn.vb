@@ -98,7 +98,7 @@ Public Class frmGoodsIn
                 ' Stock goes up by the quantity received, e.g. 12 in stock and 5 received gives 17.
                 taUPDStock.Fill(DsUPDStock.tblArticles, dgvGoodsIn.Item(0, i).Value)
                 If DsUPDStock.tblArticles.Rows.Count > 0 Then
-                    vrNewStock = Val(DsUPDStock.tblArticles.Rows(0).Item("CurrentStock")) + Val(dgvGoodsIn.Item(6, i).Value)
+                    vrNewStock = Val(DsUPDStock.tblArticles.Rows(0).Item("CurrentStock")) + CDbl(dgvGoodsIn.Item(6, i).Value)
                     DsUPDStock.tblArticles.Rows(0).BeginEdit()
                     DsUPDStock.tblArticles.Rows(0).Item("CurrentStock") = vrNewStock
                     DsUPDStock.tblArticles.Rows(0).EndEdit()
@@ -110,7 +110,7 @@ Public Class frmGoodsIn
                 taGetPriceInfoIn.Fill(DsGetPriceInfoIn.tblPOs, cmbPONo.Text, dgvGoodsIn.Item(0, i).Value)
                 If DsGetPriceInfoIn.tblPOs.Rows.Count > 0 Then
                     DsGetPriceInfoIn.tblPOs.Rows(0).BeginEdit()
-                    DsGetPriceInfoIn.tblPOs.Rows(0).Item("QntyIn") = Val(dgvGoodsIn.Item(4, i).Value) + Val(dgvGoodsIn.Item(6, i).Value)
+                    DsGetPriceInfoIn.tblPOs.Rows(0).Item("QntyIn") = Val(dgvGoodsIn.Item(4, i).Value) + CDbl(dgvGoodsIn.Item(6, i).Value)
                     DsGetPriceInfoIn.tblPOs.Rows(0).Item("DateIn") = dpkRecDate.Value.Date
                     DsGetPriceInfoIn.tblPOs.Rows(0).EndEdit()
                     taGetPriceInfoIn.Update(DsGetPriceInfoIn.tblPOs)
@@ -129,9 +129,9 @@ Public Class frmGoodsIn
                 NewRecRow.Item("RecDate") = dpkRecDate.Value.Date
                 NewRecRow.Item("UnitPrice") = dgvGoodsIn.Item(5, i).Value
                 NewRecRow.Item("CatMark") = dgvGoodsIn.Item(2, i).Value
-                NewRecRow.Item("GrandTotal") = Val(dgvGoodsIn.Item(5, i).Value) * Val(dgvGoodsIn.Item(6, i).Value)
+                NewRecRow.Item("GrandTotal") = Val(dgvGoodsIn.Item(5, i).Value) * CDbl(dgvGoodsIn.Item(6, i).Value)
                 DsSaveGoodsIn.tblGoodsIn.Rows.Add(NewRecRow)
-                vrValue = vrValue + Val(dgvGoodsIn.Item(5, i).Value) * Val(dgvGoodsIn.Item(6, i).Value)
+                vrValue = vrValue + Val(dgvGoodsIn.Item(5, i).Value) * CDbl(dgvGoodsIn.Item(6, i).Value)
             End If
             If Val(dgvGoodsIn.Item(4, i).Value) + Val(dgvGoodsIn.Item(6, i).Value & "") < Val(dgvGoodsIn.Item(3, i).Value) Then
                 vrAllIn = False

@@ -78,7 +78,7 @@ Public Class frmReturns
             If vrTransactionType = "PR" Then
                 ' A purchase return takes goods out of stock. For example, stock 50 with 8
                 ' returned becomes 42.
-                vrStockUPD = Val(vrCurrentStock) - Val(txtGoodsIn.Text)
+                vrStockUPD = Val(vrCurrentStock) - CDbl(txtGoodsIn.Text)
 
                 If cmbVendor.Text <> "Cash Sales" Then
 
@@ -112,7 +112,7 @@ Public Class frmReturns
             If vrTransactionType = "SR" Then
                 ' A sales return puts goods back into stock. For example, 42 with 8 returned
                 ' becomes 50.
-                vrStockUPD = Val(vrCurrentStock) + Val(txtGoodsIn.Text)
+                vrStockUPD = Val(vrCurrentStock) + CDbl(txtGoodsIn.Text)
 
                 If cmbBuyer.Text <> "Cash Sales" Then
                     taUpdDateInInvoice.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
@@ -129,8 +129,8 @@ Public Class frmReturns
                     r.BeginEdit()
                     ' Despite its name, this holds the quantity left after the return, e.g. 10
                     ' sold less 3 returned gives 7.
-                    vrGetQntyBeforeUPD = Val(DsUpdDateInInvoice.tblInvoices.Rows(0).Item("Qnty")) - Val(vrQntyToBeChanged)
-                    r("Qnty") = Val(DsUpdDateInInvoice.tblInvoices.Rows(0).Item("Qnty")) - Val(vrQntyToBeChanged)
+                    vrGetQntyBeforeUPD = Val(DsUpdDateInInvoice.tblInvoices.Rows(0).Item("Qnty")) - CDbl(vrQntyToBeChanged)
+                    r("Qnty") = Val(DsUpdDateInInvoice.tblInvoices.Rows(0).Item("Qnty")) - CDbl(vrQntyToBeChanged)
                     DsUpdDateInInvoice.tblInvoices.Rows(0)("GrandTotal") = Val(DsUpdDateInInvoice.tblInvoices.Rows(0)("GrandTotal")) - Val(vrValueChangeAfterRet)
                     ' Column 5 of dgvSr is UPrice, so TotalOfRow becomes 7 x unit price. The
                     ' grid's current row must still be the row that was clicked.
@@ -477,11 +477,11 @@ Public Class frmReturns
 
             ' The returned value is quantity x unit price from column 5, e.g. 3 x 50 = 150. It is
             ' fixed at click time, so a changed quantity needs another click.
-            vrValueChangeAfterRet = Val(txtGoodsIn.Text) * Val(Me.dgvPR.Item(5, Me.dgvPR.CurrentRow.Index).Value)
+            vrValueChangeAfterRet = CDbl(txtGoodsIn.Text) * Val(Me.dgvPR.Item(5, Me.dgvPR.CurrentRow.Index).Value)
 
             ' Save is enabled only when the returned quantity does not exceed column 4; an equal
             ' quantity is allowed.
-            If Val(Me.dgvPR.Item(4, Me.dgvPR.CurrentRow.Index).Value) < Val(txtGoodsIn.Text) Then
+            If Val(Me.dgvPR.Item(4, Me.dgvPR.CurrentRow.Index).Value) < CDbl(txtGoodsIn.Text) Then
                 MsgBox("The quantity returned is greater than quantity bought!" & vbNewLine & _
                        "Can not record transaction.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
             Else
@@ -501,9 +501,9 @@ Public Class frmReturns
 
             ' Same rule as for purchases: the value is quantity x UPrice, taken when the row is
             ' clicked.
-            vrValueChangeAfterRet = Val(txtGoodsIn.Text) * Val(Me.dgvSr.Item(5, Me.dgvSr.CurrentRow.Index).Value)
+            vrValueChangeAfterRet = CDbl(txtGoodsIn.Text) * Val(Me.dgvSr.Item(5, Me.dgvSr.CurrentRow.Index).Value)
 
-            If Val(Me.dgvSr.Item(4, Me.dgvSr.CurrentRow.Index).Value) < Val(txtGoodsIn.Text) Then
+            If Val(Me.dgvSr.Item(4, Me.dgvSr.CurrentRow.Index).Value) < CDbl(txtGoodsIn.Text) Then
                 MsgBox("The quantity returned is greater than quantity sold!" & vbNewLine & _
                        "Can not record transaction.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
             Else
