@@ -50,7 +50,12 @@ Public Class frmInvoiceRetailView
                 Me.Close()
             End If
         Catch ex As Exception
-            MsgBox("Record for given Invoice No. not found!", MsgBoxStyle.Critical)
+            If TypeOf ex Is IndexOutOfRangeException AndAlso DsRepInvRetail.tblInvoices.Rows.Count = 0 Then
+                MsgBox("Record for given Invoice No. not found!", MsgBoxStyle.Critical)
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+            End If
+            Me.Close()
         End Try
     End Sub
 End Class
