@@ -207,6 +207,7 @@ Public Class Estimate
 
             brush = New SolidBrush(BackColor)
             g.FillRectangle(brush, back)
+            brush.Dispose()
 
         End If
         If (Me.TabControl1.SelectedIndex = e.Index) Then
@@ -215,9 +216,11 @@ Public Class Estimate
             _Brush = New SolidBrush(BackColor)
             g.FillRectangle(_Brush, e.Bounds)
             _TabBounds.Offset(0.0!, 1.0!)
+            _Brush.Dispose()
             _Brush = New SolidBrush(BackColor)
             g.FillRectangle(_Brush, _PageRect)
-            g.DrawString(_TabTitle, TabControl1.Font, _Brush, _TabBounds, stringFormat)
+            _Brush.Dispose()
+            g.DrawString(_TabTitle, TabControl1.Font, _BrushThemeBack, _TabBounds, stringFormat)
             _BrushThemeBack.Dispose()
         Else
             _Brush = New SolidBrush(BackColor)
@@ -408,10 +411,13 @@ Public Class Estimate
             Dim adapter3 As New OleDbDataAdapter(command3)
             Dim dt12 As New DataTable
             adapter3.Fill(dt12)
+            clintaddress = ""
+            clintplace = ""
+            clintphno = ""
             TextBox2.Text = dt12.Rows(0).Item("Address")
             ' The client's address, place and phone are kept in clintaddress, clintplace and
-            ' clintphno for Button1 to write into each line. When no client matches, only the
-            ' address box is cleared, and place and phone keep their earlier values.
+            ' clintphno for Button1 to write into each line. They are blanked first, so when no
+            ' client matches no earlier client's values are kept.
             clintaddress = dt12.Rows(0).Item("Address")
             clintplace = dt12.Rows(0).Item("Place")
             clintphno = dt12.Rows(0).Item("Phno")
@@ -431,6 +437,9 @@ Public Class Estimate
     Private Sub DataGridView1_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView1.RowsRemoved
         On Error Resume Next
 
+        Command.Connection = connection
+        Command.CommandText = "Select Slno,ItemName,Prise,Qty,Amount from EstimateTMP"
+        dataadapter.SelectCommand = Command
         dataadapter.Update(dt2)
         TextBox14.Text = 0
         Dim i As Integer
@@ -476,7 +485,7 @@ Public Class Estimate
         Command.Connection = connection
         Command.CommandText = "delete * from EstimateTMP"
         Command.ExecuteNonQuery()
-        Dim command6 As New OleDbCommand("insert into EstimateTMP select * from Estimate where Estimateno=? and Date=#" & DateTimePicker1.Value & "#", connection)
+        Dim command6 As New OleDbCommand("insert into EstimateTMP select * from Estimate where Estimateno=? and Date=#" & DateTimePicker1.Value.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "#", connection)
         command6.Parameters.AddWithValue("?", TextBox1.Text)
         command6.ExecuteNonQuery()
         Command.CommandText = "select * from EstimateTMP"
@@ -555,7 +564,8 @@ Public Class Estimate
     ''' adds the tax1 and cess1 left from the last line added.
     ''' </summary>
     Private Sub TextBox9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox9.TextChanged
-        connection.Open()
+        Dim wasOpen As Boolean = connection.State = ConnectionState.Open
+        If Not wasOpen Then connection.Open()
         Try
             Command.Connection = connection
             Command.CommandText = "select sum(Amount) as sum1 from EstimateTMP"
@@ -568,7 +578,7 @@ Public Class Estimate
         Catch
 
         End Try
-        connection.Close()
+        If Not wasOpen Then connection.Close()
     End Sub
     Private Sub TextBox15_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox15.TextChanged
         Try
@@ -637,7 +647,7 @@ Public Class Estimate
                 Command.Connection = connection
                 Command.CommandText = "delete * from EstimateTMP"
                 Command.ExecuteNonQuery()
-                Dim command6 As New OleDbCommand("insert into EstimateTMP select * from Estimate where Estimateno=? and Date=#" & DateTimePicker1.Value & "#", connection)
+                Dim command6 As New OleDbCommand("insert into EstimateTMP select * from Estimate where Estimateno=? and Date=#" & DateTimePicker1.Value.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "#", connection)
                 command6.Parameters.AddWithValue("?", TextBox1.Text)
                 command6.ExecuteNonQuery()
                 Command.CommandText = "select * from EstimateTMP"
@@ -1123,11 +1133,11 @@ Public Class Estimate
             End If
 
             ' Each assignment to TextBox15 in this sequence also runs TextBox15_TextChanged, which
-            ' rewrites TextBox14 before the next line reads it. The order of these three lines
-            ' therefore decides the grand total.
-            TextBox14.Text = Val(TextBox14.Text) + tax1 + cess1 - Val(TextBox15.Text)
-            TextBox15.Text = Val(TextBox14.Text) * Val(TextBox9.Text) / 100
-            TextBox14.Text = Val(TextBox14.Text) + tax1 + cess1 - Val(TextBox15.Text)
+            ' rewrites TextBox14. The subtotal is therefore kept first, and the last line sets the
+            ' grand total from it.
+            Dim subtotal As Double = Val(TextBox14.Text)
+            TextBox15.Text = subtotal * Val(TextBox9.Text) / 100
+            TextBox14.Text = subtotal + tax1 + cess1 - Val(TextBox15.Text)
         Catch ex As Exception
             MsgBox("Same Item Cannot be added", MsgBoxStyle.Exclamation, "Error")
         End Try
