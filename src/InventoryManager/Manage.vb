@@ -362,6 +362,7 @@ v:
             Dim background2 = New RectangleF(TabControl1.Left, TabControl1.Top, TabControl1.Width, t.Bounds.Top - 2)
             tabBrush = New SolidBrush(Me.BackColor)
             g.FillRectangle(tabBrush, background2)
+            tabBrush.Dispose()
         End If
         If TabControl1.SelectedIndex = e.Index Then
             Dim b As Brush
@@ -369,10 +370,12 @@ v:
             b = New SolidBrush(Color.WhiteSmoke)
             tabBrush = New SolidBrush(Me.BackColor)
             g.FillRectangle(tabBrush, e.Bounds)
+            tabBrush.Dispose()
             r.Offset(0, 1)
             tabBrush = New SolidBrush(Me.BackColor)
             g.FillRectangle(tabBrush, background)
-            g.DrawString(strTitle, TabControl1.Font, tabBrush, r, sf)
+            tabBrush.Dispose()
+            g.DrawString(strTitle, TabControl1.Font, b, r, sf)
             b.Dispose()
         Else
             tabBrush = New SolidBrush(Me.BackColor)
@@ -759,9 +762,15 @@ v:
 
     Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
         If DataGridView1.Focused Then
-            Clipboard.SetText(DataGridView1.CurrentCell.Value)
+            If DataGridView1.CurrentCell IsNot Nothing Then
+                Dim cellText As String = Convert.ToString(DataGridView1.CurrentCell.Value)
+                If cellText.Length > 0 Then Clipboard.SetText(cellText)
+            End If
         ElseIf DataGridView2.Focused Then
-            Clipboard.SetText(DataGridView2.CurrentCell.Value)
+            If DataGridView2.CurrentCell IsNot Nothing Then
+                Dim cellText As String = Convert.ToString(DataGridView2.CurrentCell.Value)
+                If cellText.Length > 0 Then Clipboard.SetText(cellText)
+            End If
         End If
 
     End Sub

@@ -524,6 +524,7 @@ Partial Public Class Purchase
             Dim r1 As New RectangleF(TabControl1.Left, TabControl1.Top, TabControl1.Width, myTab.Bounds.Top - 2)
             backgroundBrush = New SolidBrush(Me.BackColor)
             graphic.FillRectangle(backgroundBrush, r1)
+            backgroundBrush.Dispose()
         End If
 
 
@@ -537,15 +538,17 @@ Partial Public Class Purchase
 
             'Clear  
             graphic.FillRectangle(backgroundBrush, e.Bounds)
+            backgroundBrush.Dispose()
 
             'drawings  
             myTabRect.Offset(0, 1)
             backgroundBrush = New SolidBrush(Me.BackColor)
             graphic.FillRectangle(backgroundBrush, myPanelRect)
+            backgroundBrush.Dispose()
 
             'Draw string  
             Dim regularFont As Font = TabControl1.Font
-            graphic.DrawString(strTitle, regularFont, backgroundBrush, myTabRect, sFormat)
+            graphic.DrawString(strTitle, regularFont, myBrush, myTabRect, sFormat)
             'Clean  
             myBrush.Dispose()
 
