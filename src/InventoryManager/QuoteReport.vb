@@ -20,16 +20,19 @@ Public Class QuoteReport
         Dim query As String = "delete * from TempContents"
         Dim command As New OleDbCommand(query, connection)
         connection.Open()
-        clintaddress = ""
-        clintplace = ""
-        clintphno = ""
-        command.ExecuteNonQuery()
-        command.Connection = connection
-        command.CommandText = "delete * from Common"
-        command.ExecuteNonQuery()
-        command.CommandText = "delete * from TempCommon"
-        command.ExecuteNonQuery()
-        connection.Close()
+        Try
+            clintaddress = ""
+            clintplace = ""
+            clintphno = ""
+            command.ExecuteNonQuery()
+            command.Connection = connection
+            command.CommandText = "delete * from Common"
+            command.ExecuteNonQuery()
+            command.CommandText = "delete * from TempCommon"
+            command.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -39,8 +42,11 @@ Public Class QuoteReport
         Dim query As String = "delete * from TempCommon"
         Dim command As New OleDbCommand(query, connection)
         connection.Open()
-        command.ExecuteNonQuery()
-        connection.Close()
+        Try
+            command.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
         Me.WindowState = FormWindowState.Normal
     End Sub
 

@@ -31,16 +31,19 @@ Public Class SalesReport
             Dim sql As String = "delete * from TempContents"
             Dim cmd As OleDbCommand = New OleDb.OleDbCommand(sql, connection)
             connection.Open()
-            clintaddress = ""
-            clintplace = ""
-            clintphno = ""
-            cmd.ExecuteNonQuery()
-            cmd.Connection = connection
-            cmd.CommandText = "delete * from Common"
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = "delete * from TempCommon"
-            cmd.ExecuteNonQuery()
-            connection.Close()
+            Try
+                clintaddress = ""
+                clintplace = ""
+                clintphno = ""
+                cmd.ExecuteNonQuery()
+                cmd.Connection = connection
+                cmd.CommandText = "delete * from Common"
+                cmd.ExecuteNonQuery()
+                cmd.CommandText = "delete * from TempCommon"
+                cmd.ExecuteNonQuery()
+            Finally
+                connection.Close()
+            End Try
         End If
 
     End Sub
@@ -54,9 +57,11 @@ Public Class SalesReport
         Dim sql As String = "delete * from TempCommon"
         Dim cmd As OleDbCommand = New OleDb.OleDbCommand(sql, connection)
         connection.Open()
-
-        cmd.ExecuteNonQuery()
-        connection.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
         Me.WindowState = FormWindowState.Normal
     End Sub
 

@@ -35,21 +35,24 @@ Public Class SalesReportInvoice
             ' The shared connection must be open before the first ExecuteNonQuery and stays open
             ' through billcheck and the invoice update.
             connection.Open()
-            b.ExecuteNonQuery()
-            b.Connection = connection
-            b.CommandText = "delete * from Common"
-            b.ExecuteNonQuery()
-            b.CommandText = "delete * from TempCommon"
-            b.ExecuteNonQuery()
-            billcheck()
-            ' The invoice number is advanced only when billvalue is not 1, for example 41 read, 42
-            ' saved.
-            If billvalue <> 1 Then
-                invoiceread()
-                invoice = invoice + 1
-                invoicesave()
-            End If
-            connection.Close()
+            Try
+                b.ExecuteNonQuery()
+                b.Connection = connection
+                b.CommandText = "delete * from Common"
+                b.ExecuteNonQuery()
+                b.CommandText = "delete * from TempCommon"
+                b.ExecuteNonQuery()
+                billcheck()
+                ' The invoice number is advanced only when billvalue is not 1, for example 41
+                ' read, 42 saved.
+                If billvalue <> 1 Then
+                    invoiceread()
+                    invoice = invoice + 1
+                    invoicesave()
+                End If
+            Finally
+                connection.Close()
+            End Try
         End If
     End Sub
     ''' <summary>
@@ -61,8 +64,11 @@ Public Class SalesReportInvoice
         Dim ss As String = "delete * from TempCommon"
         cmdd = New OleDbCommand(ss, connection)
         connection.Open()
-        cmdd.ExecuteNonQuery()
-        connection.Close()
+        Try
+            cmdd.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
         Me.WindowState = FormWindowState.Normal
     End Sub
     ''' <summary>
