@@ -119,6 +119,8 @@ Public Class BillingTests
     Public Sub AmountInWords()
         Module1.stramtcalc(1234.5)
         Assert.Equal(" One Thousand Two Hundred Thirty Four And Fifty Paise Only", Module1.amtinword)
+        Module1.stramtcalc(5.09)
+        Assert.Equal(" Five And Nine Paise Only", Module1.amtinword)
     End Sub
 
     <Fact>

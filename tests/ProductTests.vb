@@ -1,4 +1,6 @@
+Imports System.IO
 Imports System.Reflection
+Imports Mono.Data.Sqlite
 Imports Inventory_Manager
 
 ' Issue 5: products, vendors and buyers, through their forms opened with the menu's flags.
@@ -8,6 +10,15 @@ Public Class ProductTests
     Friend Shared Sub ClickRow(ByVal lv As ListView, ByVal id As String, Optional ByVal vrEvent As String = "OnClick")
         lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = id).Selected = True
         GetType(Control).GetMethod(vrEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lv, New Object() {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Sql(ByVal vrDir As String, ByVal vrSql As String)
+        Using cn As New SqliteConnection("Data Source=" & Path.Combine(vrDir, "dbMaster.sdf"))
+            cn.Open()
+            Using cmd As New SqliteCommand(vrSql, cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
     End Sub
 
     Private Shared Function Row(ByVal lv As ListView, ByVal id As String) As ListViewItem
@@ -156,7 +167,7 @@ Public Class ProductTests
 
     <Fact>
     Public Sub BuyerAddedCreditLimitEdited()
-        TestSupport.FreshDatabases()
+        Dim vrDir As String = TestSupport.FreshDatabases()
         ' New > Buyer
         vrCustomerEditCall = 0
         Dim b As New frmAddCustomers()
@@ -180,6 +191,34 @@ Public Class ProductTests
         ClickRow(lst.lvVendors, "B-1", "OnDoubleClick")
         Assert.Equal("800", Row(lst.lvVendors, "B-1").SubItems(2).Text)
         Assert.Equal("800", Row(lst.lvVendors, "B-1").SubItems(3).Text)
+
+        ' An invoice of 53 leaves 747; raising the limit to 1000 keeps the 53 used.
+        Sql(vrDir, "UPDATE tblCustomer SET BalanceLimit = '747' WHERE CustomerID = 'B-1'")
+        ClickRow(lst.lvVendors, "B-1")
+        WhenShown(Of frmAddCustomers)(Sub(f)
+                                          f.txtCreditLimit.Text = "1000"
+                                          f.cmdSave.PerformClick()
+                                      End Sub)
+        ClickRow(lst.lvVendors, "B-1", "OnDoubleClick")
+        Assert.Equal("947", Row(lst.lvVendors, "B-1").SubItems(3).Text)
+        lst.Dispose()
+    End Sub
+
+    ' Notes longer than the 200 the buyer table keeps: the save fails and the buyer stays as it was.
+    <Fact>
+    Public Sub BuyerKeptWhenEditCannotBeSaved()
+        Dim vrDir As String = TestSupport.FreshDatabases()
+        Sql(vrDir, "INSERT INTO tblCustomer (CustomerID, CompanyName, PaymentTerm, TermOfDelivery, BAddress1, BAddress2, BAddress3, DAddress1, DAddress2, DAddress3, PhoneNo, MobileNo, EmailAddress, CreditLimit, CreditWarning, HoldSales, Notes, RemindMe, BalanceLimit) VALUES ('B-2', 'Second Buyer', '', '', '', '', '', '', '', '', '', '', '', '500', 'Yes', 'No', '', '', '500')")
+        vrCustomerEditCall = 1 : vrCustomerIDToEdit = "B-2"
+        Dim f As New frmAddCustomers()
+        f.Show()
+        f.txtNotes.Text = New String("n"c, 220)
+        Assert.ThrowsAny(Of Exception)(Sub() f.cmdSave.PerformClick())
+        f.Dispose()
+        vrCustomerEditCall = 0 : vrCallComesFromInvoice = 0 : vrCallComesFromPO = 0
+        Dim lst As New frmViewCustomers()
+        lst.Show()
+        Assert.Equal("Second Buyer", Row(lst.lvVendors, "B-2").SubItems(1).Text)
         lst.Dispose()
     End Sub
 End Class

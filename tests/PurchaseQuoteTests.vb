@@ -107,12 +107,18 @@ Public Class PurchaseQuoteTests
         Assert.Equal("30", Scalar("select Amount from Inventory where ItemName='Stapler'"))
     End Sub
 
-    ' A past bill picked by number and date fills the grid and the total again.
+    ' A past bill picked by number and date fills the grid and the total again, also after a draft line was added.
     <Fact>
     Public Sub PurchaseBillRecalled()
         Seed()
         PurchaseBill("B-3", {"1", "Pen", "9", "10"}, {"2", "Ink", "4", "3"})
         Dim f As Purchase = Open(Of Purchase)()
+        f.TextBox3.Text = "2"
+        f.TextBox4.Text = "Ink"
+        f.TextBox5.Text = "4"
+        f.TextBox7.Text = "1"
+        f.TextBox8.Text = "4"
+        f.Button1.PerformClick()
         PickFromList(f.TextBox1, f.ListView5, "B-3")
         Assert.Equal(2, f.DataGridView1.RowCount)
         Assert.Equal("102", f.TextBox14.Text)
@@ -160,6 +166,22 @@ Public Class PurchaseQuoteTests
         PickFromList(f.TextBox1, f.ListView5, "1")
         Assert.Equal(2, f.DataGridView1.RowCount)
         Assert.Equal("38", f.TextBox14.Text)
+    End Sub
+
+    ' A 10 % discount on a line of 100 is taken once: the grand total is 90.
+    <Fact>
+    Public Sub QuotationDiscountTakenOnce()
+        Seed()
+        Dim f As Quote = Open(Of Quote)()
+        f.ComboBox1.Text = "Dealer A"
+        f.TextBox9.Text = "10"
+        f.TextBox3.Text = "1"
+        f.TextBox4.Text = "Pen"
+        f.TextBox5.Text = "100"
+        f.TextBox7.Text = "1"
+        f.Button1.PerformClick()
+        Assert.Equal("10", f.TextBox15.Text)
+        Assert.Equal("90", f.TextBox14.Text)
     End Sub
 
     ' Approve turns the quotation into sales bill 1: the stock of Pen goes from 5 to 2.

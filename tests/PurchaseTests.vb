@@ -216,6 +216,10 @@ Public Class PurchaseTests
 
         Dim f As New frmReturns()
         f.Show()
+        ' Sales return with Cash Sales looked at first.
+        f.rbSR.PerformClick()
+        Raise(f.cmbBuyer, "OnClick")
+        f.cmbBuyer.SelectedItem = "Cash Sales"
         f.rbPR.PerformClick()
         Raise(f.cmbVendor, "OnClick")
         f.cmbVendor.SelectedItem = "V-1"

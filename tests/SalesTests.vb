@@ -43,6 +43,19 @@ Public Class SalesTests
         GetType(Control).GetMethod(vrEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
+    ' A click on the row header of the invoice line, then the Delete key. Mono's grid removes the row without
+    ' raising UserDeletingRow and UserDeletedRow, so they are raised here around it as .NET's grid does.
+    Private Shared Sub DeleteLine(ByVal g As DataGridView, ByVal vrRow As Integer)
+        Dim y As Integer = g.GetRowDisplayRectangle(vrRow, False).Top + 5
+        For Each vrOn As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(vrOn, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, y, 0)})
+        Next
+        Dim r As DataGridViewRow = g.SelectedRows(0)
+        GetType(DataGridView).GetMethod("OnUserDeletingRow", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {New DataGridViewRowCancelEventArgs(r)})
+        GetType(DataGridView).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {New KeyEventArgs(Keys.Delete)})
+        GetType(DataGridView).GetMethod("OnUserDeletedRow", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, New Object() {New DataGridViewRowEventArgs(r)})
+    End Sub
+
     ' New > Invoice for C-1: two of A-1 at 4 and three of A-2 at 15, saved.
     Private Shared Sub MakeInvoice()
         flgExistingInv = 0
@@ -84,6 +97,9 @@ Public Class SalesTests
         Assert.Equal("A-2", f.dgvInvoice(1, 1).Value)
         Assert.Equal("Click Me", f.dgvInvoice(1, 2).Value)
         Assert.Equal("53.00", f.lblGrandTotal.Text)
+        ' The A-2 line deleted while the cursor is on the A-1 line: its 3 go back to A-2's stock.
+        DeleteLine(f.dgvInvoice, 1)
+        Assert.Equal("8|5", Scalar(vrDir, "dbMaster.sdf", "SELECT group_concat(CurrentStock, '|') FROM (SELECT CurrentStock FROM tblArticles ORDER BY ProductCode)"))
         f.Dispose()
     End Sub
 

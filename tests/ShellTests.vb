@@ -221,6 +221,28 @@ Public Class ShellTests
         Assert.Equal("", Sql(vrDir, "dbMaster.sdf", "SELECT IFNULL(CompanyName, '') FROM tblPreferences"))
     End Sub
 
+    ' A backup folder without dbPOs.sdf: the restore fails and the databases in use stay.
+    <Fact>
+    Public Sub RestoreFromIncompleteBackupKeepsTheDatabases()
+        Dim vrDir As String = TestSupport.FreshDatabases()
+        Dim vrBackup As String = Directory.CreateDirectory(Path.Combine(vrDir, "Backup")).FullName
+        For Each vrDb As String In {"dbMaster.sdf", "dbInvoices.sdf"}
+            File.Copy(Path.Combine(vrDir, vrDb), Path.Combine(vrBackup, vrDb))
+        Next
+        TestSupport.Answer(DialogResult.Yes)
+        Dim r As New frmResroteData()
+        ProgramFolder(r, vrDir)
+        r.Show()
+        r.fbRestore.SelectedPath = vrBackup
+        WhenShown(Of Form)(Sub(d) d.AcceptButton.PerformClick(), Function(d) d.AcceptButton IsNot Nothing)
+        r.cmdBrowse.PerformClick()
+        r.cmdRestore.PerformClick()
+        Assert.Equal("Restore failed ........ Try again later", TestSupport.LastMessage())
+        For Each vrDb As String In {"dbMaster.sdf", "dbInvoices.sdf", "dbPOs.sdf"}
+            Assert.True(File.Exists(Path.Combine(vrDir, vrDb)), vrDb)
+        Next
+    End Sub
+
     ' This repository's stubs folder.
     Private Shared Function StubsFolder(<CallerFilePath> Optional ByVal vrSource As String = "") As String
         Return Path.Combine(Path.GetDirectoryName(Path.GetDirectoryName(vrSource)), "stubs")
