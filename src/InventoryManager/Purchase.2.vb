@@ -54,7 +54,7 @@ Partial Public Class Purchase
 
     Private Sub TextBox32_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox32.KeyPress
         ' Asc 13 is the carriage return, so pressing Enter here opens the bill list.
-        If Asc(e.KeyChar) = HTTOPLEFT Then
+        If Asc(e.KeyChar) = Keys.Enter Then
 
             Command.Connection = connection
             Command.CommandText = "select distinct Billno,Date from Purchase order by Billno"
@@ -103,7 +103,7 @@ Partial Public Class Purchase
     ''' number in TextBox36. Button6 then corrects a line and Button5 posts the return.
     ''' </summary>
     Private Sub ListView3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListView3.KeyPress
-        If Asc(e.KeyChar) = HTTOPLEFT Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ListView3_MouseDoubleClick(sender, Nothing)
         End If
     End Sub
@@ -153,7 +153,7 @@ Partial Public Class Purchase
     End Sub
 
     Private Sub TextBox21_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox21.KeyPress
-        If Asc(e.KeyChar) = HTTOPLEFT Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If TextBox21.Text = "" Then
                 Command.Connection = connection
                 ' This query has no placeholders. It runs with no parameters only because every
@@ -240,7 +240,7 @@ Partial Public Class Purchase
     Private Sub ListView2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListView2.KeyPress
         ' Enter copies the selected slno into TextBox21 and its item name into TextBox20. Nothing
         ' happens if no item is selected.
-        If Asc(e.KeyChar) = HTTOPLEFT Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If ListView2.SelectedItems.Count > 0 Then
                 TextBox21.Text = ListView2.SelectedItems(0).Text
                 TextBox20.Text = ListView2.SelectedItems(0).SubItems(1).Text
@@ -254,7 +254,7 @@ Partial Public Class Purchase
     End Sub
 
     Private Sub TextBox20_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox20.KeyPress
-        If Asc(e.KeyChar) = HTTOPLEFT Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ' This re-shows whatever ListView2 last held without running a new query.
             ListView2.Visible = True
             ListView2.Focus()

@@ -29,7 +29,7 @@ Partial Public Class Purchase
         ' Enter and a double-click copy the same grid columns into the same fields. Change both
         ' together.
         On Error Resume Next
-        If Asc(e.KeyChar) = HTTOPLEFT Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Me.TextBox21.Text = DataGridView2.CurrentRow.Cells("Slno").Value
             Me.TextBox20.Text = DataGridView2.CurrentRow.Cells("ItemName").Value
             ' Price is filled before quantity, and each fires its TextChanged recalculation.
@@ -102,27 +102,27 @@ Partial Public Class Purchase
     ''' </summary>
     Private Sub TextBox8_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox8.KeyPress
         e.Handled = TrapKey(Asc(e.KeyChar))
-        If Asc(e.KeyChar) = HTTOPLEFT Then Call Button1_Click(sender, e)
+        If Asc(e.KeyChar) = Keys.Enter Then Call Button1_Click(sender, e)
     End Sub
 
     Private Sub TextBox12_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox12.KeyPress, TextBox11.KeyPress, TextBox10.KeyPress, TextBox9.KeyPress, TextBox15.KeyPress
         e.Handled = TrapKey(Asc(e.KeyChar))
-        If Asc(e.KeyChar) = HTTOPLEFT Then Call Button1_Click(sender, e)
+        If Asc(e.KeyChar) = Keys.Enter Then Call Button1_Click(sender, e)
     End Sub
 
     Private Sub TextBox13_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox13.KeyPress
         e.Handled = TrapKey(Asc(e.KeyChar))
-        If Asc(e.KeyChar) = HTTOPLEFT Then Call Button1_Click(sender, e)
+        If Asc(e.KeyChar) = Keys.Enter Then Call Button1_Click(sender, e)
     End Sub
 
     Private Sub TextBox19_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox25.KeyPress, TextBox24.KeyPress, TextBox23.KeyPress, TextBox19.KeyPress, TextBox18.KeyPress, TextBox6.KeyPress
         e.Handled = TrapKey(Asc(e.KeyChar))
-        If Asc(e.KeyChar) = HTTOPLEFT Then Call Button1_Click(sender, e)
+        If Asc(e.KeyChar) = Keys.Enter Then Call Button1_Click(sender, e)
     End Sub
 
     Private Sub TextBox26_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox30.KeyPress, TextBox26.KeyPress, TextBox22.KeyPress
         e.Handled = TrapKey(Asc(e.KeyChar))
-        If Asc(e.KeyChar) = HTTOPLEFT Then Call Button1_Click(sender, e)
+        If Asc(e.KeyChar) = Keys.Enter Then Call Button1_Click(sender, e)
     End Sub
 
     Private Sub TabPage1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage1.Click

@@ -44,7 +44,7 @@ Partial Public Class Purchase
     Private Sub TextBox1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         ' Character code 13 is the Enter key, so the bill list only opens when Enter is pressed in
         ' the bill number box.
-        If Asc(e.KeyChar) = HTTOPLEFT Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Command.Connection = connection
             Command.CommandText = "select distinct Billno,Date from Purchase order by Billno"
             dataadapter.SelectCommand = Command
@@ -82,7 +82,7 @@ Partial Public Class Purchase
     End Sub
 
     Private Sub ListView5_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles ListView5.KeyPress
-        If Asc(e.KeyChar) = HTTOPLEFT AndAlso ListView5.SelectedItems.Count > 0 Then
+        If Asc(e.KeyChar) = Keys.Enter AndAlso ListView5.SelectedItems.Count > 0 Then
             ' A row must be selected first. SelectedItems(0) throws when nothing is highlighted.
             TextBox1.Text = ListView5.SelectedItems(0).Text
             ' The date text shown in the list is turned back into a date. It must parse under the
@@ -154,7 +154,7 @@ Partial Public Class Purchase
         ' The connection is opened on every keypress, not just Enter, and is closed at the end of
         ' the handler.
         connection.Open()
-        If Asc(e.KeyChar) = HTTOPLEFT Then
+        If Asc(e.KeyChar) = Keys.Enter Then
 
             If TextBox3.Text = "" Then
                 Command.Connection = connection
@@ -231,7 +231,7 @@ Partial Public Class Purchase
         ' Pressing Enter with no item selected throws inside this block and is ignored, leaving
         ' the list open.
         Try
-            If Asc(e.KeyChar) = HTTOPLEFT Then
+            If Asc(e.KeyChar) = Keys.Enter Then
                 TextBox3.Text = ListView1.SelectedItems(0).Text
                 TextBox4.Text = ListView1.SelectedItems(0).SubItems(1).Text
                 ListView1.Visible = False
@@ -246,7 +246,7 @@ Partial Public Class Purchase
     End Sub
 
     Private Sub TextBox4_KeyPress(Sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
-        If Asc(e.KeyChar) = HTTOPLEFT Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If TextBox4.Text = "" Then
                 Command.Connection = connection
                 ' This is the same item list as the number lookup, but ordered by name for lookup
@@ -320,7 +320,7 @@ Partial Public Class Purchase
     End Sub
 
     Private Sub TextBox36_KeyPress(Sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox36.KeyPress
-        If Asc(e.KeyChar) = HTTOPLEFT Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Command.Connection = connection
             ' Return numbers come from PurchaseRt and are listed in ListView6 with their dates.
             ' The list uses the same shared dt as the other pick lists.
