@@ -85,7 +85,7 @@ LoadFailed:
 
         ' Character 27 is Escape. The form's own key handlers are empty, so Escape is caught only
         ' here, while the viewer has focus.
-        If Asc(e.KeyChar) = 27 Then
+        If Asc(e.KeyChar) = Keys.Escape Then
 
             Me.Close()
         End If

@@ -303,7 +303,7 @@ Public Class Estimate
 
     Private Sub TextBox17_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox17.KeyPress
         ' Enter (13) in the name box opens the address dialog modally.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             AddressEntry.ShowDialog()
             Exit Sub
         End If
@@ -312,7 +312,7 @@ Public Class Estimate
 
 
     Private Sub ComboBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox1.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             AddressEntry.ShowDialog()
             Exit Sub
         End If
@@ -460,7 +460,7 @@ Public Class Estimate
         ' TrapKey decides whether the key is dropped. Enter in the quantity box adds the line just
         ' as the add button does.
         e.Handled = TrapKey(Asc(e.KeyChar))
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Button1_Click(sender, e)
             Exit Sub
         End If
@@ -602,7 +602,7 @@ Public Class Estimate
     ''' because Fill opens a closed connection itself and closes it again.
     ''' </summary>
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Command.Connection = connection
             Command.CommandText = "select distinct Estimateno,Date from Estimate order by Estimateno"
             dataadapter.SelectCommand = Command
@@ -640,7 +640,7 @@ Public Class Estimate
     ''' </summary>
     Private Sub ListView5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListView5.KeyPress
         Try
-            If Asc(e.KeyChar) = 13 Then
+            If Asc(e.KeyChar) = Keys.Enter Then
                 TextBox1.Text = ListView5.SelectedItems(0).Text
                 DateTimePicker1.Value = ListView5.SelectedItems(0).SubItems(1).Text
                 connection.Open()
@@ -699,7 +699,7 @@ Public Class Estimate
     ''' </summary>
     Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
         connection.Open()
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If TextBox3.Text = "" Then
                 Command.Connection = connection
                 Command.CommandText = "select slno,itemname from inventory order by slno"
@@ -776,7 +776,7 @@ Public Class Estimate
     ''' price lookup.
     ''' </summary>
     Private Sub ListView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListView1.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             TextBox3.Text = ListView1.SelectedItems(0).Text
             TextBox4.Text = ListView1.SelectedItems(0).SubItems(1).Text
             ListView1.Visible = False
@@ -791,7 +791,7 @@ Public Class Estimate
     ''' Same search as the serial-number box, but on item name and sorted by name.
     ''' </summary>
     Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If TextBox4.Text = "" Then
                 Command.Connection = connection
                 Command.CommandText = "select slno,itemname from inventory order by itemname"

@@ -329,7 +329,7 @@ MsgBoxStyle.YesNo, "Optional") = MsgBoxResult.Yes Then
         e.Handled = TrapKey(Asc(e.KeyChar))
         itemname = combobox7.Text.ToString
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             
             If Button7.Enabled = True Then
                 Call Button7_Click(sender, e)
@@ -543,7 +543,7 @@ ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
         If TextBox4.Text = "" Then
             Exit Sub
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             AddressEntry.ShowDialog()
         End If
     End Sub
@@ -617,7 +617,7 @@ ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
         ' Opened for every key press. The Close at the end also covers keys other than Enter.
         connection.Open()
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ListView1.Visible = True
             ' Cleared first so Items(i) below matches row i of the table.
             ListView1.Items.Clear()

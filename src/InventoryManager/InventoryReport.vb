@@ -55,7 +55,7 @@ Public Class InventoryReport
 
         ' Escape arrives as character 27. It is caught on the viewer because the viewer fills the
         ' form and holds focus, and KeyPreview is left off.
-        If Asc(e.KeyChar) = 27 Then
+        If Asc(e.KeyChar) = Keys.Escape Then
             Me.Close()
         End If
 

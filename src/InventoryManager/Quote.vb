@@ -342,7 +342,7 @@ Public Class Quote
 
     Private Sub TextBox17_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox17.KeyPress
         ' Enter (13) in the name box opens the address dialog modally.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             AddressEntry.ShowDialog()
             Exit Sub
         End If
@@ -357,7 +357,7 @@ Public Class Quote
     End Sub
 
     Private Sub ComboBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox1.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             AddressEntry.ShowDialog()
             Exit Sub
         End If
@@ -523,7 +523,7 @@ Public Class Quote
         ' TrapKey decides whether the key is dropped. Enter in the quantity box adds the line just
         ' as the add button does.
         e.Handled = TrapKey(Asc(e.KeyChar))
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Button1_Click(sender, e)
             Exit Sub
         End If
@@ -604,14 +604,14 @@ Public Class Quote
     End Sub
 
     Private Sub ComboBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             AddressEntry.ShowDialog()
             Exit Sub
         End If
     End Sub
 
     Private Sub TextBox27_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             AddressEntry.ShowDialog()
             Exit Sub
         End If
@@ -868,7 +868,7 @@ Public Class Quote
     ''' because Fill opens a closed connection itself and closes it again.
     ''' </summary>
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Command.Connection = connection
             Command.CommandText = "select distinct Quoteno,Date from Quote order by Quoteno"
             dataadapter.SelectCommand = Command
@@ -906,7 +906,7 @@ Public Class Quote
     ''' </summary>
     Private Sub ListView5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListView5.KeyPress
         Try
-            If Asc(e.KeyChar) = 13 Then
+            If Asc(e.KeyChar) = Keys.Enter Then
                 TextBox1.Text = ListView5.SelectedItems(0).Text
                 DateTimePicker1.Value = ListView5.SelectedItems(0).SubItems(1).Text
                 connection.Open()
@@ -965,7 +965,7 @@ Public Class Quote
     ''' </summary>
     Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
         connection.Open()
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If TextBox3.Text = "" Then
                 Command.Connection = connection
                 Command.CommandText = "select slno,itemname from inventory order by slno"
@@ -1042,7 +1042,7 @@ Public Class Quote
     ''' price lookup.
     ''' </summary>
     Private Sub ListView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListView1.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             TextBox3.Text = ListView1.SelectedItems(0).Text
             TextBox4.Text = ListView1.SelectedItems(0).SubItems(1).Text
             ListView1.Visible = False
@@ -1057,7 +1057,7 @@ Public Class Quote
     ''' Same search as the serial-number box, but on item name and sorted by name.
     ''' </summary>
     Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If TextBox4.Text = "" Then
                 Command.Connection = connection
                 Command.CommandText = "select slno,itemname from inventory order by itemname"

@@ -140,7 +140,7 @@ Partial Public Class SalesbyVehicle
     Const HTTOPRIGHT As Integer = 14
     Private Sub TextBox34_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox34.KeyPress
         ' Character 13 is the Enter key.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ListView3.Visible = True
             ListView3.Focus()
         End If
@@ -156,7 +156,7 @@ Partial Public Class SalesbyVehicle
     End Sub
 
     Private Sub TextBox35_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox35.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ListView4.Visible = True
             ListView4.Focus()
         End If
@@ -184,7 +184,7 @@ Partial Public Class SalesbyVehicle
     End Sub
 
     Private Sub TextBox32_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox32.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ListView2.Visible = True
             ListView2.Focus()
         End If
@@ -204,7 +204,7 @@ Partial Public Class SalesbyVehicle
     End Sub
 
     Private Sub TextBox37_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox37.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ListView7.Visible = True
             ListView7.Focus()
         End If
@@ -224,7 +224,7 @@ Partial Public Class SalesbyVehicle
     End Sub
 
     Private Sub TextBox36_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox36.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ListView6.Visible = True
             ListView6.Focus()
         End If
@@ -247,7 +247,7 @@ Partial Public Class SalesbyVehicle
     ''' TextBox31 and TextBox32 open the same list, ListView2.
     ''' </summary>
     Private Sub TextBox31_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox31.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ListView2.Visible = True
             ListView2.Focus()
         End If
@@ -263,7 +263,7 @@ Partial Public Class SalesbyVehicle
     End Sub
 
     Private Sub TextBox52_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox52.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ListView8.Visible = True
             ListView8.Focus()
         End If
@@ -282,7 +282,7 @@ Partial Public Class SalesbyVehicle
     ''' TextBox51 and TextBox52 share ListView8.
     ''' </summary>
     Private Sub TextBox51_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox51.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ListView8.Visible = True
             ListView8.Focus()
         End If
@@ -770,7 +770,7 @@ Partial Public Class SalesbyVehicle
     End Sub
 
     Private Sub ListView1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListView1.KeyPress
-        If Asc(e.KeyChar) = 13 AndAlso ListView1.SelectedItems.Count > 0 Then
+        If Asc(e.KeyChar) = Keys.Enter AndAlso ListView1.SelectedItems.Count > 0 Then
             ' Enter does nothing when no row is selected.
             ' Sub-item 0 goes to TextBox3 and sub-item 1 to TextBox4, so the list columns
             ' must keep that order.
@@ -831,7 +831,7 @@ Partial Public Class SalesbyVehicle
         If TextBox17.Text = "" Then
             Return
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             AddressEntry.ShowDialog()
         End If
     End Sub

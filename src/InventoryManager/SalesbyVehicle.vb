@@ -31,7 +31,7 @@ Partial Public Class SalesbyVehicle
 
     Private Sub TextBox1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         ' Character 13 is Enter. Any other key is left to the text box as normal typing.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Me.ListView5.Visible = True
             ' Focus moves into the list so the arrow keys can pick an entry. Leaving the list
             ' hides it again through its LostFocus handler.
@@ -55,7 +55,7 @@ Partial Public Class SalesbyVehicle
     End Sub
 
     Private Sub TextBox3_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If Me.TextBox3.Text = "" Then
                 connection.Open()
                 Command.Connection = connection
@@ -146,7 +146,7 @@ Partial Public Class SalesbyVehicle
     End Sub
 
     Private Sub TextBox4_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If Me.TextBox4.Text = "" Then
                 ' Fill opens a closed connection itself and closes it again when done, so this
                 ' lookup works without an explicit Open.
