@@ -9,7 +9,7 @@
 PRAGMA foreign_keys = OFF;
 
 -- ---------------------------------------------------------------- master data
--- Stock: insert into Inventory values(?,?,?,?,?) (Purchase.3.vb); the grids read columns 2-4. The command builder
+-- Stock: insert into Inventory values(?,?,?,?,?) (PurchaseBillAndWindow.vb); the grids read columns 2-4. The command builder
 -- on "select * from Inventory" needs a key; every update finds the row by ItemName.
 CREATE TABLE Inventory (
     Slno        TEXT COLLATE NOCASE,
