@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Mono.Data.Sqlite
 Imports InventoryManager
 
-' Issue 12: the second program's accounts (Trading, pandl, Balancesheet and their print forms), the daybook and
+' The second program's accounts (Trading, pandl, Balancesheet and their print forms), the daybook and
 ' ledger reports, backup and restore, opened from the main window's menu. Ledjure rows are written straight
 ' into the test's copy of InventoryManager.accdb, dates as the OleDb stand-in keeps them (yyyy-MM-dd).
 Public Class AccountsTests

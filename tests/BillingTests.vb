@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Mono.Data.Sqlite
 Imports InventoryManager
 
-' Issue 10: the billing, stock and client window of the second program (Inventory), through the form the program
+' The billing, stock and client window of the second program (Inventory), through the form the program
 ' opens (its default instance, which Module1 also reads).
 Public Class BillingTests
 
@@ -81,7 +81,7 @@ Public Class BillingTests
         vrNext.Close()
     End Sub
 
-    ' Issue 16: EXISTING, once chosen, stays while the user works on the page (Mono raises the page's Enter again
+    ' EXISTING, once chosen, stays while the user works on the page (Mono raises the page's Enter again
     ' when focus moves inside it), so the bill keeps the client.
     <Fact>
     Public Sub BillForExistingClientKeepsClient()
@@ -182,7 +182,7 @@ Public Class BillingTests
         Next
     End Sub
 
-    ' Issue 16: under Mono the grids started a new row only once a visit, so the second row typed was lost.
+    ' Under Mono the grids started a new row only once a visit, so the second row typed was lost.
     <Fact>
     Public Sub ManageSavesEveryRowTypedInOneVisit()
         Dim vrDir As String = TestSupport.FreshDatabases()

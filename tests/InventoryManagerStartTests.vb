@@ -1,6 +1,6 @@
 Imports InventoryManager
 
-' Issue 9: the second program starts through its own My.Application to its main window, the MDI parent
+' The second program starts through its own My.Application to its main window, the MDI parent
 ' whose menu opens the program's screens.
 Public Class InventoryManagerStartTests
 

@@ -3,7 +3,7 @@ Imports System.IO
 Imports Mono.Data.Sqlite
 Imports InventoryManager
 
-' Issue 9: the Access engine's stand-in (stubs/OleDb, compiled into InventoryManager) running the program's own SQL
+' The Access engine's stand-in (stubs/OleDb, compiled into InventoryManager) running the program's own SQL
 ' against src/Database/InventoryManager.sql. The stand-in's types are reached late-bound, because this project
 ' also sees Mono's System.Data.OleDb types of the same names.
 Public Class OleDbTests
@@ -81,7 +81,7 @@ Public Class OleDbTests
         Assert.Equal("Walk-in|Nut|10|3|S9|1", Scalar("select ClintName||'|'||ItemName||'|'||Quantity||'|'||billno||'|'||Slno||'|'||(Tin is null) from TempContents"))
     End Sub
 
-    ' The bill's ledger rows carry the date as the culture writes it (Inventory.2.vb); Trading sums a year by date.
+    ' The bill's ledger rows carry the date as the culture writes it (InventoryBill.vb); Trading sums a year by date.
     <Fact>
     Public Sub TradingYearSumsByDate()
         TestSupport.FreshDatabases()
@@ -95,7 +95,7 @@ Public Class OleDbTests
         Assert.Equal(200.0, dataset2.Rows(0).Item("scredit"))
     End Sub
 
-    ' Stock decrease of a saved bill (Inventory.2.vb): the item is found whatever its case, and the command builder
+    ' Stock decrease of a saved bill (InventoryBill.vb): the item is found whatever its case, and the command builder
     ' writes the new quantity back.
     <Fact>
     Public Sub StockLoweredThroughCommandBuilder()

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Mono.Data.Sqlite
 Imports Inventory_Manager
 
-' Issue 5: products, vendors and buyers, through their forms opened with the menu's flags.
+' Products, vendors and buyers, through their forms opened with the menu's flags.
 Public Class ProductTests
 
     ' A mouse click (or double click) on the list row of the given ID.

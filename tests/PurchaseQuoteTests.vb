@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Mono.Data.Sqlite
 Imports InventoryManager
 
-' Issue 11: InventoryManager's purchase and purchase return, quotation and estimate, types and vouchers, through
+' InventoryManager's purchase and purchase return, quotation and estimate, types and vouchers, through
 ' their forms as the program opens them (My.Forms' default instances, which the forms also use for one another).
 Public Class PurchaseQuoteTests
 

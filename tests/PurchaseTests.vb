@@ -2,7 +2,7 @@ Imports System.IO
 Imports Mono.Data.Sqlite
 Imports Inventory_Manager
 
-' Issue 6: purchase orders, goods-in, payables and payments made, landing cost, opening stock and
+' Purchase orders, goods-in, payables and payments made, landing cost, opening stock and
 ' purchase returns, through their forms opened with the menu's flags.
 Public Class PurchaseTests
 

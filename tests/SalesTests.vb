@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Mono.Data.Sqlite
 Imports Inventory_Manager
 
-' Issue 7: invoices, retail bills, invoice views, payments received and sales history, through
+' Invoices, retail bills, invoice views, payments received and sales history, through
 ' their forms as the menu opens them.
 Public Class SalesTests
 

@@ -4,7 +4,7 @@ Imports System.Runtime.CompilerServices
 Imports Mono.Data.Sqlite
 Imports Inventory_Manager
 
-' Issues 2, 4 and 13: the login and the trial, the key entry, users, options, backup and restore, the
+' The login and the trial, the key entry, users, options, backup and restore, the
 ' menu search and "Email Registration Info", through the forms as the program opens them.
 Public Class ShellTests
 
@@ -248,7 +248,7 @@ Public Class ShellTests
         Return Path.Combine(Path.GetDirectoryName(Path.GetDirectoryName(vrSource)), "stubs")
     End Function
 
-    ' Issue 13: the SMTP stand-in (stubs/Smtp/start.sh) keeps each message it receives in a folder.
+    ' The SMTP stand-in (stubs/Smtp/start.sh) keeps each message it receives in a folder.
     Private Shared Sub SmtpStandIn(ByVal vrArg As String)
         Dim vrScript As String = Path.Combine(StubsFolder(), "Smtp", "start.sh")
         Using p As Process = Process.Start(New ProcessStartInfo("bash", """" & vrScript & """ """ & vrArg & """") With {.UseShellExecute = False})
@@ -294,7 +294,7 @@ Public Class ShellTests
         Return 0
     End Function
 
-    ' Issue 17: Tools > Windows Calculator runs calc.exe from the PATH, the calculator stand-in (stubs/Calc/path),
+    ' Tools > Windows Calculator runs calc.exe from the PATH, the calculator stand-in (stubs/Calc/path),
     ' which runs the calculator where the build put it (with no CALC_EXE, as from start.sh).
     <Fact>
     Public Sub WindowsCalculatorOpensTheCalculator()

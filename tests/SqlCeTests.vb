@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Inventory_Manager
 
-' Issue 2: the SQL Server Compact stand-in (stubs/SqlServerCe) under the program's own TableAdapters.
+' The SQL Server Compact stand-in (stubs/SqlServerCe) under the program's own TableAdapters.
 Public Class SqlCeTests
 
     <Fact>

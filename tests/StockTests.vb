@@ -2,7 +2,7 @@ Imports System.IO
 Imports Mono.Data.Sqlite
 Imports Inventory_Manager
 
-' Issue 8: stock reports and machine parts, through their forms.
+' Stock reports and machine parts, through their forms.
 Public Class StockTests
 
     ' Products with stock, as goods-in would have left them.
