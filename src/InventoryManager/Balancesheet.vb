@@ -693,7 +693,9 @@ Public Class Balancesheet
         ' value only.
         If DataGridView1.CurrentCell IsNot Nothing Then
             Dim cellText As String = Convert.ToString(DataGridView1.CurrentCell.Value)
-            If cellText.Length > 0 Then Clipboard.SetText(cellText)
+            If cellText <> "" Then
+                Clipboard.SetText(cellText)
+            End If
         End If
 
     End Sub

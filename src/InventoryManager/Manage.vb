@@ -764,12 +764,16 @@ v:
         If DataGridView1.Focused Then
             If DataGridView1.CurrentCell IsNot Nothing Then
                 Dim cellText As String = Convert.ToString(DataGridView1.CurrentCell.Value)
-                If cellText.Length > 0 Then Clipboard.SetText(cellText)
+                If cellText <> "" Then
+                    Clipboard.SetText(cellText)
+                End If
             End If
         ElseIf DataGridView2.Focused Then
             If DataGridView2.CurrentCell IsNot Nothing Then
                 Dim cellText As String = Convert.ToString(DataGridView2.CurrentCell.Value)
-                If cellText.Length > 0 Then Clipboard.SetText(cellText)
+                If cellText <> "" Then
+                    Clipboard.SetText(cellText)
+                End If
             End If
         End If
 

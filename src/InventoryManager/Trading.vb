@@ -496,9 +496,11 @@ Public Class Trading
     End Sub
 
     Private Sub CopyToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopyToolStripMenuItem.Click
-        Dim cellText As String = If(DataGridView1.CurrentCell Is Nothing, "", Convert.ToString(DataGridView1.CurrentCell.Value))
-        If cellText <> "" Then
-            Clipboard.SetText(cellText)
+        If DataGridView1.CurrentCell IsNot Nothing Then
+            Dim cellText As String = Convert.ToString(DataGridView1.CurrentCell.Value)
+            If cellText <> "" Then
+                Clipboard.SetText(cellText)
+            End If
         End If
     End Sub
 

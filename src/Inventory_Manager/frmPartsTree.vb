@@ -41,7 +41,6 @@ Public Class frmPartsTree
             ' The grid is cleared first so that an empty result leaves it empty.
             dgvSubFolder.Rows.Clear()
             If Me.DsLoadSubFolder.tblMachineParts.Rows.Count > 0 Then
-                dgvSubFolder.Rows.Clear()
                 dgvSubFolder.RowCount = Me.DsLoadSubFolder.tblMachineParts.Rows.Count
                 While Me.DsLoadSubFolder.tblMachineParts.Rows.Count > v
                     dgvSubFolder.Item(0, v).Value = Me.DsLoadSubFolder.tblMachineParts.Rows(v).Item("Folder")
@@ -61,7 +60,6 @@ Public Class frmPartsTree
             Me.taLoadSubFolder.Fill(Me.DsLoadSubFolder.tblMachineParts, Row)
             dgvSubFolder.Rows.Clear()
             If Me.DsLoadSubFolder.tblMachineParts.Rows.Count > 0 Then
-                dgvSubFolder.Rows.Clear()
                 dgvSubFolder.RowCount = Me.DsLoadSubFolder.tblMachineParts.Rows.Count
                 While Me.DsLoadSubFolder.tblMachineParts.Rows.Count > v
                     dgvSubFolder.Item(0, v).Value = Me.DsLoadSubFolder.tblMachineParts.Rows(v).Item("Folder")
@@ -87,9 +85,6 @@ Public Class frmPartsTree
             dgvPartNo.Rows.Clear()
             dgvPartName.Rows.Clear()
             If Me.DsLoadParts.tblMachineParts.Rows.Count > 0 Then
-                dgvPartNo.Rows.Clear()
-                dgvPartName.Rows.Clear()
-
                 dgvPartNo.RowCount = Me.DsLoadParts.tblMachineParts.Rows.Count
                 ' Both grids get the same count so that row v in each belongs to the same part.
                 dgvPartName.RowCount = Me.DsLoadParts.tblMachineParts.Rows.Count
