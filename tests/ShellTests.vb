@@ -175,6 +175,9 @@ Public Class ShellTests
         Assert.Equal(1, m.dgvFindResults.RowCount)
         Assert.Equal("P-7", m.dgvFindResults.Item(0, 0).Value)
         Assert.Equal("Shelf 3", m.dgvFindResults.Item(6, 0).Value)
+        ' A second search leaves the connection string as the settings give it.
+        m.cmdSearch.PerformClick()
+        Assert.Equal(New dsFindByPIDTableAdapters.tblArticlesTableAdapter().Connection.ConnectionString, m.taFindByPID.Connection.ConnectionString)
         m.Dispose()
     End Sub
 

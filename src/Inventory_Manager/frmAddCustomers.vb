@@ -58,7 +58,6 @@ Public Class frmAddCustomers
                 MsgBox("Credit limit must be a numeric value only!", MsgBoxStyle.Critical)
                 Exit Sub
             End If
-            taSaveCustomers.Connection.ConnectionString += ";Password=YOUR_DATABASE_PASSWORD"
             taSaveCustomers.Fill(DsSaveCustomers.tblCustomer, txtCustomerID.Text)
             If DsSaveCustomers.tblCustomer.Rows.Count > 0 Then
                 vrOldCustomer = DsSaveCustomers.tblCustomer.Rows(0).ItemArray
@@ -67,7 +66,6 @@ Public Class frmAddCustomers
                 taSaveCustomers.Update(DsSaveCustomers.tblCustomer)
             End If
         End If
-        taSaveCustomers.Connection.ConnectionString += ";Password=YOUR_DATABASE_PASSWORD"
 
         ' ClearBeforeFill is set, so after this fill the table holds only rows for this ID, and
         ' any row means the ID is taken.
@@ -169,7 +167,6 @@ Public Class frmAddCustomers
         Try
 
             If vrCustomerEditCall = 1 Then
-                taSaveCustomers.Connection.ConnectionString += ";Password=YOUR_DATABASE_PASSWORD"
                 taSaveCustomers.Fill(DsSaveCustomers.tblCustomer, vrCustomerIDToEdit)
                 ' The ID is read-only on edit because save deletes and reinserts by this same key.
                 txtCustomerID.ReadOnly = True

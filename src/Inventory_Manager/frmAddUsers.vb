@@ -12,7 +12,6 @@ Public Class frmAddUsers
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         Dim CurrentDataRow As DataRow
 
-        taAddUsers.Connection.ConnectionString &= ";Password=<database-password>"
         taAddUsers.Fill(DsAddUsers.tblLoginData, txtName.Text)
         If DsAddUsers.tblLoginData.Rows.Count = 0 Then
             If txtPWD.Text = txtPWDMatch.Text Then

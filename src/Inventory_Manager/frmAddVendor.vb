@@ -33,14 +33,12 @@ Public Class frmAddVendor
     Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Dim DRSaveVendors As DataRow
         If vrVendorEditCall = 1 Then
-            taAddVendors.Connection.ConnectionString += ";Password=YOUR_DATABASE_PASSWORD"
             taAddVendors.Fill(DsAddVendors.tblVendors, txtVendorID.Text)
             If DsAddVendors.tblVendors.Rows.Count > 0 Then
                 DsAddVendors.tblVendors.Rows(0).Delete()
                 taAddVendors.Update(DsAddVendors.tblVendors)
             End If
         End If
-        taAddVendors.Connection.ConnectionString += ";Password=YOUR_DATABASE_PASSWORD"
 
         ' ClearBeforeFill is set, so after this fill the table holds only rows for this ID, and
         ' any row means the ID is taken.
@@ -93,7 +91,6 @@ Public Class frmAddVendor
         Try
 
             If vrVendorEditCall = 1 Then
-                taAddVendors.Connection.ConnectionString += ";Password=YOUR_DATABASE_PASSWORD"
                 taAddVendors.Fill(DsAddVendors.tblVendors, vrVednorIDToEdit)
                 ' The ID is read-only on edit because save deletes and reinserts by this same key.
                 txtVendorID.ReadOnly = True

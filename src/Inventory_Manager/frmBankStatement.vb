@@ -5,7 +5,6 @@ Public Class frmBankStatement
     Dim count As Integer = 0
 
     Private Sub frmBankStatement_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        TblBanksTableAdapter.Connection.ConnectionString = TblBanksTableAdapter.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         TblBanksTableAdapter.Fill(DbMasterDataSet7.tblBanks)
         While DbMasterDataSet7.tblBanks.Rows.Count > count
             ' The text built here, Name / ACNo, is what the payment Fill calls receive as their
@@ -16,11 +15,9 @@ Public Class frmBankStatement
     End Sub
 
     Private Sub cmbBanks_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbBanks.SelectedIndexChanged
-        tblInvPaymentsTableAdapter.Connection.ConnectionString = tblInvPaymentsTableAdapter.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         ' Both adapters fill the same table with ClearBeforeFill on, so the report shows the rows
         ' of the last Fill.
         tblInvPaymentsTableAdapter.Fill(DsRepBankStatement.tblInvPayments, cmbBanks.Text)
-        taRepBankStatement.Connection.ConnectionString = taRepBankStatement.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taRepBankStatement.Fill(DsRepBankStatement.tblInvPayments, cmbBanks.Text)
 
         Me.ReportViewer1.RefreshReport()

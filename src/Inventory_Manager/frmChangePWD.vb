@@ -10,10 +10,8 @@ Public Class frmChangePWD
         End If
 
         If (UCase(vrLoginName) <> UCase("Admin")) Then
-            Me.taChangePWD.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
             Me.taChangePWD.Fill(Me.DsChangePWD.tblLoginData, Me.lblNameNotAdmin.Text)
         Else
-            Me.taChangePWD.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
             Me.taChangePWD.Fill(Me.DsChangePWD.tblLoginData, Me.cmbUsers.Text)
         End If
 
@@ -39,7 +37,6 @@ Public Class frmChangePWD
     Private Sub cmbUsers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbUsers.Click
         Dim icount As Integer = 0
 
-        Me.taGetNamesPWD.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         Me.taGetNamesPWD.Fill(Me.DsGetNamesPWD.tblLoginData)
 
 

@@ -2,11 +2,7 @@ Namespace Inventory_Manager
 Public Class frmCriteriaPO
 
     Private Sub frmCriteriaPO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The password is appended before Fill, because Fill opens the connection with this
-        ' string.
-        Me.TblPOSummaryTableAdapter.Connection.ConnectionString = Me.TblPOSummaryTableAdapter.Connection.ConnectionString & ";Password=<db-password>"
         Me.TblPOSummaryTableAdapter.Fill(Me.DbPOsDataSet.tblPOSummary)
-        Me.TblVendorsTableAdapter.Connection.ConnectionString = Me.TblVendorsTableAdapter.Connection.ConnectionString & ";Password=<db-password>"
         Me.TblVendorsTableAdapter.Fill(Me.DsGetVendorsViewPO.tblVendors)
         ' These defaults match the designer, where All is checked and the closed box is unchecked.
         mdlVariables.vrCriteriaPO = "A"

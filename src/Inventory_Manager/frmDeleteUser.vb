@@ -4,7 +4,6 @@ Public Class frmDeleteUser
     Private Sub cmbDeleteUser_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDeleteUser.Click
 
         Dim I As Integer = 0
-        taLoadComboDel.Connection.ConnectionString += ";Password=YOUR_DB_PASSWORD"
         Me.taLoadComboDel.Fill(Me.DsLoadComboDel.tblLoginData)
         cmbDeleteUser.Items.Clear()
         While DsLoadComboDel.tblLoginData.Rows.Count > I
@@ -21,7 +20,6 @@ Public Class frmDeleteUser
     End Sub
 
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
-        taDelUser.Connection.ConnectionString += ";Password=YOUR_DB_PASSWORD"
         Me.taDelUser.Fill(Me.DsDelUser.tblLoginData, cmbDeleteUser.Text)
         ' No matching row, as when nothing is selected: leave without asking.
         If Me.DsDelUser.tblLoginData.Rows.Count = 0 Then

@@ -12,13 +12,6 @@ Public Class frmGoodsIn
     Private vrTaxRate As String
 
     Private Sub frmGoodsIn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        TblPOSummaryTableAdapter.Connection.ConnectionString &= ";Password=<db-password>"
-        taGetPOData.Connection.ConnectionString &= ";Password=<db-password>"
-        taGetPriceInfoIn.Connection.ConnectionString &= ";Password=<db-password>"
-        taUPDStock.Connection.ConnectionString &= ";Password=<db-password>"
-        taSaveGoodsIn.Connection.ConnectionString &= ";Password=<db-password>"
-        taAddPayableRecord.Connection.ConnectionString &= ";Password=<db-password>"
-        taSavePaymentMade.Connection.ConnectionString &= ";Password=<db-password>"
         dpkRecDate.Value = Today.Date
         ComboLoaders()
     End Sub

@@ -6,7 +6,6 @@ Public Class frmInvoiceCriteria
         Dim i As Integer = 0
 
         'Fill Customer ID in Combo Box
-        TblCustomerTableAdapter.Connection.ConnectionString = TblCustomerTableAdapter.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         Me.TblCustomerTableAdapter.Fill(Me.DbMasterDataSet1.tblCustomer)
         ' Cash Sales is always the first entry, ahead of the customer IDs, and stays the only
         ' entry if the customer table is empty.
@@ -17,7 +16,6 @@ Public Class frmInvoiceCriteria
         End While
 
         'Fill Invoice Numbers in Combo Box
-        TblInvSummaryTableAdapter.Connection.ConnectionString = TblInvSummaryTableAdapter.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         Me.TblInvSummaryTableAdapter.Fill(Me.DbInvoicesDataSet.tblInvSummary)
 
         'Variables Initialization

@@ -10,7 +10,6 @@ Public Class frmInvoiceRetailView
 
     Private Sub frmInvoiceRetailView_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Me.taRepInvRetail.Connection.ConnectionString = Me.taRepInvRetail.Connection.ConnectionString & ";" & "Password=YOUR_DB_PASSWORD"
             Me.taRepInvRetail.Fill(Me.DsRepInvRetail.tblInvoices, vrInvNoRetail)
             ' Bills are stored as "RT-" and the number, while the billing screen shows the bare
             ' number, so "41" also finds "RT-41".
@@ -18,7 +17,6 @@ Public Class frmInvoiceRetailView
                 Me.taRepInvRetail.Fill(Me.DsRepInvRetail.tblInvoices, "RT-" & vrInvNoRetail)
             End If
             If DsRepInvRetail.tblInvoices.Rows.Count > 0 Then
-                Me.taGetCompanyInfoInv.Connection.ConnectionString = Me.taGetCompanyInfoInv.Connection.ConnectionString & ";" & "Password=YOUR_DB_PASSWORD"
                 Me.taGetCompanyInfoInv.Fill(Me.DsGetCompanyInfoInv.tblPreferences)
                 vrCoName = DsGetCompanyInfoInv.tblPreferences.Rows(0).Item("CompanyName")
                 vrAddress1 = DsGetCompanyInfoInv.tblPreferences.Rows(0).Item("Address1")

@@ -8,9 +8,6 @@ Public Class frmLandingCost
 
     Private Sub frmLandingCost_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer = 0
-        taGetAllArts.Connection.ConnectionString &= ";Password=<db-password>"
-        taReadBrand.Connection.ConnectionString &= ";Password=<db-password>"
-        tblLandingCostTableAdapter.Connection.ConnectionString &= ";Password=<db-password>"
         taGetAllArts.Fill(DsGetAllArts.tblArticles)
         While DsGetAllArts.tblArticles.Rows.Count > i
             If Not cmbProductCode.Items.Contains(DsGetAllArts.tblArticles.Rows(i).Item("ProductCode")) Then

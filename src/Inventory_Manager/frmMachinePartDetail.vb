@@ -11,7 +11,6 @@ Public Class frmMachinePartDetail
         Else
             i = dgvPartName.Rows.Count()
         End If
-        taMachineParts.Connection.ConnectionString += ";Password=<password>"
         ' Loads only this machine's stored rows of this sub folder; the adapter clears the table first.
         taMachineParts.Fill(DsMachineParts.tblMachineParts, Me.txtMachineName.Text, Me.txtSubFolder.Text)
         m = 0

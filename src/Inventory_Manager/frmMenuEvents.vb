@@ -274,13 +274,10 @@ Partial Public Class frmMenu
         ' "%bolt%". A % or _ typed by the user is not escaped and acts as a wildcard.
         vrListItemSearch = "%" & txtFind.Text & "%"
         dgvFindResults.Rows.Clear()
-        taFindByPODesc.Connection.ConnectionString = taFindByPODesc.Connection.ConnectionString & ";Password=<DB_PASSWORD>"
         ' The same pattern is run through all three adapters. Each result set is read separately
         ' below.
         taFindByPODesc.Fill(DsFindByPODesc.tblArticles, vrListItemSearch)
-        taFindByInvDesc.Connection.ConnectionString = taFindByInvDesc.Connection.ConnectionString & ";Password=<DB_PASSWORD>"
         taFindByInvDesc.Fill(DsFindByInvDesc.tblArticles, vrListItemSearch)
-        taFindByPID.Connection.ConnectionString = taFindByPID.Connection.ConnectionString & ";Password=<DB_PASSWORD>"
         taFindByPID.Fill(DsFindByPID.tblArticles, vrListItemSearch)
         ' The three counts are added without removing duplicates. A product matched by more than
         ' one query appears once per query.
@@ -385,7 +382,6 @@ Partial Public Class frmMenu
         Catch ex As Exception
         End Try
         Try
-            taGetUniversalInfo.Connection.ConnectionString = taGetUniversalInfo.Connection.ConnectionString & ";Password=<DB_PASSWORD>"
             taGetUniversalInfo.Fill(DsGetUniversalInfo.tblPreferences)
             vrCurncy = DsGetUniversalInfo.tblPreferences.Rows(0).Item("Currency")
         Catch ex As Exception

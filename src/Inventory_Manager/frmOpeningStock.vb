@@ -4,7 +4,6 @@ Public Class frmOpeningStock
     Dim op As Integer = 0
     Dim vrPCode As String
     Private Sub frmOpeningStock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        taLoadArticles.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         Me.taLoadArticles.Fill(Me.DsLoadArticles.tblArticles)
         op = 0
         Try
@@ -44,7 +43,6 @@ Public Class frmOpeningStock
         If IsNotInt = 0 Then
             Do While dgvOpStock.RowCount > op
                 vrPCode = dgvOpStock.Item(0, op).Value
-                taUpdStockIn.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                 taUpdStockIn.Fill(DsUpdStockIn.tblArticles, vrPCode)
                 ' Rows(0) assumes the fill by product code returns that product's row; an empty
                 ' result throws here.

@@ -6,11 +6,8 @@ Public Class frmPartsTree
     ''' </summary>
     Dim v As Integer = 0
     Private Sub frmPartsTree_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Me.taLoadPartNo.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         Me.taLoadPartNo.Fill(Me.DsLoadPartNo.tblMachineParts)
         Try
-            Me.taLoadMainMachine.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
-            Me.taLoadSubFolder.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
             Me.taLoadMainMachine.Fill(Me.DsLoadMainMachine.tblMachineParts)
 
             If Me.DsLoadMainMachine.tblMachineParts.Rows.Count > 0 Then
@@ -35,7 +32,6 @@ Public Class frmPartsTree
             ' unchanged.
             Dim Row As String = dgvOne.Item(0, dgvOne.CurrentRow.Index).Value
 
-            Me.taLoadSubFolder.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
             Me.taLoadSubFolder.Fill(Me.DsLoadSubFolder.tblMachineParts, Row)
 
             ' The grid is cleared first so that an empty result leaves it empty.
@@ -78,7 +74,6 @@ Public Class frmPartsTree
 
             If dgvSubFolder.CurrentRow Is Nothing Then Exit Sub
             Dim Row As String = dgvSubFolder.Item(0, dgvSubFolder.CurrentRow.Index).Value
-            Me.taLoadParts.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
             ' Parts are filtered by both the selected sub-folder and the selected main machine, so
             ' the machine grid must also have a current row.
             Me.taLoadParts.Fill(Me.DsLoadParts.tblMachineParts, Row, CStr(dgvOne.Item(0, dgvOne.CurrentRow.Index).Value))

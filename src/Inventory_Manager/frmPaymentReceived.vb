@@ -9,7 +9,6 @@ Public Class frmPaymentReceived
     Dim d As Integer = 0, vrCustIDPay As String = "", vrCrn As String = ""
 
     Private Sub frmPaymentReceived_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        taFillCustCombo.Connection.ConnectionString = taFillCustCombo.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taFillCustCombo.Fill(DsFillCustCombo.tblCustomer)
         cmbBName.Items.Add("Cash Sales")
         d = 0
@@ -20,7 +19,6 @@ Public Class frmPaymentReceived
 
         ' Bank entries read "Name / ACNo", as frmBankStatement looks them up.
         Try
-            TblBanksTableAdapter.Connection.ConnectionString = TblBanksTableAdapter.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
             TblBanksTableAdapter.Fill(DbMasterDataSet7.tblBanks)
             d = 0
             Do Until DbMasterDataSet7.tblBanks.Rows.Count = d
@@ -42,7 +40,6 @@ Public Class frmPaymentReceived
 
     Private Sub cmbBName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbBName.SelectedIndexChanged
         cmbInvNo.Items.Clear()
-        taGetPaidData.Connection.ConnectionString = taGetPaidData.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taGetPaidData.Fill(DsGetPaidData.tblInvSummary, cmbBName.Text)
         d = 0
         Do Until DsGetPaidData.tblInvSummary.Rows.Count = d
@@ -62,7 +59,6 @@ Public Class frmPaymentReceived
 
     Private Sub LoadInvoice(ByVal vrInvNo As String)
         vrCustIDPay = ""
-        taGetDataToGrid.Connection.ConnectionString = taGetDataToGrid.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taGetDataToGrid.Fill(DsGetDataToGrid.tblInvSummary, vrInvNo)
         If DsGetDataToGrid.tblInvSummary.Rows.Count > 0 Then
             With DsGetDataToGrid.tblInvSummary.Rows(0)
@@ -97,7 +93,6 @@ Public Class frmPaymentReceived
         vrBalNow = Val(dr.Item("Balance") & "") - vrRecNow
 
         'Payment record
-        taPaymentRec.Connection.ConnectionString = taPaymentRec.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taPaymentRec.Insert(vrInvNoForPaymentRec, dr.Item("TotalValue") & "", vrCrn, CStr(vrRecNow), CStr(vrBalNow), txtRecBy.Text, CDate(dr.Item("InvDate")), vrCustIDPay, dpkRecDate.Value.Date, cmbMode.Text, cmbBank.Text)
 
         'Invoice summary: received and balance; nothing left to pay closes it
@@ -111,7 +106,6 @@ Public Class frmPaymentReceived
         taGetDataToGrid.Update(DsGetDataToGrid.tblInvSummary)
 
         'The paid amount is available to the buyer again
-        taUPDCreditLimit.Connection.ConnectionString = taUPDCreditLimit.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taUPDCreditLimit.Fill(DsUPDCreditLimit.tblCustomer, vrCustIDPay)
         If DsUPDCreditLimit.tblCustomer.Rows.Count > 0 Then
             dr = DsUPDCreditLimit.tblCustomer.Rows(0)

@@ -10,9 +10,6 @@ Public Class frmPaymentsMade
 
     Private Sub frmPaymentsMade_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer = 0
-        taPaymentSummary.Connection.ConnectionString &= ";Password=<db-password>"
-        taGetTotalFigures.Connection.ConnectionString &= ";Password=<db-password>"
-        taPaymentMadeAC.Connection.ConnectionString &= ";Password=<db-password>"
         dpkPaidDate.Value = Today.Date
         taPaymentSummary.Fill(DsPaymentSummary.tblPayables)
         While DsPaymentSummary.tblPayables.Rows.Count > i

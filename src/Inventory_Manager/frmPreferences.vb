@@ -9,7 +9,6 @@ Public Class frmPreferences
     Private Sub frmPreferences_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim rw As DataRow
         Try
-            Me.taSaveMyInfo.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
             Me.taSaveMyInfo.Fill(Me.DsSaveMyInfo.tblPreferences)
             rw = Me.DsSaveMyInfo.tblPreferences.Rows(0)
             txtCompanyName.Text = rw("CompanyName").ToString

@@ -4,7 +4,6 @@ Public Class frmPrintRepRA
     Private Sub frmPrintRepRA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        Me.tblInvSummaryTableAdapter.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         ' Only open rows for vrCustIdForRARep are loaded, and the report shows them after
         ' RefreshReport.
         Me.tblInvSummaryTableAdapter.Fill(Me.dsLoadGridPayments.tblInvSummary, vrCustIdForRARep, "Open")

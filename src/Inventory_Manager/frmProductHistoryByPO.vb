@@ -3,7 +3,6 @@ Public Class frmProductHistoryByPO
     Dim rowPONo As Integer 'for storing row position of PONos in POSummary Table
 
     Private Sub frmProductHistoryByPO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        taGetAllPONo.Connection.ConnectionString = taGetAllPONo.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taGetAllPONo.Fill(DsGetAllPONo.tblPOSummary)
 
     End Sub
@@ -24,11 +23,9 @@ Public Class frmProductHistoryByPO
     Private Sub cmbPONo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbPONo.SelectedIndexChanged
         ReportViewer1.Clear()
         lblDated.Text = ""
-        taGetDataForGrid.Connection.ConnectionString = taGetDataForGrid.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         ' The goods-in rows are filtered by the selected PO number, passed as text.
         taGetDataForGrid.Fill(DsGetDataForGrid.tblGoodsIn, cmbPONo.Text)
 
-        Me.tblGoodsInTableAdapter.Connection.ConnectionString = Me.tblGoodsInTableAdapter.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         Me.tblGoodsInTableAdapter.Fill(Me.DsGetDataForGrid.tblGoodsIn, cmbPONo.Text)
         ' Only the first row's PODate is shown. A PO with no goods received shows a message, and
         ' the report stays cleared.

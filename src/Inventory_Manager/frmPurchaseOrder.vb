@@ -26,14 +26,8 @@ Public Class frmPurchaseOrder
         dgvPO.Rows.Clear()
         dgvStockView.Rows.Clear()
         txtPONo.ReadOnly = False
-        taGetCompanyInfo.Connection.ConnectionString &= ";Password=<db-password>"
         taGetCompanyInfo.Fill(DsGetCompanyInfo.tblPreferences)
-        TblPOSummaryTableAdapter.Connection.ConnectionString &= ";Password=<db-password>"
         TblPOSummaryTableAdapter.Fill(DbPOsDataSet.tblPOSummary)
-        taSavePO.Connection.ConnectionString &= ";Password=<db-password>"
-        taGetPOForEdit.Connection.ConnectionString &= ";Password=<db-password>"
-        taGetVendorData.Connection.ConnectionString &= ";Password=<db-password>"
-        taUPDPriceBuying.Connection.ConnectionString &= ";Password=<db-password>"
 
         If DsGetCompanyInfo.tblPreferences.Rows.Count > 0 Then
             vrCrncySign = DsGetCompanyInfo.tblPreferences.Rows(0).Item("Currency")

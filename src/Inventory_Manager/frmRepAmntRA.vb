@@ -13,7 +13,6 @@ Public Class frmRepAmntRA
         ' The list is rebuilt on every click, so customers added while the form is open appear.
         ' Clearing first prevents duplicate entries.
         cmbBName.Items.Clear()
-        taFillComboForBuyers.Connection.ConnectionString = taFillComboForBuyers.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
         Me.taFillComboForBuyers.Fill(Me.DsFillComboForBuyers.tblCustomer)
         d = 0
         Do Until DsFillComboForBuyers.tblCustomer.Rows.Count = d
@@ -37,9 +36,6 @@ Public Class frmRepAmntRA
 
         ' Load the TableAdapter
 
-        If Not taLoadGridPayments.Connection.ConnectionString.Contains(";Password=YOUR_DB_PASSWORD") Then
-            Me.taLoadGridPayments.Connection.ConnectionString = taLoadGridPayments.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
-        End If
         ' Passes the selected buyer text and "Open" as the query parameters.
         Me.taLoadGridPayments.Fill(Me.DsLoadGridPayments.tblInvSummary, cmbBName.Text, "Open")
         ' Only this loader sets it, so it follows the last buyer picked.
@@ -92,9 +88,6 @@ Public Class frmRepAmntRA
 
         ' Load the TableAdapter
 
-        If Not taLoadGridPayments.Connection.ConnectionString.Contains(";Password=YOUR_DB_PASSWORD") Then
-            Me.taLoadGridPayments.Connection.ConnectionString = taLoadGridPayments.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
-        End If
         Me.taLoadGridPayments.Fill(Me.DsLoadGridPayments.tblInvSummary, cmbBName.Text, "Open")
 
         'up to tbl.rows.count is the condition

@@ -7,7 +7,6 @@ Public Class frmRepLandingCost
     ''' Loads the landing-cost rows into the bound dataset, then renders the report.
     ''' </summary>
     Private Sub frmRepLandingCost_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.tblLandingCostTableAdapter.Connection.ConnectionString &= ";Password=<password>"
         Me.tblLandingCostTableAdapter.Fill(Me.dsRepLandingCost.tblLandingCost)
         Me.ReportViewer1.RefreshReport()
     End Sub

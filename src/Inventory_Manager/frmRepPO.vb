@@ -13,7 +13,6 @@ Public Class frmRepPO
 
     Private Sub frmRepPO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Me.taGetCUPInfo.Connection.ConnectionString &= ";Password=<password>"
         Me.taGetCUPInfo.Fill(Me.DsGetCUPInfo.tblRegData)
 
         ' Row 0 of tblRegData holds the registered CPU ID. An empty table throws here, outside the
@@ -40,16 +39,13 @@ Public Class frmRepPO
         End If
 
         Try
-            Me.taGetCompanyInfo.Connection.ConnectionString &= ";Password=<password>"
             Me.taGetCompanyInfo.Fill(Me.DsGetCompanyInfo.tblPreferences)
 
-            Me.tblPOsTableAdapter.Connection.ConnectionString &= ";Password=<password>"
             Me.tblPOsTableAdapter.Fill(Me.DsRepPO.tblPOs, vrPONoReport)
             ' Zero rows means no order matches the given PO number.
             If DsRepPO.tblPOs.Rows.Count > 0 Then
                 vrNotesAtBottom = DsRepPO.tblPOs.Rows(0).Item("Notes")
 
-                Me.taRepPO.Connection.ConnectionString &= ";Password=<password>"
                 Me.taRepPO.Fill(Me.DsRepPO.tblPOs, vrPONoReport)
 
                 ' Lets the report load images from outside the report itself.

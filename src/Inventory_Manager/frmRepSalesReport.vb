@@ -7,12 +7,8 @@ Public Class frmRepSalesReport
 
     Private Sub frmRepSalesReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' The password is appended at load time, so the stored connection string holds none and
-        ' each Fill needs it added first.
-        tblPrintSalesReportTableAdapter.Connection.ConnectionString &= ";Password=<DB_PASSWORD>"
         Me.tblPrintSalesReportTableAdapter.Fill(Me.DsRepSalesReport.tblPrintSalesReport)
 
-        taRepSalesReport.Connection.ConnectionString &= ";Password=<DB_PASSWORD>"
         ' Both adapters fill the same table with ClearBeforeFill set, so this fill replaces the
         ' rows loaded above.
         taRepSalesReport.Fill(DsRepSalesReport.tblPrintSalesReport)

@@ -33,16 +33,13 @@ Public Class frmRepinvoice
         Try
             Dim vrCusIDToFindBalance As String
             Dim vrCntr As Integer
-            Me.tblInvoicesTableAdapter.Connection.ConnectionString = Me.tblInvoicesTableAdapter.Connection.ConnectionString & ";" & "Password=YOUR_DB_PASSWORD"
             Me.tblInvoicesTableAdapter.Fill(Me.DsRepInvoiceView.tblInvoices, vrInvNoReport)
             ' If the invoice number is not found, Rows(0) throws and the Catch shows the not-found
             ' message.
             vrCusIDToFindBalance = DsRepInvoiceView.tblInvoices.Rows(0).Item("CustomerID")
             '======================FIND BALANCE OF CUS======================
-            Me.taGetBalance.Connection.ConnectionString = Me.taGetBalance.Connection.ConnectionString & ";" & "Password=YOUR_DB_PASSWORD"
             Me.taGetBalance.Fill(Me.DsGetBalance.tblCustomer, vrCusIDToFindBalance)
 
-            Me.taGetBalFromInvSumm.Connection.ConnectionString = Me.taGetBalFromInvSumm.Connection.ConnectionString & ";" & "Password=YOUR_DB_PASSWORD"
             Me.taGetBalFromInvSumm.Fill(Me.DsGetBalFromInvSumm.tblInvSummary, vrCusIDToFindBalance)
 
             ' The previous balance is the sum of Balance over the customer's summary rows, less
@@ -61,9 +58,7 @@ Public Class frmRepinvoice
             End If
             vrTotalPA = Val(vrPrevBalance) + Val(DsRepInvoiceView.tblInvoices.Rows(0).Item("GrandTotal"))
 
-            Me.taGetCompanyInfoInv.Connection.ConnectionString = Me.taGetCompanyInfoInv.Connection.ConnectionString & ";" & "Password=YOUR_DB_PASSWORD"
             Me.taGetCompanyInfoInv.Fill(Me.DsGetCompanyInfoInv.tblPreferences)
-            Me.taRepInvoiceView.Connection.ConnectionString = Me.taRepInvoiceView.Connection.ConnectionString & ";" & "Password=YOUR_DB_PASSWORD"
             ' ClearBeforeFill is True, so this refill replaces the rows rather than adding to
             ' them.
             Me.taRepInvoiceView.Fill(Me.DsRepInvoiceView.tblInvoices, vrInvNoReport)

@@ -7,7 +7,6 @@ Public Class frmSalesHistoryByArt
     Dim rowArt As Integer 'for storing row position of products in Articles Table
 
     Private Sub frmSalesHistoryByArt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        taLoadComboSales.Connection.ConnectionString = taLoadComboSales.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taLoadComboSales.Fill(DsLoadComboSales.tblArticles)
         rowArt = 0
         cmbArticleNo.Items.Clear()
@@ -20,7 +19,6 @@ Public Class frmSalesHistoryByArt
     Private Sub cmbArticleNo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbArticleNo.SelectedIndexChanged
         ReportViewer1.Clear()
         lblDesc.Text = ""
-        taGetArtDataSales.Connection.ConnectionString = taGetArtDataSales.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         ' The invoice lines are filtered by the selected product code.
         taGetArtDataSales.Fill(DsGetArtDataSales.tblInvoices, cmbArticleNo.Text)
         If DsGetArtDataSales.tblInvoices.Rows.Count > 0 Then

@@ -7,19 +7,15 @@ Public Class frmStockBalances
     ''' total and currency to the report.
     ''' </summary>
     Private Sub frmStockBalances_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        tblArticlesTableAdapter.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         Me.tblArticlesTableAdapter.Fill(Me.DsGetStockValue.tblArticles)
 
-        tblStockValueTableAdapter.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         Me.tblStockValueTableAdapter.Fill(Me.DsRepStockValue.tblStockValue)
 
         Dim i As Integer = 0
         Dim j As Double
 
-        taGetStockValue.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         Me.taGetStockValue.Fill(Me.DsGetStockValue.tblArticles)
 
-        taRepStockValue.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         Me.taRepStockValue.Fill(Me.DsRepStockValue.tblStockValue)
 
         If Me.DsRepStockValue.tblStockValue.Rows.Count > 0 Then

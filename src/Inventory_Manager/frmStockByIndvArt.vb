@@ -6,7 +6,6 @@ Public Class frmStockByIndvArt
 
         cmbArticleNo.Items.Clear()
         r = 0
-        Me.taGetAllArt.Connection.ConnectionString += ";Password=YOUR_DB_PASSWORD"
         taGetAllArt.Fill(DsGetAllArt.tblArticles)
         If DsGetAllArt.tblArticles.Rows.Count > 0 Then
             While DsGetAllArt.tblArticles.Rows.Count > r
@@ -22,7 +21,6 @@ Public Class frmStockByIndvArt
 
     Private Sub cmbArticleNo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbArticleNo.SelectedIndexChanged
 
-        If Not Me.taShowStockByArt.Connection.ConnectionString.Contains(";Password=YOUR_DB_PASSWORD") Then Me.taShowStockByArt.Connection.ConnectionString += ";Password=YOUR_DB_PASSWORD"
         ' ClearBeforeFill is set, so Rows(0) belongs to the chosen code. If no row matches, the
         ' labels keep the previous article's values.
         taShowStockByArt.Fill(DsShowStockByArt.tblArticles, cmbArticleNo.Text)

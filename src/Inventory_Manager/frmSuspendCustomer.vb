@@ -4,7 +4,6 @@ Public Class frmSuspendCustomer
     Dim vrAddressCombined As String
     Dim r As Integer = 0
     Private Sub frmSuspendCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        taGetCustomers.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
 
         taGetCustomers.Fill(DsGetCustomers.tblCustomer)
         ' ClearBeforeFill is True, so this second Fill leaves one copy of each row.

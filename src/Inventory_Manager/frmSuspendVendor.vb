@@ -3,7 +3,6 @@ Public Class frmSuspendVendor
     Dim n As Integer = 0
     Dim vrAddressCombined As String
     Private Sub frmSuspendVendor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        taSuspendVendor.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         taSuspendVendor.Fill(DsSuspendVendor.tblVendors)
         ' The columns are filled by hand, so the row count must be set before any cell is written.
         ' With adding rows turned off, the grid and table counts stay equal.

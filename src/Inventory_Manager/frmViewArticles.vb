@@ -72,18 +72,12 @@ Public Class frmViewArticles
                 vrStockPO = lvVendors.SelectedItems.Item(0).SubItems(3).Text
                 vrDescPO = lvVendors.SelectedItems.Item(0).SubItems(2).Text
 
-                With taPickPriceInfo.Connection
-                    .ConnectionString += ";Password=YOUR_DB_PASSWORD"
-                End With
                 taPickPriceInfo.Fill(DsPickPriceInfo.tblArticles, vrProductIDPublic)
                 ' Rows(0) assumes the code matched at least one row. An empty result throws, the
                 ' double-click handler's Try swallows it, and the picker stays open.
                 vrCatMarkPO = DsPickPriceInfo.tblArticles.Rows.Item(0).Item("CategoryMark")
                 vrUPricePO = DsPickPriceInfo.tblArticles.Rows.Item(0).Item("CostPrice")
 
-                With taPickProductInfo.Connection
-                    .ConnectionString += ";Password=YOUR_DB_PASSWORD"
-                End With
                 taPickProductInfo.Fill(DsPickProductInfo.tblArticles, vrProductIDPublic)
                 vrReminderProductPO = DsPickProductInfo.tblArticles.Rows.Item(0).Item("RemindMe")
                 vrRemindIn = DsPickProductInfo.tblArticles.Rows.Item(0).Item("RemindIn")
@@ -130,16 +124,10 @@ Public Class frmViewArticles
                 vrCostPriceInv = lvVendors.SelectedItems.Item(0).SubItems(4).Text
                 vrVendorIDInv = lvVendors.SelectedItems.Item(0).SubItems(5).Text
 
-                With taPickPriceInfo.Connection
-                    .ConnectionString += ";Password=YOUR_DB_PASSWORD"
-                End With
                 taPickPriceInfo.Fill(DsPickPriceInfo.tblArticles, vrProductIDPublicInv)
                 vrCatMarkPO = DsPickPriceInfo.tblArticles.Rows.Item(0).Item("CategoryMark")
                 vrUPriceInv = DsPickPriceInfo.tblArticles.Rows.Item(0).Item("SalesPrice")
 
-                With taPickProductInfo.Connection
-                    .ConnectionString += ";Password=YOUR_DB_PASSWORD"
-                End With
                 taPickProductInfo.Fill(DsPickProductInfo.tblArticles, vrProductIDPublicInv)
                 vrReminderProductInv = DsPickProductInfo.tblArticles.Rows.Item(0).Item("RemindMe")
                 vrRemindIn = DsPickProductInfo.tblArticles.Rows.Item(0).Item("RemindIn")
@@ -401,9 +389,6 @@ Public Class frmViewArticles
 
         Else
             DsGetArticles.tblArticles.Clear()
-            With taGetArticles.Connection
-                .ConnectionString += ";Password=YOUR_DB_PASSWORD"
-            End With
             taGetArticles.Fill(DsGetArticles.tblArticles)
             lvVendors.ForeColor = Color.Black
             Call GetArtForAll()
@@ -426,16 +411,10 @@ Public Class frmViewArticles
             ' value lists every product.
             If vrShowArtForAll = 0 Then
                 DsGetArtBySelectedVendor.tblArticles.Clear()
-                With taGetArtBySelectedVendor.Connection
-                    .ConnectionString += ";Password=YOUR_DB_PASSWORD"
-                End With
                 taGetArtBySelectedVendor.Fill(DsGetArtBySelectedVendor.tblArticles, vrVendorIDPublic)
                 Call GetArtForSelectedVendor()
             Else
                 DsGetArticles.tblArticles.Clear()
-                With taGetArticles.Connection
-                    .ConnectionString += ";Password=YOUR_DB_PASSWORD"
-                End With
                 taGetArticles.Fill(DsGetArticles.tblArticles)
                 Call GetArtForAll()
             End If
@@ -443,9 +422,6 @@ Public Class frmViewArticles
 
         If vrCallComesFromInvoice = 1 Then
             DsGetArticles.tblArticles.Clear()
-            With taGetArticles.Connection
-                .ConnectionString += ";Password=YOUR_DB_PASSWORD"
-            End With
             taGetArticles.Fill(DsGetArticles.tblArticles)
             Call GetArtForAll()
         End If
@@ -463,9 +439,6 @@ Public Class frmViewArticles
     Private Sub DeleteVendorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteVendorToolStripMenuItem.Click
 
         Try
-            With taPickProductInfo.Connection
-                .ConnectionString += ";Password=YOUR_DB_PASSWORD"
-            End With
             ' Fills before the length check. With ClearBeforeFill the table then holds only the
             ' clicked product, so Rows(0) is that record.
             taPickProductInfo.Fill(DsPickProductInfo.tblArticles, vrProductIDEditDelete)
@@ -512,9 +485,6 @@ Public Class frmViewArticles
 
     Private Sub ToolStripButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton3.Click
         Try
-            With taPickProductInfo.Connection
-                .ConnectionString += ";Password=YOUR_DB_PASSWORD"
-            End With
             taPickProductInfo.Fill(DsPickProductInfo.tblArticles, vrProductIDEditDelete)
 
             If Len(vrProductIDEditDelete) > 0 Then
@@ -553,9 +523,6 @@ Public Class frmViewArticles
             Dim vrPID As String = e.Item.Text
             Dim imageData As Byte()
 
-            With taViewPic.Connection
-                .ConnectionString += ";Password=YOUR_DB_PASSWORD"
-            End With
             taViewPic.Fill(DsViewPic.tblArticles, vrPID)
 
             ' If the product has no picture or no row comes back, this cast or index throws. The

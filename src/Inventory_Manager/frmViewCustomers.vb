@@ -64,12 +64,6 @@ Public Class frmViewCustomers
                     ' company, 2 credit limit, 3 remaining limit, 4 status.
                     vrBalanceLimit = Me.lvVendors.SelectedItems(0).SubItems(3).Text()
 
-                    Dim cn As System.Data.SqlServerCe.SqlCeConnection
-                    cn = TblCustomerTableAdapter.Connection()
-                    ' The password has to be on the connection string before Fill opens the
-                    ' connection below.
-                    cn.ConnectionString = cn.ConnectionString + ";Password=YOUR_DB_PASSWORD"
-
                     'We use the Customer ID to pull up rest of the customer information using information stored in 
                     'variable vrCustomerIDPublic
 
@@ -148,9 +142,6 @@ Public Class frmViewCustomers
             lvVendors.ForeColor = Drawing.Color.Blue
         End If
 
-        Dim cn As System.Data.SqlServerCe.SqlCeConnection
-        cn = taGetCustomerNames.Connection()
-        cn.ConnectionString = cn.ConnectionString + ";Password=YOUR_DB_PASSWORD"
 
         Me.taGetCustomerNames.Fill(Me.DsGetCustomerNames.tblCustomer)
 
@@ -220,9 +211,6 @@ Public Class frmViewCustomers
     Private Sub DeleteVendorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteVendorToolStripMenuItem.Click
 
         Try
-            Dim cn As System.Data.SqlServerCe.SqlCeConnection
-            cn = taGetCustIDEDDel.Connection()
-            cn.ConnectionString = cn.ConnectionString + ";Password=YOUR_DB_PASSWORD"
 
             Dim Size As Integer
 
@@ -279,9 +267,6 @@ Public Class frmViewCustomers
             'Using the Customer id populate the rest of the customer details from the tables
             Dim vrEmail As String
 
-            Dim cn As System.Data.SqlServerCe.SqlCeConnection
-            cn = taGetCustIDEDDel.Connection()
-            cn.ConnectionString = cn.ConnectionString + ";Password=YOUR_DB_PASSWORD"
 
             taGetCustIDEDDel.Fill(Me.DsGetCustIDEDDel.tblCustomer, vrCustomerIDEditDelete)
             ' Rows(0) needs a clicked, existing buyer. Otherwise the error is swallowed and no
@@ -312,9 +297,6 @@ Public Class frmViewCustomers
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         'The purpose of this function is to delete the record. 
         Try
-            Dim cn As System.Data.SqlServerCe.SqlCeConnection
-            cn = taGetCustIDEDDel.Connection()
-            cn.ConnectionString = cn.ConnectionString + ";Password=YOUR_DB_PASSWORD"
 
             ' Same steps as the Delete Buyer menu item; both need to change together.
             Dim Size As Integer
@@ -360,9 +342,6 @@ Public Class frmViewCustomers
         Try
             Dim vrEmail As String
 
-            Dim cn As System.Data.SqlServerCe.SqlCeConnection
-            cn = taGetCustIDEDDel.Connection()
-            cn.ConnectionString = cn.ConnectionString + ";Password=YOUR_DB_PASSWORD"
 
             ' Same steps as the Send Email menu item.
             taGetCustIDEDDel.Fill(Me.DsGetCustIDEDDel.tblCustomer, vrCustomerIDEditDelete)

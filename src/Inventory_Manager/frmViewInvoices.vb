@@ -36,28 +36,22 @@ Public Class frmViewInvoices
         Try
             Select Case vrCriteriaInvoice
                 Case "A0", "A1"
-                    taViewInvoices.Connection.ConnectionString = taViewInvoices.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                     taViewInvoices.Fill(DbInvoicesDataSet3.tblInvSummary)
                     tbl = DbInvoicesDataSet3.tblInvSummary
                 Case "SV0", "SV1"
-                    taGetPaidData.Connection.ConnectionString = taGetPaidData.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                     taGetPaidData.Fill(DsGetPaidData.tblInvSummary, vrCustomerIDViewInvoice)
                     tbl = DsGetPaidData.tblInvSummary
                 Case "ABD0"
-                    taAllBetweenDTSNotClosedInv.Connection.ConnectionString = taAllBetweenDTSNotClosedInv.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                     taAllBetweenDTSNotClosedInv.Fill(DsAllBetweenDTSNotClosedInv.tblInvSummary, CDate(vrFromDateInvoiceView).Date, CDate(vrToDateInvoiceView).Date, "Closed")
                     tbl = DsAllBetweenDTSNotClosedInv.tblInvSummary
                 Case "ABD1", "SVBD1"
-                    taAllBtweenDatesAlsoClosedInv.Connection.ConnectionString = taAllBtweenDatesAlsoClosedInv.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                     taAllBtweenDatesAlsoClosedInv.Fill(DsAllBtweenDatesAlsoClosedInv.tblInvSummary, CDate(vrFromDateInvoiceView).Date, CDate(vrToDateInvoiceView).Date)
                     tbl = DsAllBtweenDatesAlsoClosedInv.tblInvSummary
                     If vrCriteriaInvoice = "SVBD1" Then vrOnlyCustomer = vrCustomerIDViewInvoice
                 Case "SVBD0"
-                    taSelectedCustomersBtwnDatesNotClosed.Connection.ConnectionString = taSelectedCustomersBtwnDatesNotClosed.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                     taSelectedCustomersBtwnDatesNotClosed.Fill(DsSelectedCustomersBtwnDatesNotClosed.tblInvSummary, vrCustomerIDViewInvoice, CDate(vrFromDateInvoiceView).Date, CDate(vrToDateInvoiceView).Date, "Closed")
                     tbl = DsSelectedCustomersBtwnDatesNotClosed.tblInvSummary
                 Case Else
-                    taGetDataToGrid.Connection.ConnectionString = taGetDataToGrid.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                     taGetDataToGrid.Fill(DsGetDataToGrid.tblInvSummary, vrInvNoWrite)
                     tbl = DsGetDataToGrid.tblInvSummary
             End Select
@@ -134,7 +128,6 @@ Public Class frmViewInvoices
     ''' </summary>
     Private Sub cmdSalesReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSalesReport.Click
         Dim i As Integer = 0
-        taReptSaveForSalesReport.Connection.ConnectionString = taReptSaveForSalesReport.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taReptSaveForSalesReport.Fill(DsReptSaveForSalesReport.tblPrintSalesReport)
         While DsReptSaveForSalesReport.tblPrintSalesReport.Rows.Count > i
             DsReptSaveForSalesReport.tblPrintSalesReport.Rows(i).Delete()

@@ -14,28 +14,23 @@ Public Class frmViewPOs
 
         Select Case vrCriteriaPO
             Case "ABD0"
-                taAllBetweenDTSNotClosed.Connection.ConnectionString &= ";Password=<db-password>"
                 taAllBetweenDTSNotClosed.Fill(DsAllBetweenDTSNotClosed.tblPOSummary, vrFrom, vrTo, "Closed")
                 ListLoader(DsAllBetweenDTSNotClosed.tblPOSummary)
                 lblCriteria.Text = "Open POs from " & Format(vrFrom, "dd-MMM-yyyy") & " to " & Format(vrTo, "dd-MMM-yyyy")
             Case "ABD1"
-                taAllBtweenDatesAlsoClosed.Connection.ConnectionString &= ";Password=<db-password>"
                 taAllBtweenDatesAlsoClosed.Fill(DsAllBtweenDatesAlsoClosed.tblPOSummary, vrFrom, vrTo)
                 ListLoader(DsAllBtweenDatesAlsoClosed.tblPOSummary)
                 lblCriteria.Text = "All POs from " & Format(vrFrom, "dd-MMM-yyyy") & " to " & Format(vrTo, "dd-MMM-yyyy")
             Case "SVBD0"
-                taSelectedVendorsBtwnDatesNotClosed.Connection.ConnectionString &= ";Password=<db-password>"
                 taSelectedVendorsBtwnDatesNotClosed.Fill(DsSelectedVendorsBtwnDatesNotClosed.tblPOSummary, vrVendorIDViewPO, vrFrom, vrTo, "Closed")
                 ListLoader(DsSelectedVendorsBtwnDatesNotClosed.tblPOSummary)
                 lblCriteria.Text = "Open POs of " & vrVendorIDViewPO & " from " & Format(vrFrom, "dd-MMM-yyyy") & " to " & Format(vrTo, "dd-MMM-yyyy")
             Case "SVBD1"
-                taSelectedVendorsBtwnDatesAlsoClosed.Connection.ConnectionString &= ";Password=<db-password>"
                 taSelectedVendorsBtwnDatesAlsoClosed.Fill(DsSelectedVendorsBtwnDatesAlsoClosed.tblPOSummary, vrVendorIDViewPO, vrFrom, vrTo)
                 ListLoader(DsSelectedVendorsBtwnDatesAlsoClosed.tblPOSummary)
                 lblCriteria.Text = "All POs of " & vrVendorIDViewPO & " from " & Format(vrFrom, "dd-MMM-yyyy") & " to " & Format(vrTo, "dd-MMM-yyyy")
             Case Else
                 ' A0, A1, SV0, SV1 and PONO0 read the whole summary and keep the rows that match.
-                TblPOSummaryTableAdapter.Connection.ConnectionString &= ";Password=<db-password>"
                 TblPOSummaryTableAdapter.Fill(DbPOsDataSet.tblPOSummary)
                 ListLoader(DbPOsDataSet.tblPOSummary)
                 If vrCriteriaPO = "A0" Then lblCriteria.Text = "All open POs"

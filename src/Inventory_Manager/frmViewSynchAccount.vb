@@ -8,7 +8,6 @@ Public Class frmViewSynchAccount
     Dim d As Integer = 0, vrTotalRA, vrTotalPA As Double
 
     Private Sub frmViewSynchAccount_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        taGetCustomersSync.Connection.ConnectionString = taGetCustomersSync.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taGetCustomersSync.Fill(DsGetCustomersSync.tblCustomer)
         d = 0
         Do Until DsGetCustomersSync.tblCustomer.Rows.Count = d
@@ -30,7 +29,6 @@ Public Class frmViewSynchAccount
         Dim vrPONo As New List(Of String), vrPODate As New List(Of Object), vrPOValue As New List(Of Double), vrPOBal As New List(Of Double)
         Dim k As Integer
 
-        taGotPaidSync.Connection.ConnectionString = taGotPaidSync.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taGotPaidSync.Fill(DsGotPaidSync.tblInvPayments, cmbAccount.Text)
         d = 0
         Do Until DsGotPaidSync.tblInvPayments.Rows.Count = d
@@ -48,7 +46,6 @@ Public Class frmViewSynchAccount
             d = d + 1
         Loop
 
-        taPaymentsMadeSync.Connection.ConnectionString = taPaymentsMadeSync.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taPaymentsMadeSync.Fill(DsPaymentsMadeSync.tblPaymentsMade, cmbAccount.Text)
         d = 0
         Do Until DsPaymentsMadeSync.tblPaymentsMade.Rows.Count = d
@@ -99,7 +96,6 @@ Public Class frmViewSynchAccount
 
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         Dim i As Integer = 0
-        taRepSyncAcc.Connection.ConnectionString = taRepSyncAcc.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taRepSyncAcc.Fill(DsRepSyncAcc.tblSyncAccount)
         While DsRepSyncAcc.tblSyncAccount.Rows.Count > i
             DsRepSyncAcc.tblSyncAccount.Rows(i).Delete()

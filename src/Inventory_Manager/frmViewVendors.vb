@@ -38,7 +38,6 @@ Public Class frmViewVendors
                 ' so this text must match that wording exactly.
                 If lvVendors.SelectedItems(0).SubItems(4).Text <> "Suspended" Then
                     vrVendorIDPublic = lvVendors.SelectedItems(0).SubItems(0).Text
-                    taGetReminderMessageVendor.Connection.ConnectionString = taGetReminderMessageVendor.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                     taGetReminderMessageVendor.Fill(DsGetReminderMessageVendor.tblVendors, vrVendorIDPublic)
                     ' Rows(0) needs Fill to return a row for this ID. If it returns none, the
                     ' error is shown and the form stays open.
@@ -90,7 +89,6 @@ Public Class frmViewVendors
         End If
 
 
-        taGetVendors.Connection.ConnectionString = taGetVendors.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taGetVendors.Fill(DsGetVendors.tblVendors)
 
         ' Each array gets Rows.Count + 1 slots, and the loop fills 0 to Count - 1. For example, 3
@@ -159,7 +157,6 @@ Public Class frmViewVendors
     Private Sub DeleteVendorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteVendorToolStripMenuItem.Click
         Try
 
-            taGetVendorData.Connection.ConnectionString = taGetVendorData.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
             taGetVendorData.Fill(DsGetVendorData.tblVendors, vrVendorIDEditDelete)
 
             ' If no row has been clicked, the ID is still unset, Len returns 0, and the prompt
@@ -197,7 +194,6 @@ Public Class frmViewVendors
     Private Sub SendEmailToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SendEmailToolStripMenuItem.Click
         Try
 
-            taGetVendorData.Connection.ConnectionString = taGetVendorData.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
             taGetVendorData.Fill(DsGetVendorData.tblVendors, vrVendorIDEditDelete)
             ' If no row comes back, Rows(0) throws and the Catch drops it, so no mail window
             ' opens.
@@ -221,7 +217,6 @@ Public Class frmViewVendors
     ''' </summary>
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         Try
-            taGetVendorData.Connection.ConnectionString = taGetVendorData.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
             taGetVendorData.Fill(DsGetVendorData.tblVendors, vrVendorIDEditDelete)
             Dim vrEmailaddress As String = DsGetVendorData.tblVendors.Rows(0).Item("EmailAddress")
             Process.Start("mailto:" & vrEmailaddress)
@@ -241,7 +236,6 @@ Public Class frmViewVendors
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         Try
 
-            taGetVendorData.Connection.ConnectionString = taGetVendorData.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
             taGetVendorData.Fill(DsGetVendorData.tblVendors, vrVendorIDEditDelete)
 
             If Len(vrVendorIDEditDelete) > 0 Then
