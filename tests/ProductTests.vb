@@ -66,6 +66,18 @@ Public Class ProductTests
         lst = New frmViewArticles()
         lst.Show()
         Assert.Equal("Hex bolt M10", Row(lst.lvVendors, "P-100").SubItems(2).Text)
+        lst.Dispose()
+
+        ' A storage place longer than the 100 the table keeps: the save fails and the product stays.
+        vrCallForEditProductID = 1 : vrEditProductCode = "P-100"
+        Dim p As New frmAddProduct()
+        p.Show()
+        p.txtStoredAt.Text = New String("s"c, 101)
+        Assert.ThrowsAny(Of Exception)(Sub() p.cmdSave.PerformClick())
+        p.Dispose()
+        lst = New frmViewArticles()
+        lst.Show()
+        Assert.Equal("Hex bolt M10", Row(lst.lvVendors, "P-100").SubItems(2).Text)
 
         TestSupport.Answer(DialogResult.Yes)
         ClickRow(lst.lvVendors, "P-100")

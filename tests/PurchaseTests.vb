@@ -172,6 +172,19 @@ Public Class PurchaseTests
         Raise(f.dgvPayments, "OnDoubleClick")
         Assert.Equal("17.50 47.50", f.dgvPayments(4, 0).Value & " " & f.dgvPayments(5, 0).Value)
         Assert.Equal("Total Paid: $  17.50|Balance Due: $  47.50", f.lblRec.Text & "|" & f.lblBal.Text)
+
+        ' Under a culture with a decimal comma the program stores and shows 65,5 and 17,25.
+        Exec(vrDir, "dbPOs.sdf", "UPDATE tblPayables SET Amount = '65,5', Paid = '17,25', Balance = '48,25'")
+        Dim vrCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            f.cmbBName.SelectedIndex = -1
+            f.cmbBName.SelectedItem = "V-1"
+            Assert.Equal("65,50 17,25 48,25", f.dgvPayments(3, 0).Value & " " & f.dgvPayments(4, 0).Value & " " & f.dgvPayments(5, 0).Value)
+            Assert.Equal("Total Value: $  65,50|Total Paid: $  17,25|Balance Due: $  48,25", f.lblTotal.Text & "|" & f.lblRec.Text & "|" & f.lblBal.Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = vrCulture
+        End Try
         f.Dispose()
     End Sub
 
@@ -232,6 +245,27 @@ Public Class PurchaseTests
         Assert.Equal("19", Scalar(vrDir, "dbMaster.sdf", "SELECT CurrentStock FROM tblArticles WHERE ProductCode = 'A-1'"))
         Assert.Equal("17.5|17.5", Scalar(vrDir, "dbPOs.sdf", "SELECT Amount || '|' || Balance FROM tblPayables WHERE Reference = '1001'"))
         Assert.Equal("17.5", Scalar(vrDir, "dbPOs.sdf", "SELECT Balance FROM tblPaymentsMade WHERE RefNo = '1001'"))
+
+        ' A sales return of the whole first line of a two-line invoice: the line left keeps the
+        ' invoice totals, less the returned value.
+        Exec(vrDir, "dbMaster.sdf", "INSERT INTO tblCustomer (CustomerID, CompanyName, BalanceLimit) VALUES ('C-1', 'Buyer One', '1000')")
+        For Each l As String() In {New String() {"A-1", "2", "40"}, New String() {"A-2", "1", "20"}}
+            Exec(vrDir, "dbInvoices.sdf", "INSERT INTO tblInvoices (InvoiceNo, CustomerID, ProductId, Brand, CatMark, Qnty, UPrice, TotalOfRow, TaxAmnt, TotalAmnt, GrandTotal, Currency, InvDate) VALUES ('20201', 'C-1', @p1, 'Acme', 'Cat', @p2, '20', @p3, '0', '60', '60', '$', @p4)", l(0), l(1), l(2), Today)
+        Next
+        Exec(vrDir, "dbInvoices.sdf", "INSERT INTO tblInvSummary (InvNo, InvDate, CustomerID, Currency, TotalValue, AmntRec, Balance) VALUES ('20201', @p1, 'C-1', '$', '60', '0', '60')", Today)
+        f = New frmReturns()
+        f.Show()
+        f.rbSR.PerformClick()
+        Raise(f.cmbBuyer, "OnClick")
+        f.cmbBuyer.SelectedItem = "C-1"
+        f.cmbArticleNo.SelectedItem = "A-1"
+        f.txtGoodsIn.Text = "2"
+        f.cmdFind.PerformClick()
+        f.dgvSr.CurrentCell = f.dgvSr.Item(0, 0)
+        Raise(f.dgvSr, "OnClick")
+        f.cmdSave.PerformClick()
+        Assert.Equal("21", Scalar(vrDir, "dbMaster.sdf", "SELECT CurrentStock FROM tblArticles WHERE ProductCode = 'A-1'"))
+        Assert.Equal("A-2|20|20", Scalar(vrDir, "dbInvoices.sdf", "SELECT group_concat(ProductId || '|' || TotalAmnt || '|' || GrandTotal) FROM tblInvoices WHERE InvoiceNo = '20201'"))
     End Sub
 
     ' Opens View > Purchase Orders with the given choice and returns the PO numbers listed.

@@ -86,6 +86,7 @@ Public Class SalesTests
         Assert.Equal("53", Scalar(vrDir, "dbInvoices.sdf", "SELECT Balance FROM tblInvSummary WHERE InvNo='20201'"))
         ' The three delivery lines of the buyer are kept.
         Assert.Equal("St 1|Town|Land", Scalar(vrDir, "dbInvoices.sdf", "SELECT DAddress1 || '|' || DAddress2 || '|' || DAddress3 FROM tblInvoices WHERE InvoiceNo='20201'"))
+        Assert.Equal("False", Scalar(vrDir, "dbInvoices.sdf", "SELECT group_concat(DISTINCT TaxIT) FROM tblInvoices WHERE InvoiceNo='20201'"))
 
         ' Edit > Invoice opens it with its lines.
         flgExistingInv = 1 : vrInvNoWrite = "20201"
@@ -100,17 +101,46 @@ Public Class SalesTests
         ' The A-2 line deleted while the cursor is on the A-1 line: its 3 go back to A-2's stock.
         DeleteLine(f.dgvInvoice, 1)
         Assert.Equal("8|5", Scalar(vrDir, "dbMaster.sdf", "SELECT group_concat(CurrentStock, '|') FROM (SELECT CurrentStock FROM tblArticles ORDER BY ProductCode)"))
+        ' The "Click Me" line deleted moves no stock; closed unsaved, the invoice keeps A-2's 3.
+        DeleteLine(f.dgvInvoice, 1)
+        f.Close()
+        Assert.Equal("8|2", Scalar(vrDir, "dbMaster.sdf", "SELECT group_concat(CurrentStock, '|') FROM (SELECT CurrentStock FROM tblArticles ORDER BY ProductCode)"))
         f.Dispose()
+        ' Taken off with the menu's Delete Row and saved, the A-2 line gives its 3 back too.
+        flgExistingInv = 1
+        f = New frmInvoices()
+        f.Show()
+        f.dgvInvoice.CurrentCell = f.dgvInvoice(1, 1)
+        f.DeleteRowToolStripMenuItem.PerformClick()
+        Raise(f.cmdSave, "OnClick")
+        Assert.Equal("8|5", Scalar(vrDir, "dbMaster.sdf", "SELECT group_concat(CurrentStock, '|') FROM (SELECT CurrentStock FROM tblArticles ORDER BY ProductCode)"))
     End Sub
 
     <Fact>
     Public Sub NextInvoiceNumberIsOneUp()
-        Shop()
+        Dim vrDir As String = Shop()
+        ' The number is kept with selling prices left as they are.
+        Exec(vrDir, "dbMaster.sdf", "UPDATE tblPreferences SET UpdSellingPrice='No'")
         MakeInvoice()
         flgExistingInv = 0
         Dim f As New frmInvoices()
         f.Show()
         Assert.Equal("20202", f.txtInvNo.Text)
+        ' Saved with no lines, it opens in Edit with its buyer.
+        WhenShown(Of frmViewCustomers)(Sub(c) Pick(c.lvVendors, "C-1"))
+        Raise(f.cmdCustomer, "OnClick")
+        Raise(f.cmdSave, "OnClick")
+        flgExistingInv = 1 : vrInvNoWrite = "20202"
+        f = New frmInvoices()
+        f.Show()
+        Assert.Equal("C-1", f.lblCustomerID.Text)
+        f.Dispose()
+        ' With no last-number row a new invoice cannot be numbered, and says so.
+        Exec(vrDir, "dbInvoices.sdf", "DELETE FROM tblLastInvNo")
+        flgExistingInv = 0
+        f = New frmInvoices()
+        f.Show()
+        Assert.Contains("position 0", TestSupport.LastMessage())
         f.Dispose()
     End Sub
 
@@ -136,6 +166,19 @@ Public Class SalesTests
         Assert.Equal("-2", Scalar(vrDir, "dbInvoices.sdf", "SELECT PaidBack FROM tblInvoices WHERE InvoiceNo='RT-1'"))
         Assert.Equal("8", Scalar(vrDir, "dbMaster.sdf", "SELECT CurrentStock FROM tblArticles WHERE ProductCode='A-1'"))
         Assert.Equal("2", f.txtInvNo.Text)
+        ' No tax applies to a retail line.
+        Assert.Equal("False", Scalar(vrDir, "dbInvoices.sdf", "SELECT TaxIT FROM tblInvoices WHERE InvoiceNo='RT-1'"))
+        ' A line added with no product, then deleted: nothing happens to stock.
+        Raise(f.cmdAddToGrid, "OnClick")
+        DeleteLine(f.dgvInvoice, 0)
+        Assert.Equal(0, f.dgvInvoice.RowCount)
+        ' Credit, then back to cash before a buyer is picked: Print works again and the buyer prompt goes.
+        f.rbCredit.Checked = True
+        Raise(f.rbCredit, "OnClick")
+        f.rbCash.Checked = True
+        Raise(f.rbCash, "OnClick")
+        Assert.True(f.cmdPrint.Enabled)
+        Assert.False(f.lblCustomer.Visible)
 
         ' A credit bill for the buyer picked: owed in full, taken off the buyer's limit.
         f.rbCredit.Checked = True
@@ -146,6 +189,16 @@ Public Class SalesTests
         Bill(f, "A-2", "1", "0")
         Assert.Equal("15", Scalar(vrDir, "dbInvoices.sdf", "SELECT Balance FROM tblInvSummary WHERE InvNo='RT-2' AND CustomerID='C-1'"))
         Assert.Equal("985", Scalar(vrDir, "dbMaster.sdf", "SELECT BalanceLimit FROM tblCustomer WHERE CustomerID='C-1'"))
+        ' Print before the next buyer is picked is refused, and the box keeps the bare number.
+        Raise(f.cmdPrint, "OnClick")
+        Assert.Contains("Please select a customer !", TestSupport.Messages)
+        Assert.Equal("3", f.txtInvNo.Text)
+        ' A cash bill with the number box emptied is refused.
+        f.rbCash.Checked = True
+        Raise(f.rbCash, "OnClick")
+        f.txtInvNo.Clear()
+        Raise(f.cmdPrint, "OnClick")
+        Assert.Contains("You must give Invoice No. to proceed!", TestSupport.Messages)
         f.Dispose()
     End Sub
 

@@ -41,7 +41,6 @@ Public Class frmAddProduct
         'Check if the Product Code is given or not - if not then ask for Product Code and exit sub
 
         'open connection first
-        taSaveArticles.Connection.ConnectionString = taSaveArticles.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
         'Check if file exists already or not otherwise duplication occurs
 
         taSaveArticles.Fill(DsSaveArticles.tblArticles, txtProductID.Text)
@@ -64,13 +63,16 @@ Public Class frmAddProduct
                 MsgBox("Maximum quantities must be in numerics only!", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
                 txtMaxQty.Focus()
             Else
+                Dim vrOldArticle As Object() = Nothing
 
                 'Delete the record for the selected StoreName if already exists
                 If DsSaveArticles.tblArticles.Rows.Count > 0 Then
 
                     ' The old row is deleted and sent to the database before the new row is added,
                     ' so the same ProductCode is never present twice. An edit therefore replaces
-                    ' the record rather than updating it.
+                    ' the record rather than updating it. The old values are kept to write it back
+                    ' if the new row cannot be saved.
+                    vrOldArticle = DsSaveArticles.tblArticles.Rows(0).ItemArray
                     DsSaveArticles.tblArticles.Rows(0).Delete()
 
                     'update from backend
@@ -118,10 +120,19 @@ Public Class frmAddProduct
 
 
                 'add record in the database
-                DsSaveArticles.tblArticles.Rows.Add(rowTArt)
+                Try
+                    DsSaveArticles.tblArticles.Rows.Add(rowTArt)
 
-                'update from backend
-                taSaveArticles.Update(DsSaveArticles.tblArticles)
+                    'update from backend
+                    taSaveArticles.Update(DsSaveArticles.tblArticles)
+                Catch ex As Exception
+                    If vrOldArticle IsNot Nothing Then
+                        If rowTArt.RowState <> DataRowState.Detached Then DsSaveArticles.tblArticles.Rows.Remove(rowTArt)
+                        DsSaveArticles.tblArticles.Rows.Add(vrOldArticle)
+                        taSaveArticles.Update(DsSaveArticles.tblArticles)
+                    End If
+                    Throw
+                End Try
 
 
                 'Clear text box after saving
@@ -131,10 +142,8 @@ Public Class frmAddProduct
                 picProductPic.Image = Nothing
                 vrPicHolder = Nothing
 
-                taLoadForEditing.Connection.ConnectionString = taLoadForEditing.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
                 taLoadForEditing.Fill(DsLoadForEditing.tblArticles)
 
-                TblVendorsTableAdapter.Connection.ConnectionString = TblVendorsTableAdapter.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
                 TblVendorsTableAdapter.Fill(DbMasterDataSet.tblVendors)
 
                 'set donot remind button
@@ -204,14 +213,11 @@ Public Class frmAddProduct
     Private Sub frmAddProduct_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'open connection first
-        TblArticlesTableAdapter.Connection.ConnectionString = TblArticlesTableAdapter.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
         'Check if file exists already or not otherwise duplication occurs
         TblArticlesTableAdapter.Fill(DbMasterDataSet5.tblArticles)
 
-        taLoadForEditing.Connection.ConnectionString = taLoadForEditing.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
         taLoadForEditing.Fill(DsLoadForEditing.tblArticles)
 
-        TblVendorsTableAdapter.Connection.ConnectionString = TblVendorsTableAdapter.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
         TblVendorsTableAdapter.Fill(DbMasterDataSet.tblVendors)
 
         'set donot remind button
@@ -280,7 +286,6 @@ Public Class frmAddProduct
         txtProductID.ReadOnly = True
 
         'open connection first
-        taSaveArticles.Connection.ConnectionString = taSaveArticles.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
 
         'The RowFilterParameter in the Fill Method is used to transfer records of only the selected StoreID in dataset 
         'Check if file exists already or not otherwise duplication occurs
@@ -359,7 +364,6 @@ Public Class frmAddProduct
         cmbCategoryMark.Items.Clear()
 
         'open connection first
-        taGetCatMark.Connection.ConnectionString = taGetCatMark.Connection.ConnectionString + ";Password=YOUR_DB_PASSWORD"
 
         ' ClearBeforeFill is True, so each fill replaces the table contents instead of appending.
         taGetCatMark.Fill(DsGetCatMark.tblArticles)

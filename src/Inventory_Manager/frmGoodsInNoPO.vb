@@ -6,7 +6,6 @@ Public Class frmGoodsInNoPO
     Dim vrCurStock As String
     Dim vrNewStock As String
     Private Sub frmGoodsInNoPO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        TblVendorsTableAdapter.Connection.ConnectionString &= ";Password=<db-password>"
         Me.TblVendorsTableAdapter.Fill(Me.DbMasterDataSet9.tblVendors)
         ComboLoaders()
     End Sub
@@ -14,7 +13,6 @@ Public Class frmGoodsInNoPO
     Private Sub ComboLoaders()
         ' The list is cleared first so reloading after a save does not add every code twice.
         cmbArticleNo.Items.Clear()
-        taArticleNo.Connection.ConnectionString &= ";Password=<db-password>"
         taArticleNo.Fill(DsArticleNo.tblArticles)
         If DsArticleNo.tblArticles.Rows.Count > 0 Then
 
@@ -41,7 +39,6 @@ Public Class frmGoodsInNoPO
             txtPrice.Enabled = True
             txtGoodsIn.Focus()
             lblMessage.Text = ""
-            taAddNewStock.Connection.ConnectionString &= ";Password=<db-password>"
             ' If no article row comes back, Rows(0) throws. The Catch then clears the
             ' brand, group, price and stock text.
             taAddNewStock.Fill(DsAddNewStock.tblArticles, cmbArticleNo.Text)
@@ -76,9 +73,7 @@ Public Class frmGoodsInNoPO
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         ' SaveGoodsIn takes the currency from the first preferences row, so this fill must come
         ' before it.
-        taGTCrncy.Connection.ConnectionString &= ";Password=<db-password>"
         taGTCrncy.Fill(DsGTCrncy.tblPreferences)
-        taAddPayableRecord.Connection.ConnectionString &= ";Password=<db-password>"
         taAddPayableRecord.Fill(DsAddPayableRecord.tblPayables)
         If Not IsNumeric(txtPrice.Text) Then
             MsgBox("Price must be a numeric value only", MsgBoxStyle.Critical)
@@ -86,7 +81,6 @@ Public Class frmGoodsInNoPO
             MsgBox("Quantity must be a numeric value only", MsgBoxStyle.Critical)
         ElseIf IsNumeric(txtGoodsIn.Text) Then
 
-            taAddNewStock.Connection.ConnectionString &= ";Password=<db-password>"
             ' The article is read again here so the quantity is added to the stock value currently
             ' stored, not the one shown when the article was picked.
             taAddNewStock.Fill(DsAddNewStock.tblArticles, cmbArticleNo.Text)
@@ -140,7 +134,6 @@ Public Class frmGoodsInNoPO
     Private Sub SaveGoodsIn()
 
 
-        taUpdGoodsInTable.Connection.ConnectionString &= ";Password=<db-password>"
         taUpdGoodsInTable.Fill(DsUpdGoodsInTable.tblGoodsIn)
         Dim NewRecRow As DataRow
         NewRecRow = DsUpdGoodsInTable.tblGoodsIn.NewRow
@@ -167,7 +160,6 @@ Public Class frmGoodsInNoPO
         taUpdGoodsInTable.Update(DsUpdGoodsInTable.tblGoodsIn)
 
         Dim NewPayableRow As DataRow
-        taAddPayableRecord.Connection.ConnectionString &= ";Password=<db-password>"
         taAddPayableRecord.Fill(DsAddPayableRecord.tblPayables)
         NewPayableRow = DsAddPayableRecord.tblPayables.NewRow
         NewPayableRow.Item("Reference") = "Direct Purchase-" & cmbVendor.Text
@@ -183,7 +175,6 @@ Public Class frmGoodsInNoPO
         DsAddPayableRecord.tblPayables.Rows.Add(NewPayableRow)
 
         taAddPayableRecord.Update(DsAddPayableRecord.tblPayables)
-        taSavePaymentMadeNOPO.Connection.ConnectionString &= ";Password=<db-password>"
         taSavePaymentMadeNOPO.Fill(DsSavePaymentMadeNOPO.tblPaymentsMade)
         Dim NewRecRow2 As DataRow
         NewRecRow2 = DsSavePaymentMadeNOPO.tblPaymentsMade.NewRow

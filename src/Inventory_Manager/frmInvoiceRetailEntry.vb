@@ -9,11 +9,8 @@ Partial Public Class frmInvoiceRetail
     Inherits System.Windows.Forms.Form
 
     Private Sub frmInvoiceRetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        taGetMyInfoRR.Connection.ConnectionString = taGetMyInfoRR.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taGetMyInfoRR.Fill(DsGetMyInfoRR.tblPreferences)
-        taGetLastInvRetail.Connection.ConnectionString = taGetLastInvRetail.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taGetLastInvRetail.Fill(DsGetLastInvRetail.tblLastInvNoRet)
-        taGetAllArtsRR.Connection.ConnectionString = taGetAllArtsRR.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taGetAllArtsRR.Fill(DsGetAllArtsRR.tblArticles)
 
         Try
@@ -61,7 +58,6 @@ Partial Public Class frmInvoiceRetail
         If flgLoadDone = 1 Then
             If vrCashOrCredit = "Credit" Then
                 If Len(vrCustomerIDPublic) > 0 And lblCustomerID.Text <> vrCustomerIDPublic Then
-                    taGetCustInfoRR.Connection.ConnectionString = taGetCustInfoRR.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                     taGetCustInfoRR.Fill(DsGetCustInfoRR.tblCustomer, vrCustomerIDPublic)
                     If DsGetCustInfoRR.tblCustomer.Rows.Count > 0 Then
                         lblCustomerID.Text = vrCustomerIDPublic
@@ -98,9 +94,9 @@ Partial Public Class frmInvoiceRetail
         If rbCash.Checked = True Then
             lblSalesMode.Text = "Cash Sales Invoice"
             Panel2.Enabled = False
-            cmdPrint.Visible = True
+            cmdPrint.Enabled = True
             picSelectBuyer.Visible = False
-            lblCustomer.Enabled = False
+            lblCustomer.Visible = False
             vrCashOrCredit = "Cash"
             lblCreditLimit.Visible = False
             cmbProductID.Focus()
@@ -109,9 +105,6 @@ Partial Public Class frmInvoiceRetail
         End If
     End Sub
     Private Sub cmdGetArtData_Click(sender As System.Object, e As System.EventArgs) Handles cmdGetArtData.Click
-        With taGetArticleDataRR.Connection
-            .ConnectionString = .ConnectionString & ";Password=YOUR_DB_PASSWORD"
-        End With
         taGetArticleDataRR.Fill(DsGetArticleDataRR.tblArticles, cmbProductID.Text)
 
         ' Only the first matching row is used.
@@ -195,9 +188,6 @@ Partial Public Class frmInvoiceRetail
     ''' </summary>
     Private Sub cmbProductID_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbProductID.SelectedIndexChanged
 
-        With taGetArticleDataRR.Connection
-            .ConnectionString = .ConnectionString & ";Password=YOUR_DB_PASSWORD"
-        End With
         taGetArticleDataRR.Fill(DsGetArticleDataRR.tblArticles, cmbProductID.Text)
 
         If DsGetArticleDataRR.tblArticles.Rows.Count > 0 Then

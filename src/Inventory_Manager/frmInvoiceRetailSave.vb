@@ -12,7 +12,6 @@ Partial Public Class frmInvoiceRetail
         Dim ms As System.IO.MemoryStream
         Dim data As Byte() 'picture from gridview is read here with its id=row.index
         Dim exp As Exception
-        taGetPicBytes.Connection.ConnectionString = taGetPicBytes.Connection.ConnectionString & ";Password=<db-password>"
         taGetPicBytes.Fill(DsGetPicBytes.tblArticles, dgvInvoice.Item(1, dgvInvoice.CurrentRow.Index).Value)
         flgIfGridClicked = 1
         d = dgvInvoice.CurrentRow.Index
@@ -37,13 +36,18 @@ Partial Public Class frmInvoiceRetail
     ''' the article list.
     ''' </summary>
     Private Sub dgvInvoice_UserDeletedRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvInvoice.UserDeletedRow
-        taUpdPriceSellingRR.Connection.ConnectionString = taUpdPriceSellingRR.Connection.ConnectionString & ";Password=<db-password>"
         taUpdPriceSellingRR.Fill(DsUpdPriceSellingRR.tblArticles, vrCurrentPIDDel)
-        Dim dr As DataRow = DsUpdPriceSellingRR.tblArticles.Rows(0)
-        dr.BeginEdit()
-        dr("CurrentStock") = Val(vrQntyBeingDeleted) + Val(DsUpdPriceSellingRR.tblArticles.Rows(0)("CurrentStock"))
-        dr.EndEdit()
-        taUpdPriceSellingRR.Update(DsUpdPriceSellingRR.tblArticles)
+        ' A line whose product has no article row has no stock to return.
+        If DsUpdPriceSellingRR.tblArticles.Rows.Count > 0 Then
+            Dim dr As DataRow = DsUpdPriceSellingRR.tblArticles.Rows(0)
+            dr.BeginEdit()
+            dr("CurrentStock") = Val(vrQntyBeingDeleted) + Val(DsUpdPriceSellingRR.tblArticles.Rows(0)("CurrentStock"))
+            dr.EndEdit()
+            taUpdPriceSellingRR.Update(DsUpdPriceSellingRR.tblArticles)
+        End If
+        ' The next line added goes after the remaining rows.
+        d = dgvInvoice.RowCount
+        flgIfGridClicked = 0
         RowNoFixer()
         Calculations()
         UpdArticleCollection()
@@ -76,18 +80,19 @@ Partial Public Class frmInvoiceRetail
         Dim vrCurrentPID As String
         Dim ctr As Integer
         Dim dr As DataRow
-        taSaveInvSummaryRR.Connection.ConnectionString = taSaveInvSummaryRR.Connection.ConnectionString & ";Password=<db-password>"
         taSaveInvSummaryRR.Fill(DsSaveInvSummaryRR.tblInvSummary, (txtInvNo.Text))
-        taSaveInvRR.Connection.ConnectionString = taSaveInvRR.Connection.ConnectionString & ";Password=<db-password>"
         taSaveInvRR.Fill(DsSaveInvRR.tblInvoices, (txtInvNo.Text))
         ctr = 0
         ''SALE AGAINST CUSTOMERS
         If Len(vrCustomerIDPublic) = 0 Then
             MsgBox("Please select a customer !", MsgBoxStyle.Critical)
+            ' The box gets its bare number back, so the next save does not prefix it again.
+            txtInvNo.Text = vrInvNoWrite
             Exit Sub
         End If
-        If Len(txtInvNo.Text) = 0 Then
+        If Len(vrInvNoWrite) = 0 Then
             MsgBox("You must give Invoice No. to proceed!", MsgBoxStyle.Critical)
+            txtInvNo.Text = vrInvNoWrite
             txtInvNo.Focus()
             Exit Sub
         End If
@@ -95,7 +100,6 @@ Partial Public Class frmInvoiceRetail
         'SaveInvSummary
         DsGetCustomerInfoRR.tblCustomer.Clear()
         'Filling Customer Info
-        taGetCustomerInfoRR.Connection.ConnectionString = taGetCustomerInfoRR.Connection.ConnectionString & ";Password=<db-password>"
         taGetCustomerInfoRR.Fill(DsGetCustomerInfoRR.tblCustomer, vrCustomerIDPublic)
 
         ' Existing lines for this invoice are dropped and rebuilt from the grid, so saving again
@@ -125,7 +129,9 @@ Partial Public Class frmInvoiceRetail
                 NewRw("UPrice") = dgvInvoice.Item(6, ctr).Value
                 NewRw("TotalOfRow") = dgvInvoice.Item(7, ctr).Value
                 NewRw("Logo") = vrCompanyLogo
-                If dgvInvoice.Item(7, ctr).Value = True Then
+                ' The grid has no tax column (column 7 is the line total); a line is taxed only
+                ' when the bill has a taxable amount.
+                If vrTotalOfTaxables > 0 Then
                     NewRw("TaxIt") = "True"
                 Else
                     NewRw("TaxIt") = "False"
@@ -218,7 +224,6 @@ Partial Public Class frmInvoiceRetail
                 vrCurrentPID = dgvInvoice.Rows(ctr).Cells(1).Value
 
                 ''adding back current stock with item which was entered in the stock 
-                taUpdPriceSellingRR.Connection.ConnectionString = taUpdPriceSellingRR.Connection.ConnectionString & ";Password=<db-password>"
                 taUpdPriceSellingRR.Fill(DsUpdPriceSellingRR.tblArticles, (vrCurrentPID))
 
                 If DsUpdPriceSellingRR.tblArticles.Rows.Count > 0 Then
@@ -250,7 +255,6 @@ Partial Public Class frmInvoiceRetail
         ctr = 0
         ' Only a credit sale lowers the customer's stored limit.
         If vrCashOrCredit = "Credit" Then
-            taGetCustomerInfoRR.Connection.ConnectionString = taGetCustomerInfoRR.Connection.ConnectionString & ";Password=<db-password>"
             taGetCustomerInfoRR.Fill(DsGetCustomerInfoRR.tblCustomer, (vrCustomerIDPublic))
             dr = DsGetCustomerInfoRR.tblCustomer.Rows(0)
             dr.BeginEdit()
@@ -263,7 +267,6 @@ Partial Public Class frmInvoiceRetail
         If vrIfUPDPrice = "Yes" Then
             Do While ctr < dgvInvoice.Rows.Count
                 vrCurrentPID = dgvInvoice.Rows(ctr).Cells(1).Value
-                taUpdPriceSellingRR.Connection.ConnectionString = taUpdPriceSellingRR.Connection.ConnectionString & ";Password=<db-password>"
                 taUpdPriceSellingRR.Fill(DsUpdPriceSellingRR.tblArticles, (vrCurrentPID))
                 If DsUpdPriceSellingRR.tblArticles.Rows.Count > 0 Then
                     dr = DsUpdPriceSellingRR.tblArticles.Rows(0)
@@ -279,7 +282,6 @@ Partial Public Class frmInvoiceRetail
         ' The last number is kept whether or not prices are updated, so the next bill does not
         ' reuse this number.
             'Updating last Invoice No.
-            taPickLastInvNoRR.Connection.ConnectionString = taPickLastInvNoRR.Connection.ConnectionString & ";Password=<db-password>"
             ' Stores this invoice number as the last retail invoice number.
             taGetLastInvRetail.Fill(DsGetLastInvRetail.tblLastInvNoRet)
 

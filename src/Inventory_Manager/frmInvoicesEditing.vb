@@ -22,7 +22,6 @@ Partial Public Class frmInvoices
                     vrNewQntyNxt = dgvInvoice.Item(5, vrRowNxt).Value
                     ' A "Click Me" row has no article chosen yet, so there is nothing to look up.
                     If Not vrNewArtNxt = "Click Me" Then
-                        If Not Me.taGetArticleInfoInvNow.Connection.ConnectionString.Contains(";Password=YOUR_DB_PASSWORD") Then Me.taGetArticleInfoInvNow.Connection.ConnectionString = Me.taGetArticleInfoInvNow.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                         Me.taGetArticleInfoInvNow.Fill(Me.DsGetArticleInfoInvNow.tblArticles, vrNewArtNxt)
 
                         ' Rows(0) assumes the lookup found the article; if not, this throws and
@@ -54,7 +53,6 @@ Partial Public Class frmInvoices
                     vrNewArtNxt = dgvInvoice.Item(1, vrRowNxt).Value
                     vrNewQntyNxt = dgvInvoice.Item(5, vrRowNxt).Value
                     If Not vrNewArtNxt = "Click Me" Then
-                        If Not Me.taGetArticleInfoInvNow.Connection.ConnectionString.Contains(";Password=YOUR_DB_PASSWORD") Then Me.taGetArticleInfoInvNow.Connection.ConnectionString = Me.taGetArticleInfoInvNow.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                         Me.taGetArticleInfoInvNow.Fill(Me.DsGetArticleInfoInvNow.tblArticles, vrNewArtNxt)
 
                         dgvStockView.Item(1, 0).Value = DsGetArticleInfoInvNow.tblArticles.Rows(0).Item("StorageLocation")
@@ -119,7 +117,6 @@ Partial Public Class frmInvoices
     ''' </summary>
     Private Sub txtInvNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInvNo.LostFocus
         If flgPrintCall = 0 Then
-            If Not Me.taSaveInv.Connection.ConnectionString.Contains(";Password=YOUR_DB_PASSWORD") Then Me.taSaveInv.Connection.ConnectionString = Me.taSaveInv.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
             Me.taSaveInv.Fill(Me.DsSaveInv.tblInvoices, txtInvNo.Text)
             If Me.DsSaveInv.tblInvoices.Rows.Count > 0 Then
                 ' Numeric numbers go up by one (1005 becomes 1006); others get "-1" appended
@@ -165,9 +162,11 @@ Partial Public Class frmInvoices
 
     Private Sub DeleteRowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteRowToolStripMenuItem.Click
 
-        ' RemoveAt does not raise UserDeletingRow, so rows removed from this menu are not copied
-        ' into dgvHoldArts.
+        ' RemoveAt raises neither UserDeletingRow nor UserDeletedRow, so they are called here: the
+        ' row is held in dgvHoldArts and its saved quantity goes back to stock as with the Delete key.
+        dgvInvoice_UserDeletingRow(dgvInvoice, New DataGridViewRowCancelEventArgs(dgvInvoice.CurrentRow))
         dgvInvoice.Rows.RemoveAt(dgvInvoice.CurrentRow.Index)
+        dgvInvoice_UserDeletedRow(dgvInvoice, Nothing)
         RowNoFixer()
         Calculations()
         UpdArticleCollection()
@@ -195,15 +194,19 @@ Partial Public Class frmInvoices
 
     ''' <summary>
     ''' Copies the article (column 1) and quantity (column 8) of the row the user deletes into
-    ''' dgvHoldArts at row a, growing that grid to a + 1 rows.
+    ''' dgvHoldArts at row a, growing that grid to a + 1 rows; a then counts that row, so every line
+    ''' deleted since the last save is held.
     ''' </summary>
     Private Sub dgvInvoice_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvInvoice.UserDeletingRow
 
         vrQntyBeingDeleted = dgvInvoice.Item(8, e.Row.Index).Value
         vrCurrentPIDDel = dgvInvoice.Item(1, e.Row.Index).Value
+        ' Without the grid's own empty row, row a keeps what is written into it.
+        dgvHoldArts.AllowUserToAddRows = False
         dgvHoldArts.RowCount = a + 1
         dgvHoldArts.Item(0, a).Value = vrCurrentPIDDel
         dgvHoldArts.Item(1, a).Value = vrQntyBeingDeleted
+        a = a + 1
     End Sub
 
     ''' <summary>

@@ -9,28 +9,20 @@ Partial Public Class frmInvoices
 #Region "FormEvents"
 
     Private Sub frmInvoices_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        taGetArticleInfoInvNow.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         taGetArticleInfoInvNow.Fill(DsGetArticleInfoInvNow.tblArticles, vrProductIDPublicInv)
 
-        taPickLastInvNo.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         taPickLastInvNo.Fill(DsPickLastInvNo.tblLastInvNo)
 
-        taSavePaymentRec.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         taSavePaymentRec.Fill(DsSavePaymentRec.tblInvPayments, txtInvNo.Text)
 
-        taGetinvoiceNo.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         taGetinvoiceNo.Fill(DsGetinvoiceNo.tblInvSummary)
 
-        taSaveInvSummary.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         taSaveInvSummary.Fill(DsSaveInvSummary.tblInvSummary, Me.txtInvNo.Text)
 
-        taSaveInv.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         taSaveInv.Fill(DsSaveInv.tblInvoices, Me.txtInvNo.Text)
 
-        taGetCustomerInfo.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         taGetCustomerInfo.Fill(DsGetCustomerInfo.tblCustomer, vrCustomerIDPublic)
 
-        taGetMyInfo.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         taGetMyInfo.Fill(DsGetMyInfo.tblPreferences)
 
         Try
@@ -60,11 +52,8 @@ Partial Public Class frmInvoices
                 ' The rows are cleared first so the grid source holds only lines for the newly
                 ' issued number.
                 Me.DsSaveInv.tblInvoices.Clear()
-                taSaveInv.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
                 taSaveInv.Fill(DsSaveInv.tblInvoices, vrInvNoWrite)
 
-                taGetCustomerInfo.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
-                taGetCustInfo.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
                 taGetCustInfo.Fill(DsGetCustInfo.tblCustomer, vrCustomerIDPublic)
 
                 ' Preferences must have at least one row. Without it, Rows(0) throws and the Catch
@@ -120,10 +109,8 @@ Partial Public Class frmInvoices
                 Me.txtInvNo.BackColor = Color.Black
                 Me.txtInvNo.ForeColor = Color.White
 
-                taSavePaymentRec.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
                 taSavePaymentRec.Fill(DsSavePaymentRec.tblInvPayments, vrInvNoWrite)
 
-                taSaveInvSummary.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
                 taSaveInvSummary.Fill(DsSaveInvSummary.tblInvSummary, vrInvNoWrite)
                 ' Payment status fields are read from the first summary row only when one exists.
                 ' Otherwise they keep their previous values.
@@ -135,7 +122,6 @@ Partial Public Class frmInvoices
                 End If
 
                 Me.DsGetInvForEditNow.tblInvoices.Clear()
-                taGetInvForEditNow.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
                 taGetInvForEditNow.Fill(DsGetInvForEditNow.tblInvoices, vrInvNoWrite)
 
                 'Make no. of rows in the invoice table = rows in voices database
@@ -144,10 +130,8 @@ Partial Public Class frmInvoices
                 ' new invoice.
                 Me.dgvInvoice.Rows(dgvInvoice.RowCount - 1).Cells(1).Value = "Click Me"
                 Me.dgvInvoice.Rows(dgvInvoice.RowCount - 1).Cells(8).Value = 0
-                ' The customer comes from the first saved line. An invoice with no lines throws
-                ' here, and the empty Catch ends loading, so the totals and flgLoadDone = 1 never
-                ' run.
-                vrCustomerIDPublic = Me.DsGetInvForEditNow.tblInvoices.Rows(i).Item("CustomerID")
+                ' The customer comes from the summary, which an invoice saved with no lines has too.
+                vrCustomerIDPublic = Me.DsSaveInvSummary.tblInvSummary.Rows(i).Item("CustomerID")
                 Me.lblCustomerID.Text = vrCustomerIDPublic
 
                 ' Date, terms, tax rate, totals, notes and delivery address repeat on every saved
@@ -187,7 +171,6 @@ Partial Public Class frmInvoices
                     i += 1
                 End While
 
-                taGetCustomerInfo.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
                 taGetCustomerInfo.Fill(DsGetCustomerInfo.tblCustomer, vrCustomerIDPublic)
 
                 ' The available balance gets this invoice's old grand total added back, because
@@ -218,7 +201,7 @@ Partial Public Class frmInvoices
             ' Load leaves no row highlighted.
             Me.dgvInvoice.Rows(0).Selected = False
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
 
@@ -233,7 +216,6 @@ Partial Public Class frmInvoices
             Try
                 'Buyer returned by frmViewCustomers
                 If Len(vrCustomerIDPublic) > 0 And Me.lblCustomerID.Text <> vrCustomerIDPublic Then
-                    taGetCustInfo.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
                     taGetCustInfo.Fill(DsGetCustInfo.tblCustomer, vrCustomerIDPublic)
                     If Me.DsGetCustInfo.tblCustomer.Rows.Count > 0 Then
                         Me.lblCustomerID.Text = vrCustomerIDPublic
@@ -319,7 +301,6 @@ Partial Public Class frmInvoices
                 vrPIDGrid = Me.dgvInvoice(1, vrRowNo).Value
                 vrQntyGrid = Me.dgvInvoice(5, vrRowNo).Value
 
-                taGetArticleInfoInvNow.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
                 taGetArticleInfoInvNow.Fill(Me.DsGetArticleInfoInvNow.tblArticles, vrPIDGrid)
 
                 ' Placeholder rows would otherwise index an empty article table at Rows(0).
@@ -423,27 +404,47 @@ Partial Public Class frmInvoices
     End Sub
 
     Private Sub dgvInvoice_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvInvoice.UserDeletedRow
-        taUpdPriceSelling.Connection.ConnectionString &= ";Password=YOUR_DATABASE_PASSWORD"
         ' vrCurrentPIDDel and vrQntyBeingDeleted must already hold the deleted line's product and
-        ' quantity. There is no Try here, so a product with no article row throws at Rows(0).
+        ' quantity. A line with no article row, such as the "Click Me" line, moves no stock.
         taUpdPriceSelling.Fill(DsUpdPriceSelling.tblArticles, vrCurrentPIDDel)
 
-        With Me.DsUpdPriceSelling.tblArticles.Rows(0)
-            .BeginEdit()
-            ' The deleted quantity goes back to stock: 4 in stock plus a deleted 3 gives 7. Val
-            ' treats a blank quantity as 0.
-            .Item("CurrentStock") = Val(vrQntyBeingDeleted) + Val(Me.DsUpdPriceSelling.tblArticles.Rows(0).Item("CurrentStock"))
-            .EndEdit()
-            ' The restored stock is written to the database at once, before the invoice itself is
-            ' saved.
-            Me.taUpdPriceSelling.Update(DsUpdPriceSelling.tblArticles)
-        End With
+        If Me.DsUpdPriceSelling.tblArticles.Rows.Count > 0 Then
+            With Me.DsUpdPriceSelling.tblArticles.Rows(0)
+                .BeginEdit()
+                ' The deleted quantity goes back to stock: 4 in stock plus a deleted 3 gives 7. Val
+                ' treats a blank quantity as 0.
+                .Item("CurrentStock") = Val(vrQntyBeingDeleted) + Val(Me.DsUpdPriceSelling.tblArticles.Rows(0).Item("CurrentStock"))
+                .EndEdit()
+                ' The restored stock is written to the database at once, before the invoice itself is
+                ' saved; closing without saving takes it back (frmInvoices_FormClosed).
+                Me.taUpdPriceSelling.Update(DsUpdPriceSelling.tblArticles)
+            End With
+        End If
 
         ' Rows are renumbered before the totals are recalculated and the article collection is
         ' refreshed.
         RowNoFixer()
         Calculations()
         UpdArticleCollection()
+    End Sub
+
+    ''' <summary>
+    ''' Closed without saving: the lines deleted since loading are still on the saved invoice, so the
+    ''' stock that UserDeletedRow gave back for them (held in dgvHoldArts) is taken off again.
+    ''' </summary>
+    Private Sub frmInvoices_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        While a > 0
+            a = a - 1
+            taUpdPriceSelling.Fill(DsUpdPriceSelling.tblArticles, dgvHoldArts.Item(0, a).Value)
+            If Me.DsUpdPriceSelling.tblArticles.Rows.Count > 0 Then
+                With Me.DsUpdPriceSelling.tblArticles.Rows(0)
+                    .BeginEdit()
+                    .Item("CurrentStock") = Val(.Item("CurrentStock")) - Val(dgvHoldArts.Item(1, a).Value)
+                    .EndEdit()
+                    Me.taUpdPriceSelling.Update(DsUpdPriceSelling.tblArticles)
+                End With
+            End If
+        End While
     End Sub
 
     ''' <summary>

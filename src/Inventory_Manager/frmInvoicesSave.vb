@@ -23,9 +23,7 @@ Partial Public Class frmInvoices
         Dim UpdArticleQntyNow As String
         Dim RowQntyUpdNow As DataRow
         Dim rowUpdPriceVend As DataRow
-        taSaveInvSummary.Connection.ConnectionString = taSaveInvSummary.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taSaveInvSummary.Fill(DsSaveInvSummary.tblInvSummary, txtInvNo.Text)
-        taSaveInv.Connection.ConnectionString = taSaveInv.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taSaveInv.Fill(DsSaveInv.tblInvoices, txtInvNo.Text)
         i = 0
         If Len(vrCustomerIDPublic) = 0 Then
@@ -38,7 +36,6 @@ Partial Public Class frmInvoices
             Exit Sub
         End If
         DsGetCustomerInfo.tblCustomer.Clear()
-        taGetCustomerInfo.Connection.ConnectionString = taGetCustomerInfo.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taGetCustomerInfo.Fill(DsGetCustomerInfo.tblCustomer, vrCustomerIDPublic) 'Get data of selected custoemr to fill in the table
         i = 0
         ' Rows loaded by Fill stay in the collection marked Deleted until Update accepts them, so
@@ -80,7 +77,9 @@ Partial Public Class frmInvoices
                 newCustomer.Item("UPrice") = Me.dgvInvoice.Item(6, i).Value
                 newCustomer.Item("TotalOfRow") = Me.dgvInvoice.Item(7, i).Value
                 newCustomer.Item("Logo") = vrCompanyLogo
-                If Me.dgvInvoice.Item(7, i).Value = True Then
+                ' The grid has no tax column (column 7 is the line total); a line is taxed only
+                ' when the invoice has a taxable amount.
+                If vrTotalOfTaxables > 0 Then
                     newCustomer.Item("TaxIt") = "True"
                 Else
                     newCustomer.Item("TaxIt") = "False"
@@ -153,7 +152,6 @@ Partial Public Class frmInvoices
         If vrDirectInvoice = 0 Then
             While dgvInvoice.Rows.Count > i
                 ArticleUpdPrice = dgvInvoice.Rows(i).Cells(1).Value 'Fetch artilce ids from invoice one by one for updating their stock in stock form
-                taUpdPriceSelling.Connection.ConnectionString = taUpdPriceSelling.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                 taUpdPriceSelling.Fill(DsUpdPriceSelling.tblArticles, ArticleUpdPrice)
                 If DsUpdPriceSelling.tblArticles.Rows.Count > 0 Then
                     rowUpdPriceVend = DsUpdPriceSelling.tblArticles.Rows(0)
@@ -175,7 +173,6 @@ Partial Public Class frmInvoices
             End While
         End If
         i = 0
-        taGetCustomerInfo.Connection.ConnectionString = taGetCustomerInfo.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
         taGetCustomerInfo.Fill(DsGetCustomerInfo.tblCustomer, vrCustomerIDPublic) 'Get data of selected custoemr to fill in the table
         newRowQntyUpdate = DsGetCustomerInfo.tblCustomer.Rows(0)
         newRowQntyUpdate.BeginEdit()
@@ -184,11 +181,9 @@ Partial Public Class frmInvoices
         taGetCustomerInfo.Update(DsGetCustomerInfo.tblCustomer)
         ' Whether user want to change selling price or not.
         If vrIfUPDPrice = "Yes" Then
-            ' Selling prices, and the last invoice number below, are written only when
-            ' vrIfUPDPrice is exactly "Yes".
+            ' Selling prices are written only when vrIfUPDPrice is exactly "Yes".
             While dgvInvoice.Rows.Count > i
                 UpdArticleQntyNow = dgvInvoice.Rows(i).Cells(1).Value
-                taUpdPriceSelling.Connection.ConnectionString = taUpdPriceSelling.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                 taUpdPriceSelling.Fill(DsUpdPriceSelling.tblArticles, UpdArticleQntyNow)
                 If DsUpdPriceSelling.tblArticles.Rows.Count > 0 Then
                     RowQntyUpdNow = DsUpdPriceSelling.tblArticles.Rows(0)
@@ -203,7 +198,6 @@ Partial Public Class frmInvoices
         End If
         ' The last number is kept whether or not prices are updated, so the next invoice does
         ' not reuse this number.
-            taPickLastInvNo.Connection.ConnectionString = taPickLastInvNo.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
             taPickLastInvNo.Fill(DsPickLastInvNo.tblLastInvNo) 'PickLast invoice No. from table to compare it with future invoices no
             ' Rows(0) needs tblLastInvNo to hold a row; that single row is overwritten with this
             ' invoice number.
@@ -217,6 +211,9 @@ Partial Public Class frmInvoices
         ' new and requires a customer to be picked again.
         flgExistingInv = 0
         vrCustomerIDPublic = ""
+        ' The lines deleted before this save are off the saved invoice now, so closing keeps the
+        ' stock they gave back.
+        a = 0
         ComboInvoiceArticles.Items.Clear()
         i = 0
         Exit Sub
@@ -395,7 +392,6 @@ Partial Public Class frmInvoices
                 vrRowIndex = dgvInvoice.CurrentRow.Index
                 vrArticleID = dgvInvoice.Item(1, vrRowIndex).Value
                 vrQntyInv = dgvInvoice.Item(5, vrRowIndex).Value
-                taGetArticleInfoInvNow.Connection.ConnectionString = taGetArticleInfoInvNow.Connection.ConnectionString & ";Password=YOUR_DB_PASSWORD"
                 ' The fill runs even for a "Click Me" row; any failure, such as no article found
                 ' for Rows(0), is swallowed and leaves the stock view as it was.
                 taGetArticleInfoInvNow.Fill(DsGetArticleInfoInvNow.tblArticles, vrArticleID)

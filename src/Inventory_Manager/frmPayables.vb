@@ -21,7 +21,6 @@ Public Class frmPayables
     Private Sub cmbBName_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbBName.Click
         ' The list is cleared and rebuilt on every click, so vendors never appear twice.
         cmbBName.Items.Clear()
-        taLoadComboWithhBuyers.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         taLoadComboWithhBuyers.Fill(DsLoadComboWithhBuyers.tblVendors)
         d = 0
         Do Until DsLoadComboWithhBuyers.tblVendors.Rows.Count <= d
@@ -36,7 +35,6 @@ Public Class frmPayables
             vrTotalAmnt = 0
             vrAmntRec = 0
             vrBalance = 0
-            taGetPAStatus.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
             taGetPAStatus.Fill(DsGetPAStatus.tblPayables, cmbBName.Text)
             vrVendIDForPARep = cmbBName.Text
             If DsGetPAStatus.tblPayables.Rows.Count > 0 Then
@@ -54,10 +52,10 @@ Public Class frmPayables
                     ' The row balance is taken from the two-decimal strings already in the grid,
                     ' so it matches what is shown. For example, 250.00 value and 100.00 paid gives
                     ' 150.00.
-                    vrBal = Val(dgvPayments(3, d).Value) - Val(dgvPayments(4, d).Value)
+                    vrBal = CDbl(dgvPayments(3, d).Value) - CDbl(dgvPayments(4, d).Value)
                     dgvPayments(5, d).Value = Format(vrBal, "######0.00")
-                    vrTotalAmnt = vrTotalAmnt + Val(DsGetPAStatus.tblPayables.Rows(d).Item("Amount"))
-                    vrAmntRec = vrAmntRec + Val(DsGetPAStatus.tblPayables.Rows(d).Item("Paid"))
+                    vrTotalAmnt = vrTotalAmnt + CDbl(DsGetPAStatus.tblPayables.Rows(d).Item("Amount"))
+                    vrAmntRec = vrAmntRec + CDbl(DsGetPAStatus.tblPayables.Rows(d).Item("Paid"))
                     vrBalance = vrBalance + vrBal
                     d = d + 1
                 Loop
@@ -86,7 +84,6 @@ Public Class frmPayables
             vrTotalAmnt = 0
             vrAmntRec = 0
             vrBalance = 0
-            taGetPAStatus.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
             taGetPAStatus.Fill(DsGetPAStatus.tblPayables, cmbBName.Text)
 
             If DsGetPAStatus.tblPayables.Rows.Count > 0 Then
@@ -102,8 +99,8 @@ Public Class frmPayables
                     ' Unlike Loader, this shows the stored Balance column rather than value minus
                     ' paid.
                     dgvPayments(5, d).Value = Format(CDbl(DsGetPAStatus.tblPayables.Rows(d).Item("Balance")), "######0.00")
-                    vrTotalAmnt = vrTotalAmnt + Val(DsGetPAStatus.tblPayables.Rows(d).Item("Amount"))
-                    vrAmntRec = vrAmntRec + Val(DsGetPAStatus.tblPayables.Rows(d).Item("Paid"))
+                    vrTotalAmnt = vrTotalAmnt + CDbl(DsGetPAStatus.tblPayables.Rows(d).Item("Amount"))
+                    vrAmntRec = vrAmntRec + CDbl(DsGetPAStatus.tblPayables.Rows(d).Item("Paid"))
                     ' The total balance is the total value minus the total paid, not a sum of the
                     ' row balances. For example, 500.00 value and 120.00 paid gives 380.00.
                     vrBalance = vrTotalAmnt - vrAmntRec

@@ -67,7 +67,6 @@ Public Class frmReturns
     ''' </summary>
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         'New section to get current stock from db and store it in variable
-        taRecordReturns.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         taRecordReturns.Fill(DsRecordReturns.tblArticles, cmbArticleNo.Text)
         If DsRecordReturns.tblArticles.Rows.Count > 0 Then
 
@@ -82,7 +81,6 @@ Public Class frmReturns
 
                 If cmbVendor.Text <> "Cash Sales" Then
 
-                    taUpdPAAfterRet.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                     ' Finds the payable by vendor and PO reference. Amount and Balance both drop
                     ' by the returned value, e.g. 1000 and 400 with 150 returned become 850 and
                     ' 250. Rows(0) throws if no payable matches.
@@ -95,7 +93,6 @@ Public Class frmReturns
                     r.EndEdit()
                     taUpdPAAfterRet.Update(DsUpdPAAfterRet.tblPayables)
 
-                    taPMade.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                     ' The parameter order here is reference then vendor, the reverse of the
                     ' payables query above.
                     taPMade.Fill(DsPMade.tblPaymentsMade, vrPickRefNo, cmbVendor.Text)
@@ -115,7 +112,6 @@ Public Class frmReturns
                 vrStockUPD = Val(vrCurrentStock) + CDbl(txtGoodsIn.Text)
 
                 If cmbBuyer.Text <> "Cash Sales" Then
-                    taUpdDateInInvoice.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                     ' Filtered by invoice, article and buyer, so row 0 is this article's line on
                     ' the picked invoice.
                     taUpdDateInInvoice.Fill(DsUpdDateInInvoice.tblInvoices, vrPickRefNo, cmbArticleNo.Text, cmbBuyer.Text)
@@ -143,7 +139,6 @@ Public Class frmReturns
                     taUpdDateInInvoice.Update(DsUpdDateInInvoice.tblInvoices)
 
 
-                    taFixInvTotals.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                     taFixInvTotals.Fill(dsFixInvTotals.tblInvoices, vrPickRefNo)
                     Dim z As DataRow
                     Dim s, p As String
@@ -165,12 +160,13 @@ Public Class frmReturns
                     ' 50 give TotalAmnt 1000 and GrandTotal 950.
                     vrQtyUpdated = Val(s) - Val(p)
 
-                    z = dsFixInvTotals.tblInvoices.Rows(0)
-                    z.BeginEdit()
-                    ' The invoice totals are stored on the first line only.
-                    z("TotalAmnt") = s
-                    z("GrandTotal") = vrQtyUpdated
-                    z.EndEdit()
+                    ' Every line carries the invoice totals, as the invoice save writes them.
+                    For Each z In dsFixInvTotals.tblInvoices.Rows
+                        z.BeginEdit()
+                        z("TotalAmnt") = s
+                        z("GrandTotal") = vrQtyUpdated
+                        z.EndEdit()
+                    Next
                     taFixInvTotals.Update(dsFixInvTotals.tblInvoices)
 
                     ' A fully returned line is deleted only after the totals above are recomputed;
@@ -182,7 +178,6 @@ Public Class frmReturns
                     End If
 
                     'Update  table: tblInvPaymnets
-                    taUpdRA.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                     ' Every payment row for the invoice is reduced by the same returned value, not
                     ' just the first.
                     taUpdRA.Fill(DsUpdRA.tblInvPayments, vrPickRefNo)
@@ -198,7 +193,6 @@ Public Class frmReturns
                     End While
                     taUpdRA.Update(DsUpdRA.tblInvPayments)
 
-                    taUpdInvSum.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                     ' The invoice summary keeps one row per invoice; both its value and its
                     ' balance drop by the returned value.
                     taUpdInvSum.Fill(DsUpdInvSum.tblInvSummary, vrPickRefNo)
@@ -211,7 +205,6 @@ Public Class frmReturns
                     taUpdInvSum.Update(DsUpdInvSum.tblInvSummary)
 
                     Dim vrBalLimRow As DataRow
-                    taBalLimitInc.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                     taBalLimitInc.Fill(DsBalLimitInc.tblCustomer, cmbBuyer.Text)
                     vrBalLimRow = DsBalLimitInc.tblCustomer.Rows(0)
                     vrBalLimRow.BeginEdit()
@@ -259,7 +252,6 @@ Public Class frmReturns
 
         cmbArticleNo.Items.Clear()
 
-        taArticleNoRet.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         taArticleNoRet.Fill(DsArticleNoRet.tblArticles)
 
         If DsArticleNoRet.tblArticles.Rows.Count > 0 Then
@@ -287,7 +279,6 @@ Public Class frmReturns
             txtGoodsIn.Clear()
             txtGoodsIn.Focus()
             lblMessage.Text = ""
-            taRecordReturns.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
 
             taRecordReturns.Fill(DsRecordReturns.tblArticles, cmbArticleNo.Text)
             lblCurrentStock.Text = "Stock Before Updating: " & DsRecordReturns.tblArticles.Rows(0).Item("CurrentStock") & " pcs."
@@ -317,13 +308,10 @@ Public Class frmReturns
 
         cmbVendor.Enabled = True
 
-        TblCustomerTableAdapter.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         TblCustomerTableAdapter.Fill(DbMasterDataSet8.tblCustomer)
 
-        TblInvSummaryTableAdapter.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         TblInvSummaryTableAdapter.Fill(DbInvoicesDataSet3.tblInvSummary)
 
-        TblInvoicesTableAdapter.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         TblInvoicesTableAdapter.Fill(DsSRInInvoice.tblInvoices)
 
         ComboLoaders()
@@ -339,7 +327,6 @@ Public Class frmReturns
         Dim g As Integer = 0
 
         cmbBuyer.Items.Clear()
-        TblCustomerTableAdapter1.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         TblCustomerTableAdapter1.Fill(DbMasterDataSet11.tblCustomer)
         cmbBuyer.Items.Add("Cash Sales")
 
@@ -361,7 +348,6 @@ Public Class frmReturns
         Dim g As Integer = 0
 
         cmbVendor.Items.Clear()
-        TblVendorsTableAdapter.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
         TblVendorsTableAdapter.Fill(DbMasterDataSet10.tblVendors)
 
         While DbMasterDataSet10.tblVendors.Rows.Count > g
@@ -393,7 +379,6 @@ Public Class frmReturns
                     dgvSr.Rows.Clear()
 
                     If vrTransactionType = "SR" Then
-                        taGetSoldData.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                         taGetSoldData.Fill(DsGetSoldData.tblInvoices, cmbBuyer.Text, cmbArticleNo.Text)
                         If DsGetSoldData.tblInvoices.Rows.Count > 0 Then
                             ' RowCount is set first so that every Item(column, row) written below
@@ -425,7 +410,6 @@ Public Class frmReturns
                     End If
 
                     If vrTransactionType = "PR" Then
-                        taGetPurchItems.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                         taGetPurchItems.Fill(DsGetPurchItems.tblGoodsIn, cmbArticleNo.Text, cmbVendor.Text)
                         i = 0
                         If DsGetPurchItems.tblGoodsIn.Rows.Count > 0 Then
@@ -553,7 +537,6 @@ Public Class frmReturns
                 dgvSr.Rows.Clear()
 
                 If vrTransactionType = "SR" Then
-                    taGetSoldData.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                     taGetSoldData.Fill(DsGetSoldData.tblInvoices, cmbBuyer.Text, cmbArticleNo.Text)
                     If DsGetSoldData.tblInvoices.Rows.Count > 0 Then
                         dgvSr.RowCount = DsGetSoldData.tblInvoices.Rows.Count
@@ -581,7 +564,6 @@ Public Class frmReturns
                 End If
 
                 If vrTransactionType = "PR" Then
-                    taGetPurchItems.Connection.ConnectionString &= ";Password=YOUR_DB_PASSWORD"
                     taGetPurchItems.Fill(DsGetPurchItems.tblGoodsIn, cmbArticleNo.Text, cmbVendor.Text)
                     i = 0
                     If DsGetPurchItems.tblGoodsIn.Rows.Count > 0 Then
