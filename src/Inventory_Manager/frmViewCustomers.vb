@@ -142,7 +142,6 @@ Public Class frmViewCustomers
             lvVendors.ForeColor = Drawing.Color.Blue
         End If
 
-
         Me.taGetCustomerNames.Fill(Me.DsGetCustomerNames.tblCustomer)
 
         'We are using custom format to read values from Tables. At some point this had to be changed
@@ -267,7 +266,6 @@ Public Class frmViewCustomers
             'Using the Customer id populate the rest of the customer details from the tables
             Dim vrEmail As String
 
-
             taGetCustIDEDDel.Fill(Me.DsGetCustIDEDDel.tblCustomer, vrCustomerIDEditDelete)
             ' Rows(0) needs a clicked, existing buyer. Otherwise the error is swallowed and no
             ' mail window opens.
@@ -341,7 +339,6 @@ Public Class frmViewCustomers
         'Using the Customer id populate the rest of the customer details from the tables
         Try
             Dim vrEmail As String
-
 
             ' Same steps as the Send Email menu item.
             taGetCustIDEDDel.Fill(Me.DsGetCustIDEDDel.tblCustomer, vrCustomerIDEditDelete)
